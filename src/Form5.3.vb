@@ -1,0 +1,491 @@
+Option Strict Off
+Option Explicit On 
+
+Imports System.Data.OleDb
+
+Partial Public Class Form5
+	Inherits System.Windows.Forms.Form
+	
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+		
+        Dim puerto_valido As Boolean = True
+        Dim Notas, Discos As String
+        Dim NTU, NTU_2 As Integer
+        Dim Nombre_Usuario, Nombre_Usuario_2, Email_2, seguridad_cert_s, seguridad_cert_e As String
+		Dim cifrado, certifica_, firma_Sn, Pregunta_secreta, FirmaSN As String
+        Dim Comentarios, Fecha, Nombre_Certificado, Certificado, Dirección_respuesta As String
+		Dim Organización, clave, Nombre_Usuario_r, Nombre_Cuenta_r As String
+		Dim algoritmo, Remites_s, Remites_e, Respuesta As String
+		Dim Sello_, Sello_s, cert_ent_1_0_, CapaSegura_entrante As String
+		Dim CapaSegura_saliente As Boolean
+		Dim Si As Boolean = True
+		Dim autenticacion_entrante, autenticacion_saliente, Uso As String
+		Dim Remite As String
+
+		
+        If TextBox18.Text = "" Or ComboBox2.SelectedItem = "" Or TextBox5.Text = "" Or ComboBox1.SelectedItem = "" Or TextBox1.Text = "" Or TextBox2.Text = "" Or TextBox13.Text = "" Or TextBox14.Text = "" Then
+			
+            MsgBox("Algún campo con solapa roja está vacío.", MsgBoxStyle.Critical)
+		Else
+			
+			' CStr(Checked) gives "True" or "False", which Option Strict Off converts back to
+			' Boolean to compare with Si.
+			If CStr(CheckBox3.Checked) = Si Then
+				
+				Sello_ = "'1'"
+				' With RadioButton5 the misma column gets '1'. Otherwise the name in TextBox17 and
+				' the password in TextBox26 are both required.
+				If CStr(RadioButton5.Checked) = Si Then
+					Sello_s = "'1'"
+					Nombre_Usuario_2 = "'" & Nombre_Usuario & "'"
+					Pregunta_secreta = "'" & clave & "'"
+				Else
+					Sello_s = "'0'"
+					Nombre_Usuario_2 = CStr(TextBox17.Text)
+					Pregunta_secreta = CStr(TextBox26.Text)
+					If Nombre_Usuario_2 <> "" Then
+						Nombre_Usuario_2 = "'" & Replace(Nombre_Usuario_2, "'", "''") & "'"
+						If Pregunta_secreta <> "" Then
+							Pregunta_secreta = "'" & Replace(Pregunta_secreta, "'", "''") & "'"
+						Else
+							
+                            ' A missing password stops the save, and the message at the end
+                            ' reports the outgoing credentials.
+                            puerto_valido = False
+						End If
+					Else
+						
+                        puerto_valido = False
+					End If
+				End If
+			Else
+				' When CheckBox3 is unchecked, S_ACS is '0', misma is '1', and the name and
+				' password are stored empty.
+				Nombre_Usuario_2 = "''"
+				Sello_ = "'0'"
+				Sello_s = "'1'"
+				Pregunta_secreta = "''"
+			End If
+			' puerto_valido is False only when the outgoing name or password check failed.
+			If puerto_valido = Si Then
+                Try
+                    ' Convert.ToInt32 throws on empty or non-numeric text, and the Catch at the
+                    ' end reports it. Surrounding spaces and leading zeros are accepted, and the
+                    ' text is stored as typed: "0110" passes as 110 but is saved as '0110'.
+                    NTU = Convert.ToInt32(TextBox13.Text)
+                    If NTU < 0 Or NTU > 65535 Then
+                        MsgBox("El valor introducido en el puerto del servidor Entrante está fuera del rango 0...65535.", MsgBoxStyle.Critical)
+                    Else
+                        ' The text of the box is stored, not the parsed NTU.
+                        Seguridad_cert_e = "'" & CStr(TextBox13.Text) & "'"
+                        Try
+                            NTU_2 = Convert.ToInt32(TextBox14.Text)
+                            If NTU_2 < 0 Or NTU_2 > 65535 Then
+                                MsgBox("El valor introducido en el puerto del servidor Saliente está fuera del rango 0...65535.", MsgBoxStyle.Critical)
+                            Else
+                                Seguridad_cert_s = "'" & CStr(TextBox14.Text) & "'"
+                                ' Each free-text value has its single quotes doubled and is
+                                ' wrapped in quotes before being spliced into the SQL. For
+                                ' example, O'Brien becomes 'O''Brien'.
+                                Nombre_Usuario_r = "'" & Replace(CStr(TextBox18.Text), "'", "''") & "'"
+                                Nombre_Cuenta_r = "'" & Replace(TextBox5.Text, "'", "''") & "'"
+                                Nombre_Usuario = "'" & Replace(CStr(TextBox1.Text), "'", "''") & "'"
+                                clave = "'" & Replace(TextBox2.Text, "'", "''") & "'"
+                                ' The picker's date fills the Fecha column as text, in the format
+                                ' of the current culture.
+                                Email_2 = "'" & CStr(DateTimePicker1.Value) & "'"
+                                Cifrado = "'" & Replace(CStr(ComboBox2.Text), "'", "''") & "'"
+                                certifica_ = "'" & Replace(CStr(TextBox25.Text), "'", "''") & "'"
+                                Respuesta = "'" & Replace(CStr(TextBox3.Text), "'", "''") & "'"
+                                Remites_s = "'" & Replace(CStr(TextBox4.Text), "'", "''") & "'"
+                                Remites_e = "'" & Replace(CStr(TextBox19.Text), "'", "''") & "'"
+                                Organización = "'" & Replace(CStr(TextBox20.Text), "'", "''") & "'"
+                                ' The signature flag is '1' only when CheckBox4 is checked and the
+                                ' signature text is not empty. Otherwise both the flag and the
+                                ' signature are stored empty or '0'.
+                                If CBool(CheckBox4.Checked = Si) And CStr(TextBox21.Text) <> "" Then
+                                    FirmaSN = "'1'"
+                                    Firma_Sn = "'" & Replace(CStr(TextBox21.Text), "'", "''") & "'"
+                                Else
+                                    FirmaSN = "'0'"
+                                    Firma_Sn = "''"
+                                End If
+                                If CBool(CheckBox5.Checked = Si) Then
+                                    Uso = "'1'"
+                                Else
+                                    Uso = "'0'"
+                                End If
+                                algoritmo = "'" & Replace(CStr(ComboBox1.SelectedItem), "'", "''") & "'"
+                                Discos = "'" & Replace(CStr(TextBox12.Text), "'", "''") & "'"
+                                Nombre_Usuario = "'" & Replace(CStr(TextBox1.Text), "'", "''") & "'"
+                                clave = "'" & Replace(CStr(TextBox2.Text), "'", "''") & "'"
+                                If CStr(CheckBox1.Checked) = Si Then
+                                    cert_ent_1_0_ = "'1'"
+                                Else
+                                    cert_ent_1_0_ = "'0'"
+                                End If
+                                If CStr(CheckBox2.Checked) = Si Then
+                                    CapaSegura_entrante = "'1'"
+                                Else
+                                    CapaSegura_entrante = "'0'"
+                                End If
+                                autenticacion_saliente = "'" & Replace(CStr(TextBox15.Text), "'", "''") & "'"
+                                If CStr(CheckBox6.Checked) = Si Then
+                                    CapaSegura_saliente = True
+                                    ' Select Case on True picks the first checked radio button: 1,
+                                    ' 2 or 3 in that order.
+                                    Select Case CapaSegura_saliente
+                                        Case RadioButton1.Checked
+                                            autenticacion_entrante = "'1'"
+                                        Case RadioButton2.Checked
+                                            autenticacion_entrante = "'2'"
+                                        Case RadioButton3.Checked
+                                            autenticacion_entrante = "'3'"
+                                    End Select
+                                Else
+                                    autenticacion_entrante = "'0'"
+                                End If
+                                Nombre_Certificado = "'" & Replace(CStr(TextBox9.Text), "'", "''") & "'"
+                                Comentarios = "'" & Replace(CStr(TextBox10.Text), "'", "''") & "'"
+                                Notas = "'" & Replace(CStr(TextBox11.Text), "'", "''") & "'"
+                                Fecha = "'" & Replace(CStr(TextBox16.Text), "'", "''") & "'"
+                                Certificado = "'" & Replace(CStr(TextBox27.Text), "'", "''") & "'"
+                                Dirección_respuesta = "'" & Replace(CStr(ComboBox3.SelectedItem), "'", "''") & "'"
+                                ' The relative path is resolved against the process's current
+                                ' directory.
+                                Dim conexión_correoe As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+                                Dim adap_correoe, adap_remites As OleDbDataAdapter
+                                Dim DNV As DataSet
+                                Dim consulta_correoe As String
+                                ' "a" inserts a new account and its principal sender. Any other
+                                ' value updates the existing ones.
+                                If modo_2 = "a" Then
+                                    DNV = New DataSet
+                                    ' Values are matched to columns by position, not by name, so
+                                    ' this list must stay in the same order as the column list.
+                                    ' The UPDATE below pairs each variable with the same column,
+                                    ' so a change here must be mirrored there.
+                                    consulta_correoe = "INSERT INTO correoe (Nombre_Cuenta, email, Tipo_S_entrante, S_saliente,  S_puerto, S_conexión_segura, misma, Nombre_, Contraseña_, S_ACS, S_entrante, E_puerto, E_conexión_segura, E_ACS, ID_Usuario, Contraseña, Pregunta_Secreta, Respuesta, Comentarios, Descripción, Notas, Fecha, Nombre_Certificado, Certificado, Algoritmo, Uso) VALUES (" & Nombre_Usuario_r & "," & Nombre_Cuenta_r & "," & algoritmo & "," & autenticacion_saliente & "," & Seguridad_cert_s & "," & autenticacion_entrante & "," & Sello_s & "," & Nombre_Usuario_2 & "," & Pregunta_secreta & "," & Sello_ & "," & Discos & "," & Seguridad_cert_e & "," & cert_ent_1_0_ & "," & CapaSegura_entrante & "," & Nombre_Usuario & "," & clave & "," & certifica_ & "," & Respuesta & "," & Comentarios & "," & Nombre_Certificado & "," & Notas & "," & Email_2 & "," & Fecha & "," & Certificado & "," & Dirección_respuesta & "," & Cifrado & ");"
+                                    adap_correoe = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
+                                    Try
+                                        ' Fill only carries the INSERT, which returns no rows. Any
+                                        ' failure is reported as a duplicate account name, and the
+                                        ' failed statement is left on the clipboard.
+                                        adap_correoe.Fill(DNV, "correoe")
+                                    Catch
+                                        Clipboard.SetDataObject(consulta_correoe)
+                                        MsgBox("_El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e.", MsgBoxStyle.Critical)
+                                    End Try
+                                    DNV.Tables.Clear()
+                                    DNV.Clear()
+                                    conexión_correoe.Close()
+                                    ' This runs after the correoe insert and before Id_correo is
+                                    ' read for the Remites row, so this order must be kept.
+                                    consulta("0")
+                                    conexión_correoe = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+                                    DNV = New DataSet
+                                    ' The principal sender row gets Principal '1' and T_Formato
+                                    ' 'Desconocido'.
+                                    Remite = "INSERT INTO Remites (Id_correoe, Principal, Nombre_Usuario, email, Dirección_respuesta, Organización, FirmaSN, Firma, Tarjeta, T_Formato) VALUES ('" & Id_correo & "'," & "'1'" & "," & Remites_s & "," & Nombre_Cuenta_r & "," & Remites_e & "," & Organización & "," & FirmaSN & "," & Firma_Sn & "," & Uso & "," & "'Desconocido');"
+                                    adap_remites = New OleDbDataAdapter(Remite, conexión_correoe)
+                                    Try
+                                        adap_remites.Fill(DNV, "Remites")
+                                    Catch
+                                        If modo_2 = "a" Then
+                                            MsgBox("El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e.", MsgBoxStyle.Critical)
+                                        Else
+                                            MsgBox("No se ha podido actualizar este registro. Comprueba que las tablas 'correoe' y 'Remites' no está siendo utilizada por otro programa, por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
+                                        End If
+                                    End Try
+                                    DNV.Tables.Clear()
+                                    DNV.Clear()
+                                    conexión_correoe.Close()
+                                Else
+                                    DNV = New DataSet
+                                    Dim DNV_remites As New DataSet
+                                    ' The row is matched on Nombre_Cuenta equal to the text now in
+                                    ' TextBox18.
+                                    consulta_correoe = "UPDATE (correoe) SET Nombre_Cuenta=" & Nombre_Usuario_r & ",email=" & Nombre_Cuenta_r & ", Tipo_S_entrante=" & algoritmo & ", S_saliente=" & autenticacion_saliente & ", S_puerto=" & Seguridad_cert_s & ", S_conexión_segura=" & autenticacion_entrante & ", misma=" & Sello_s & ", Nombre_=" & Nombre_Usuario_2 & ", Contraseña_=" & Pregunta_secreta & ", S_ACS=" & Sello_ & ", S_entrante=" & Discos & ", E_puerto=" & Seguridad_cert_e & ", E_conexión_segura=" & cert_ent_1_0_ & ", E_ACS=" & CapaSegura_entrante & ", ID_Usuario=" & Nombre_Usuario & ", Contraseña=" & clave & ", Pregunta_Secreta=" & certifica_ & ", Respuesta=" & Respuesta & ", Comentarios=" & Comentarios & ", Descripción=" & Nombre_Certificado & ", Notas=" & Notas & ", Fecha=" & Email_2 & ", Nombre_Certificado=" & Fecha & ", Certificado=" & Certificado & ", Algoritmo=" & Dirección_respuesta & ", Uso=" & Cifrado & " WHERE Nombre_Cuenta=" & Nombre_Usuario_r & ";"
+                                    ' Only the principal sender of this account (Principal=True)
+                                    ' is updated. The other senders are edited through Form12.
+                                    Remite = "UPDATE (Remites) SET Nombre_Usuario=" & Remites_s & ", email=" & Nombre_Cuenta_r & ", Dirección_respuesta=" & Remites_e & ", Organización=" & Organización & ", FirmaSN=" & FirmaSN & ",Firma=" & Firma_Sn & ",Tarjeta=" & Uso & " WHERE Id_correoe=" & Id_correo & " And Principal=True;"
+
+                                    ' Both statements share one Try, so if the correoe update
+                                    ' throws, the Remites update does not run.
+                                    Try
+                                        adap_correoe = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
+                                        adap_correoe.Fill(DNV, "correoe")
+                                        adap_remites = New OleDbDataAdapter(Remite, conexión_correoe)
+                                        adap_remites.Fill(DNV_remites, "Remites")
+                                    Catch
+                                        MsgBox("No se han podido actualizar los datos de este registro. Comprueba que las tablas 'correoe' y 'Remites' no está siendo utilizada por otro programa, por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
+                                    End Try
+                                    DNV.Tables.Clear()
+                                    DNV.Clear()
+                                    DNV_remites.Tables.Clear()
+                                    DNV_remites.Clear()
+                                    conexión_correoe.Close()
+                                End If
+                                ' In modify mode the save button stays active and is only
+                                ' restyled. In add mode it is disabled, so the insert cannot be
+                                ' repeated.
+                                If modo_2 = "m" Then
+                                    Button3.ForeColor = System.Drawing.Color.DarkRed
+                                    Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                                Else
+                                    Button3.Enabled = False
+                                End If
+                                Button4.Text = "Cerrar"
+                            End If
+                        Catch
+                            MsgBox("El campo puerto del servidor Saliente está vacío o no es un número.", MsgBoxStyle.Critical)
+                        End Try
+                    End If
+                Catch
+                    MsgBox("El campo puerto del servidor Entrante está vacío o no es número.", MsgBoxStyle.Critical)
+                End Try
+			Else
+				MsgBox("Los campos nombre y contraseña del servidor saliente están vacíos.", MsgBoxStyle.Critical)
+			End If
+		End If
+	End Sub
+	
+	''' <summary>
+	''' "a" selects the message about the name. Any other character selects the one about the
+	''' password.
+	''' </summary>
+	Sub creaAviso(ByVal a As Char)
+        Dim e As String
+		If a = "a" Then
+			e = "El campo Nombre para autentificar el servidor saliente está vacío. ¿Desea continuar?"
+        Else
+			e = "El campo Contraseña para autentificar el servidor saliente está vacío. ¿Desea continuar?"
+		End If
+        Dim MsgBoxResult As MsgBoxResult
+        Dim MsgBoxStyle As MsgBoxStyle = 36 + 240
+        Dim Title As String = "MsgBox Demonstration"
+        MsgBoxResult = MsgBox(e, MsgBoxStyle, Title)
+        ' 6 is MsgBoxResult.Yes.
+        If MsgBoxResult = 6 Then
+            Exit Sub
+        End If
+
+	End Sub
+	
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim ress As Object = New Form10
+        Dim quiero_a As String = "a"
+        ' This is never assigned, so the MouseUp handler receives Nothing as its event arguments.
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        ' This is a late-bound call through Object, so a renamed or removed Form10 member fails
+        ' only at run time, with MissingMemberException.
+        ress.Form10(Id_correo, quiero_a)
+
+        refrescar_alias()
+        With DataGrid11
+            If .VisibleRowCount > 0 Then
+                Button7.Visible = True
+                Button8.Visible = True
+                PictureBox11.Visible = False
+                ' fila must be a valid row index of the reloaded grid.
+                .CurrentRowIndex = fila
+                .Select(fila)
+                DataGrid11_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+            Else
+                PictureBox11.Visible = True
+            End If
+        End With
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+
+        Dim ress As Object = New Form10
+        Dim quiero_a As String = "m"
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        ' Edit mode passes the selected alias id rather than the account id.
+        ress.Form10(id_al, quiero_a)
+        refrescar_alias()
+        With DataGrid11
+            If .VisibleRowCount > 0 Then
+                .CurrentRowIndex = fila
+                Try
+                    .Select(fila)
+                    DataGrid11_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+                Catch
+                    MsgBox("No existen alias.", MsgBoxStyle.OkOnly)
+                End Try
+            Else
+                PictureBox11.Visible = True
+            End If
+        End With
+    End Sub
+
+    Private Sub button18_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+
+        Dim res As Object = New Form12
+        Dim quiero_a As String = "a"
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        res.Form12(Id_correo, quiero_a)
+        refrescar_id()
+        With DataGrid2
+            If .VisibleRowCount > 0 Then
+                Button17.Visible = True
+                Button16.Visible = True
+                Button12.Visible = True
+                PictureBox12.Visible = False
+                .CurrentRowIndex = fila_r
+                .Select(fila_r)
+                DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+            Else
+                PictureBox12.Visible = True
+            End If
+        End With
+
+    End Sub
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        Dim res As Object = New Form12
+        Dim quiero_m As String = "m"
+        ' Edit mode passes the selected sender id.
+        res.Form12(Id_remite, quiero_m)
+        refrescar_id()
+        DataGrid2.CurrentRowIndex = fila_r
+        DataGrid2.Select(fila_r)
+        DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+    End Sub
+    Sub refrescar_alias()
+        Dim conexión_alias As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim consulta_alias As String
+        ' Id_correo is spliced without quotes, so it must hold a number.
+        consulta_alias = "SELECT * FROM Alias WHERE Id_correoe=" & Id_correo
+        Dim adap_alias As OleDbDataAdapter
+        adap_alias = New OleDbDataAdapter(consulta_alias, conexión_alias)
+        Dim DNV As DataSet
+        DNV = New DataSet
+        adap_alias.Fill(DNV, "Alias")
+        Me.DataGrid11.DataSource = DNV.DefaultViewManager
+        Me.DataGrid11.DataMember = "Alias"
+        DNV.Tables.Clear()
+        DNV.Clear()
+        conexión_alias.Close()
+
+    End Sub
+    Sub refrescar_id()
+        Dim conexión_correoe As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim consulta_correoe As String
+        ' Only the secondary senders are listed, because the principal one is edited on this form.
+        consulta_correoe = "SELECT * FROM Remites WHERE (Id_correoe=" & Id_correo & " And Principal=False)"
+        Dim adap_remites As OleDbDataAdapter
+        adap_remites = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
+        Dim DNV As DataSet
+        DNV = New DataSet
+        adap_remites.Fill(DNV, "Remites")
+        Me.DataGrid2.DataSource = DNV.DefaultViewManager
+        Me.DataGrid2.DataMember = "Remites"
+        DNV.Tables.Clear()
+        DNV.Clear()
+        conexión_correoe.Close()
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        borrar("")
+    End Sub
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        borrar("a")
+        refrescar_alias()
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        With DataGrid11
+            If .VisibleRowCount > 0 Then
+                Try
+                    .CurrentRowIndex = fila
+                    .Select(fila)
+                    DataGrid11_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+                Catch
+                    MsgBox("No existen alias", MsgBoxStyle.OkOnly)
+                End Try
+            Else
+                PictureBox11.Visible = True
+                Button7.Visible = False
+                Button8.Visible = False
+            End If
+        End With
+    End Sub
+    Private Sub button16_clic(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        borrar("i")
+        refrescar_id()
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+
+        With DataGrid2
+            If .VisibleRowCount > 0 Then
+                Try
+                    .CurrentRowIndex = fila_r
+                    .Select(fila_r)
+                    DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+                Catch
+                    MsgBox("No existen Remitentes.", MsgBoxStyle.OkOnly)
+                End Try
+            Else
+                PictureBox12.Visible = True
+                Button17.Visible = False
+                Button16.Visible = False
+                Button12.Visible = False
+            End If
+        End With
+
+    End Sub
+
+    Sub borrar(ByVal quien As Char)
+        Dim PuedeBorrar As String
+        PuedeBorrar = MsgBox("¿Desea eliminar este Registro?", 1 + 50 + 256 + 4096)
+        If PuedeBorrar = "6" Then
+            Dim nombre_alias As String
+            Dim conexión_borrar As OleDbConnection
+            Dim comando_borrar As OleDbCommand
+            Dim DNV_borrar As OleDbDataReader
+            Dim consulta_borrar As String
+            conexión_borrar = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+            conexión_borrar.Open()
+            ' Button11 passes "", which becomes ChrW(0) as a Char, so any character other than "a"
+            ' or "i" deletes the whole account by Nombre_Cuenta.
+            Select Case quien
+                Case "a"
+                    nombre_alias = CStr(DataGrid11.Item(DataGrid11.CurrentRowIndex, 1))
+                    ' This matches on the alias text alone, without Id_correoe, so every Alias row
+                    ' with that text is removed.
+                    consulta_borrar = "DELETE * FROM Alias WHERE alias='" & Replace(nombre_alias, "'", "''") & "';"
+                Case "i"
+                    ' Id_remite is spliced without quotes, so it must hold a number.
+                    consulta_borrar = "DELETE * FROM Remites WHERE (Id_remite=" & Id_remite & ");"
+                Case Else
+                    consulta_borrar = "DELETE * FROM correoe WHERE Nombre_Cuenta='" & Replace(Nombre_Cuenta, "'", "''") & "';"
+            End Select
+            Try
+                comando_borrar = New OleDbCommand(consulta_borrar, conexión_borrar)
+                ' ExecuteReader on a DELETE returns a reader with no rows. It has to be closed
+                ' before the connection.
+                DNV_borrar = comando_borrar.ExecuteReader()
+                ' ChrW(0) marks an account deletion. Once the account is gone, this form can only
+                ' be closed.
+                If quien = ChrW(0) Then
+                    Button11.Visible = False
+                    Button4.Text = "Cerrar"
+                    Button3.Visible = False
+                End If
+            Catch
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
+            End Try
+            ' The reader stays Nothing when the command throws, hence this check.
+            If Not DNV_borrar Is Nothing Then
+                DNV_borrar.Close()
+            End If
+            conexión_borrar.Close()
+        Else
+
+        End If
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        ver_Remite()
+    End Sub
+End Class

@@ -1,0 +1,199 @@
+Partial Class Form7
+	Inherits System.Windows.Forms.Form
+#Region " Código generado por el Diseñador de Windows Forms "
+
+	'Form overrides dispose to clean up the component list.
+	Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			If Not (components Is Nothing) Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(disposing)
+	End Sub
+
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+
+	Friend WithEvents Button6 As System.Windows.Forms.Button
+	Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+	Friend WithEvents Button4 As System.Windows.Forms.Button
+	Friend WithEvents Label19 As System.Windows.Forms.Label
+	Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+	Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+	Friend WithEvents Label22 As System.Windows.Forms.Label
+	Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+	Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+	Friend WithEvents Label20 As System.Windows.Forms.Label
+	Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+	Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+	Friend WithEvents Label23 As System.Windows.Forms.Label
+	Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+	Friend WithEvents PictureBox21 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+	Friend WithEvents Label21 As System.Windows.Forms.Label
+	Friend WithEvents PictureBox20 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+	Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+	Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox19 As System.Windows.Forms.PictureBox
+	Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+	Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+	Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+	Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+	Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+	Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+	Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+	Friend WithEvents Button7 As System.Windows.Forms.Button
+	Friend WithEvents Label45 As System.Windows.Forms.Label
+	Friend WithEvents Button8 As System.Windows.Forms.Button
+	Friend WithEvents Button9 As System.Windows.Forms.Button
+	Friend WithEvents Button10 As System.Windows.Forms.Button
+	Friend WithEvents Label44 As System.Windows.Forms.Label
+	Friend WithEvents Button3 As System.Windows.Forms.Button
+	Friend WithEvents Button1 As System.Windows.Forms.Button
+	Friend WithEvents Button2 As System.Windows.Forms.Button
+	Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+	Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+	Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+	Friend WithEvents Label1 As System.Windows.Forms.Label
+	Friend WithEvents Label2 As System.Windows.Forms.Label
+	Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+	Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+	Friend WithEvents Label3 As System.Windows.Forms.Label
+	Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+	Friend WithEvents Label43 As System.Windows.Forms.Label
+	Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+	Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+	Friend WithEvents Label42 As System.Windows.Forms.Label
+	Friend WithEvents Label4 As System.Windows.Forms.Label
+	Friend WithEvents Label41 As System.Windows.Forms.Label
+	Friend WithEvents Label40 As System.Windows.Forms.Label
+	Friend WithEvents Label39 As System.Windows.Forms.Label
+	Friend WithEvents Label38 As System.Windows.Forms.Label
+	Friend WithEvents Label30 As System.Windows.Forms.Label
+	Friend WithEvents Label29 As System.Windows.Forms.Label
+	Friend WithEvents Label25 As System.Windows.Forms.Label
+	Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+	Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+	Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+	Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+	Friend WithEvents Label5 As System.Windows.Forms.Label
+	Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+	Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+	Friend WithEvents Label6 As System.Windows.Forms.Label
+	Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+	Friend WithEvents Panel1 As System.Windows.Forms.Panel
+	Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+	Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+	Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+	Friend WithEvents Label37 As System.Windows.Forms.Label
+	Friend WithEvents Label62 As System.Windows.Forms.Label
+	Friend WithEvents Label54 As System.Windows.Forms.Label
+	Friend WithEvents Label48 As System.Windows.Forms.Label
+	Friend WithEvents Label36 As System.Windows.Forms.Label
+	Friend WithEvents Label24 As System.Windows.Forms.Label
+	Friend WithEvents Label63 As System.Windows.Forms.Label
+	Friend WithEvents Label64 As System.Windows.Forms.Label
+	Friend WithEvents Label15 As System.Windows.Forms.Label
+	Friend WithEvents Label35 As System.Windows.Forms.Label
+	Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+	Friend WithEvents Label34 As System.Windows.Forms.Label
+	Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+	Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+	Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+	Friend WithEvents Label28 As System.Windows.Forms.Label
+	Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+	Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+	Friend WithEvents Label26 As System.Windows.Forms.Label
+	Friend WithEvents Label33 As System.Windows.Forms.Label
+	Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+	Friend WithEvents Label27 As System.Windows.Forms.Label
+	Friend WithEvents Label59 As System.Windows.Forms.Label
+	Friend WithEvents Label57 As System.Windows.Forms.Label
+	Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+	Friend WithEvents Label56 As System.Windows.Forms.Label
+	Friend WithEvents Label55 As System.Windows.Forms.Label
+	Friend WithEvents Label58 As System.Windows.Forms.Label
+	Friend WithEvents Label32 As System.Windows.Forms.Label
+	Friend WithEvents Label49 As System.Windows.Forms.Label
+	Friend WithEvents Label46 As System.Windows.Forms.Label
+	Friend WithEvents Label47 As System.Windows.Forms.Label
+	Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+	Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+	Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+	Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+	Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+	Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+	Friend WithEvents Label67 As System.Windows.Forms.Label
+	Friend WithEvents Label65 As System.Windows.Forms.Label
+	Friend WithEvents Label53 As System.Windows.Forms.Label
+	Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+	Friend WithEvents Label60 As System.Windows.Forms.Label
+	Friend WithEvents Label51 As System.Windows.Forms.Label
+	Friend WithEvents Label50 As System.Windows.Forms.Label
+	Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+	Friend WithEvents Label52 As System.Windows.Forms.Label
+	Friend WithEvents Label61 As System.Windows.Forms.Label
+	Friend WithEvents Label66 As System.Windows.Forms.Label
+	Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+	Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+	Friend WithEvents Label68 As System.Windows.Forms.Label
+	Friend WithEvents Label31 As System.Windows.Forms.Label
+	Friend WithEvents Label69 As System.Windows.Forms.Label
+	Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+	Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+	Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+	Friend WithEvents PictureBox25 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+	Friend WithEvents Label7 As System.Windows.Forms.Label
+	Friend WithEvents Label11 As System.Windows.Forms.Label
+	Friend WithEvents Label9 As System.Windows.Forms.Label
+	Friend WithEvents Label12 As System.Windows.Forms.Label
+	Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+	Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+	Friend WithEvents Label10 As System.Windows.Forms.Label
+	Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+	Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+	Friend WithEvents Label8 As System.Windows.Forms.Label
+	Friend WithEvents Label18 As System.Windows.Forms.Label
+	Friend WithEvents Label17 As System.Windows.Forms.Label
+	Friend WithEvents Label16 As System.Windows.Forms.Label
+	Friend WithEvents Label14 As System.Windows.Forms.Label
+	Friend WithEvents Label13 As System.Windows.Forms.Label
+#End Region
+End Class
