@@ -1,0 +1,189 @@
+Imports System.Collections.Generic
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+' Forms, the clipboard and the current directory are shared: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>What every test needs: its own AS.mdb in a fresh folder, and a thread for the forms.</summary>
+Friend Module Prueba
+
+    ''' <summary>Makes AS.mdb from AS.sql in a new temporary folder and makes that the current directory.</summary>
+    Friend Function NuevaBase() As String
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "AgendaSecreta-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Dim esquema As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AS.sql"))
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(carpeta, "AS.mdb"))
+            con.Open()
+            Using cmd As New SqliteCommand(esquema, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Environment.CurrentDirectory = carpeta
+        Return carpeta
+    End Function
+
+    ''' <summary>Runs SQL on the current AS.mdb, binding the values to its "?" in order.</summary>
+    Friend Sub Sql(ByVal texto As String, ByVal ParamArray valores() As Object)
+        Using con As New SqliteConnection("Data Source=AS.mdb")
+            con.Open()
+            Using cmd As New SqliteCommand(texto, con)
+                For Each v As Object In valores
+                    cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a query on the current AS.mdb.</summary>
+    Friend Function Filas(ByVal texto As String, ByVal ParamArray valores() As Object) As DataRowCollection
+        Using con As New SqliteConnection("Data Source=AS.mdb")
+            Dim cmd As New SqliteCommand(texto, con)
+            For Each v As Object In valores
+                cmd.Parameters.Add(New SqliteParameter With {.Value = v})
+            Next
+            Dim tabla As New DataTable
+            Call New SqliteDataAdapter(cmd).Fill(tabla)
+            Return tabla.Rows
+        End Using
+    End Function
+
+    ''' <summary>Runs the test body on a thread of its own, as a program's main thread, and hands back its failure.</summary>
+    Friend Sub EnVentana(ByVal cuerpo As Action)
+        Dim fallo As Exception = Nothing
+        Dim hilo As New Thread(Sub()
+                                   Try
+                                       cuerpo()
+                                   Catch ex As Exception
+                                       fallo = ex
+                                   Finally
+                                       For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                           f.Dispose()
+                                       Next
+                                   End Try
+                               End Sub)
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
+    End Sub
+
+    ''' <summary>The control of that name anywhere on the form.</summary>
+    Friend Function Control(ByVal f As Form, ByVal nombre As String) As Control
+        Dim hallados() As Control = f.Controls.Find(nombre, True)
+        If hallados.Length = 0 Then Throw New Exception(f.Name & " has no " & nombre)
+        Return hallados(0)
+    End Function
+
+    ''' <summary>Types a text into the control of that name.</summary>
+    Friend Sub Escribir(ByVal f As Form, ByVal nombre As String, ByVal texto As String)
+        Control(f, nombre).Text = texto
+    End Sub
+
+    ''' <summary>Clicks the button of that name.</summary>
+    Friend Sub Pulsar(ByVal f As Form, ByVal nombre As String)
+        CType(Control(f, nombre), Button).PerformClick()
+    End Sub
+
+    ''' <summary>The text of a message box, or the caption of any other form.</summary>
+    Friend Function Texto(ByVal f As Form) As String
+        Dim campo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return If(campo Is Nothing, f.Text, CStr(campo.GetValue(f)))
+    End Function
+End Module
+
+''' <summary>
+''' Drives modal dialogs as a user would. Each step runs on the newest visible form, once the one
+''' before it has had its turn; a step that opens a dialog or message box goes on when it closes,
+''' while the next steps act on what it opened. Anything still open after the last step is closed,
+''' and its text kept in Sobrantes.
+''' </summary>
+Friend Class Guion
+    Private ReadOnly pasos As New Queue(Of Action(Of Form))
+    Private WithEvents reloj As New System.Windows.Forms.Timer With {.Interval = 100}
+    Private ultimo As Form
+    Private espera As Integer
+    Private fallo As Exception
+    Private ReadOnly inicio As DateTime = DateTime.Now
+    Private ReadOnly previas As New HashSet(Of Form)
+    ''' <summary>The texts of the message boxes the steps closed with Aceptar, in order.</summary>
+    Friend ReadOnly Mensajes As New List(Of String)
+    Friend ReadOnly Sobrantes As New List(Of String)
+
+    Friend Sub New()
+        For Each f As Form In Application.OpenForms
+            previas.Add(f)
+        Next
+    End Sub
+
+    Friend Function Paso(ByVal accion As Action(Of Form)) As Guion
+        pasos.Enqueue(accion)
+        Return Me
+    End Function
+
+    ''' <summary>A step that closes the message box on top with the answer given, keeping its text.</summary>
+    Friend Function Mensaje(Optional ByVal respuesta As DialogResult = DialogResult.OK) As Guion
+        Return Paso(Sub(f)
+                        Mensajes.Add(Texto(f))
+                        f.DialogResult = respuesta
+                    End Sub)
+    End Function
+
+    ''' <summary>Starts the steps; call it before the call that shows the first dialog.</summary>
+    Friend Function Iniciar() As Guion
+        reloj.Start()
+        Return Me
+    End Function
+
+    Private Function Arriba() As Form
+        Dim tope As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso Not previas.Contains(f) Then tope = f
+        Next
+        Return tope
+    End Function
+
+    Private Sub reloj_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles reloj.Tick
+        Dim f As Form = Arriba()
+        If fallo IsNot Nothing OrElse pasos.Count = 0 OrElse (DateTime.Now - inicio).TotalSeconds > 60 Then
+            If f IsNot Nothing Then
+                Sobrantes.Add(Texto(f))
+                f.Close()
+            Else
+                reloj.Stop()
+            End If
+            Return
+        End If
+        If f Is Nothing Then Return
+        ' A form gets a moment to settle after it appears, and after each step.
+        If f IsNot ultimo Then
+            ultimo = f
+            espera = 2
+        End If
+        If espera > 0 Then
+            espera -= 1
+            Return
+        End If
+        espera = 1
+        ' Posted rather than run here: a step that opens a modal dialog blocks until it closes, and
+        ' the timer does not tick again while its own handler runs.
+        Dim accion As Action(Of Form) = pasos.Dequeue()
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Try
+                                                accion(f)
+                                            Catch ex As Exception
+                                                fallo = ex
+                                            End Try
+                                        End Sub))
+    End Sub
+
+    ''' <summary>Fails when a step failed or steps were left undone.</summary>
+    Friend Sub Verificar()
+        reloj.Stop()
+        If fallo IsNot Nothing Then Throw New Exception("A step failed: " & fallo.Message, fallo)
+        If pasos.Count > 0 Then Throw New Exception(pasos.Count & " steps left undone; open: " & String.Join(" | ", Sobrantes))
+    End Sub
+End Class
