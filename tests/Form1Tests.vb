@@ -1,3 +1,7 @@
+Imports System.IO
+Imports System.Reflection
+Imports AgendaSecreta
+
 Public Class Form1Tests
 
     Private Shared Function Nombres(ByVal f As Form, ByVal grid As DataGrid) As List(Of String)
@@ -8,20 +12,32 @@ Public Class Form1Tests
         Return lista
     End Function
 
+    ''' <summary>A mouse button let go on the grid, or a double click, as the user makes them.</summary>
+    Private Shared Sub Raton(ByVal grid As DataGrid, ByVal evento As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(evento, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
+    End Sub
+
+    Private Shared Sub Clic(ByVal grid As DataGrid)
+        Raton(grid, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 100, 40, 0))
+    End Sub
+
+    ''' <summary>One row in each of the seven tables, each field telling its table and column.</summary>
+    Private Shared Sub UnaFilaEnCadaTabla()
+        Sql("INSERT INTO Webs (Nombre_Cuenta, Nombre_Web, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('banco', 'www.banco.es', 'EMPLEO', 'w-id', 'w-pw', 'w-resp', 'w-desc')")
+        Sql("INSERT INTO CHAT (Nombre_Chat, web, ID_Usuario, Contraseña, Alias, Descripción) VALUES ('charla', 'irc.es', 'c-id', 'c-pw', 'c-alias', 'c-desc')")
+        Sql("INSERT INTO listas (Nombre_elista, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('lista', 'OCIO', 'l-id', 'l-pw', 'l-resp', 'l-desc')")
+        Sql("INSERT INTO correoe (Nombre_Cuenta, email, Uso, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('correo', 'yo@correo.es', 'PERSONAL', 'e-id', 'e-pw', 'e-resp', 'e-desc')")
+        Sql("INSERT INTO FTP (Nombre_Cuenta, Nombre_host, Tema, ID_Usuario, Contraseña, Descripción) VALUES ('sitio', 'ftp.sitio.es', 'OCIO', 'f-id', 'f-pw', 'f-desc')")
+        Sql("INSERT INTO Noticias (Nombre_cuenta, servidor_NNTP, Tema, ID_Usuario, Contraseña, Descripción) VALUES ('grupo', 'news.es', 'OCIO', 'n-id', 'n-pw', 'n-desc')")
+        Sql("INSERT INTO Programas (Nombre_programa, ID_Usuario, Contraseña_registro, Contraseña_opciones, Contraseña_entrada, Descripción) VALUES ('editor', 'p-id', 'p-reg', 'p-opc', 'p-ent', 'p-desc')")
+    End Sub
+
     <Fact>
     Public Sub LaVentanaAbreConLasFilasDeCadaTabla()
         NuevaBase()
-        Sql("INSERT INTO Webs (Nombre_Cuenta, Nombre_Web, Tipo, Fecha) VALUES ('banco', 'www.banco.es', 'BANCA', '01/02/2020')")
-        Sql("INSERT INTO CHAT (Nombre_Chat, web) VALUES ('charla', 'irc.es')")
-        Sql("INSERT INTO listas (Nombre_elista, Tipo) VALUES ('lista', 'OCIO')")
-        Sql("INSERT INTO correoe (Nombre_Cuenta, email, Uso) VALUES ('correo', 'yo@correo.es', 'PERSONAL')")
-        Sql("INSERT INTO FTP (Nombre_Cuenta, Nombre_host, Tema) VALUES ('sitio', 'ftp.sitio.es', 'OCIO')")
-        Sql("INSERT INTO Noticias (Nombre_cuenta, servidor_NNTP, Tema) VALUES ('grupo', 'news.es', 'OCIO')")
-        Sql("INSERT INTO Programas (Nombre_programa, ID_Usuario) VALUES ('editor', 'yo')")
+        UnaFilaEnCadaTabla()
         EnVentana(Sub()
-                      Dim f As New AgendaSecreta.Form1
-                      f.Show()
-                      Application.DoEvents()
+                      Dim f As Form1 = Principal()
                       Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
                       Assert.Equal({"charla"}, Nombres(f, f.DataGrid2))
                       Assert.Equal({"correo"}, Nombres(f, f.DataGrid3))
@@ -29,6 +45,153 @@ Public Class Form1Tests
                       Assert.Equal({"lista"}, Nombres(f, f.DataGrid5))
                       Assert.Equal({"grupo"}, Nombres(f, f.DataGrid6))
                       Assert.Equal({"sitio"}, Nombres(f, f.DataGrid7))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnClicEnLaFilaMuestraSusNotasYCadaBotonCopiaSuDato()
+        NuevaBase()
+        UnaFilaEnCadaTabla()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      Dim fichas = {(0, f.DataGrid1, f.TextBox1, "w-desc", {(f.Button4, "w-id"), (f.Button5, "w-pw"), (f.Button6, "w-resp")}),
+                                    (1, f.DataGrid2, f.TextBox9, "c-desc", {(f.Button9, "c-id"), (f.Button8, "c-pw"), (f.Button7, "c-alias")}),
+                                    (2, f.DataGrid5, f.TextBox12, "l-desc", {(f.Button15, "l-id"), (f.Button14, "l-pw"), (f.Button13, "l-resp")}),
+                                    (3, f.DataGrid3, f.TextBox6, "e-desc", {(f.Button12, "e-id"), (f.Button11, "e-pw"), (f.Button10, "e-resp")}),
+                                    (4, f.DataGrid7, f.TextBox18, "f-desc", {(f.Button21, "f-id"), (f.Button20, "f-pw")}),
+                                    (5, f.DataGrid6, f.TextBox19, "n-desc", {(f.Button2, "n-id"), (f.Button1, "n-pw")}),
+                                    (6, f.DataGrid4, f.TextBox15, "p-desc", {(f.Button18, "p-id"), (f.Button17, "p-reg"), (f.Button16, "p-opc"), (f.Button3, "p-ent")})}
+                      Dim anterior As Button = Nothing
+                      For Each ficha In fichas
+                          f.TabControl1.SelectedIndex = ficha.Item1
+                          Clic(ficha.Item2)
+                          Assert.Equal(ficha.Item4, ficha.Item3.Text)
+                          For Each boton In ficha.Item5
+                              Assert.True(boton.Item1.Enabled, boton.Item1.Name)
+                              boton.Item1.PerformClick()
+                              Assert.Equal(boton.Item2, Clipboard.GetText())
+                              Assert.Equal(Color.Red, boton.Item1.ForeColor)
+                              If anterior IsNot Nothing Then Assert.Equal(Color.Blue, anterior.ForeColor)
+                              anterior = boton.Item1
+                          Next
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnClicEnUnaTablaVaciaLoAvisa()
+        NuevaBase()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      Dim g = New Guion().Mensaje().Iniciar()
+                      Clic(f.DataGrid1)
+                      g.Verificar()
+                      Assert.Equal({"No existen Cuentas Web registradas."}, g.Mensajes)
+                      Assert.False(f.Button4.Enabled)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CadaComboMuestraSoloSuCategoria()
+        NuevaBase()
+        Sql("INSERT INTO Webs (Nombre_Cuenta, Tipo) VALUES ('w1', 'EMPLEO'), ('w2', 'OCIO')")
+        Sql("INSERT INTO correoe (Nombre_Cuenta, Uso) VALUES ('e1', 'TRABAJO'), ('e2', 'OTROS')")
+        Sql("INSERT INTO listas (Nombre_elista, Tipo) VALUES ('l1', 'HOSTING'), ('l2', 'OCIO')")
+        Sql("INSERT INTO FTP (Nombre_Cuenta, Tema) VALUES ('f1', 'JUEGOS'), ('f2', 'OTROS')")
+        Sql("INSERT INTO Noticias (Nombre_cuenta, Tema) VALUES ('n1', 'POLÍTICA'), ('n2', 'OCIO')")
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      For Each combo In {(f.ComboBox1, f.DataGrid1, "EMPLEO", "w1"), (f.ComboBox2, f.DataGrid3, "TRABAJO", "e1"),
+                                         (f.ComboBox4, f.DataGrid5, "HOSTING", "l1"), (f.ComboBox5, f.DataGrid7, "JUEGOS", "f1"),
+                                         (f.ComboBox3, f.DataGrid6, "POLÍTICA", "n1")}
+                          combo.Item1.SelectedIndex = combo.Item1.Items.IndexOf(combo.Item3)
+                          Assert.Equal({combo.Item4}, Nombres(f, combo.Item2))
+                          combo.Item1.SelectedIndex = 0
+                          Assert.Equal(2, Nombres(f, combo.Item2).Count)
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefrescarVuelveALeerLasSieteTablas()
+        NuevaBase()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      UnaFilaEnCadaTabla()
+                      f.MenuItem12.PerformClick()
+                      For Each grid In {f.DataGrid1, f.DataGrid2, f.DataGrid3, f.DataGrid4, f.DataGrid5, f.DataGrid6, f.DataGrid7}
+                          Assert.Equal(1, Nombres(f, grid).Count)
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AcercaDeMuestraElPrograma()
+        NuevaBase()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      Dim ruta As String = Nothing
+                      Dim g = New Guion().Paso(Sub(d)
+                                                   ruta = Control(d, "Label5").Text
+                                                   Pulsar(d, "Button1")
+                                               End Sub).Iniciar()
+                      f.MenuItem13.PerformClick()
+                      g.Verificar()
+                      Assert.Equal(Application.ExecutablePath, ruta)
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The manual's path is taken from the running AgendaSecreta.exe, so the program itself is
+    ''' started, F1 is pressed on its window, and an xdg-open of the test's notes what it is given.
+    ''' </summary>
+    <Fact>
+    Public Sub FuncionamientoAbreElManualJuntoAlPrograma()
+        Dim carpeta As String = NuevaBase()
+        Dim programa As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AgendaSecreta.exe")
+        Dim abierta As String = Path.Combine(carpeta, "abierta.txt")
+        File.WriteAllText(Path.Combine(carpeta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & abierta & """" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(carpeta, "xdg-open") & """").WaitForExit()
+        Dim inicio As New ProcessStartInfo("mono", """" & programa & """") With {.UseShellExecute = False, .WorkingDirectory = carpeta}
+        inicio.EnvironmentVariables("PATH") = carpeta & ":" & Environment.GetEnvironmentVariable("PATH")
+        Using agenda As Process = Process.Start(inicio)
+            Try
+                For intento As Integer = 1 To 40
+                    Threading.Thread.Sleep(500)
+                    If Not File.Exists(abierta) Then
+                        Process.Start("xdotool", "search --name ""Agenda Secreta"" mousemove --window %1 40 10 click 1 key F1").WaitForExit()
+                    End If
+                    If File.Exists(abierta) AndAlso File.ReadAllText(abierta).Trim() <> "" Then Exit For
+                Next
+                Dim pagina As String = File.ReadAllText(abierta).Trim()
+                Assert.Equal(Path.Combine(Path.GetDirectoryName(programa), "index.html"), pagina)
+                Assert.True(File.Exists(pagina))
+            Finally
+                agenda.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaBandejaOcultaRestauraInformaYCierra()
+        NuevaBase()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      Dim menu As ContextMenu = CType(GetType(Form1).GetField("ContextMenu1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ContextMenu)
+                      f.WindowState = FormWindowState.Minimized
+                      Application.DoEvents()
+                      Assert.False(f.Visible)
+                      menu.MenuItems(0).PerformClick()
+                      Assert.True(f.Visible)
+                      Assert.Equal(FormWindowState.Normal, f.WindowState)
+                      Dim g = New Guion().Mensaje().Iniciar()
+                      menu.MenuItems(2).PerformClick()
+                      g.Verificar()
+                      Assert.Equal({Application.ProductName & " Version:" & Application.ProductVersion}, g.Mensajes)
+                      Clipboard.SetDataObject("secreto", False)
+                      menu.MenuItems(4).PerformClick()
+                      Assert.False(f.Visible)
+                      Assert.Equal("", Clipboard.GetText())
                   End Sub)
     End Sub
 

@@ -71,6 +71,26 @@ Friend Module Prueba
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
     End Sub
 
+    ''' <summary>The main window, made and shown as the program does.</summary>
+    Friend Function Principal() As AgendaSecreta.Form1
+        Dim f As New AgendaSecreta.Form1
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Opens the tab's dialog from the Registro menu ("a", "m", "p" or "b") on the tab's first row.</summary>
+    Friend Sub Registro(ByVal f As AgendaSecreta.Form1, ByVal pestaña As Integer, ByVal modo As String)
+        f.TabControl1.SelectedIndex = pestaña
+        Application.DoEvents()
+        Select Case modo
+            Case "a" : f.MenuItem2.PerformClick()
+            Case "m" : f.MenuItem3.PerformClick()
+            Case "p" : f.MenuItem4.PerformClick()
+            Case "b" : f.MenuItem11.PerformClick()
+        End Select
+    End Sub
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Friend Function Control(ByVal f As Form, ByVal nombre As String) As Control
         Dim hallados() As Control = f.Controls.Find(nombre, True)
@@ -96,7 +116,8 @@ Friend Module Prueba
 End Module
 
 ''' <summary>
-''' Drives modal dialogs as a user would. Each step runs on the newest visible form, once the one
+''' Drives modal dialogs as a user would. Each step runs on the newest visible form but the main
+''' window, once the one
 ''' before it has had its turn; a step that opens a dialog or message box goes on when it closes,
 ''' while the next steps act on what it opened. Anything still open after the last step is closed,
 ''' and its text kept in Sobrantes.
@@ -141,7 +162,7 @@ Friend Class Guion
     Private Function Arriba() As Form
         Dim tope As Form = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso Not previas.Contains(f) Then tope = f
+            If f.Visible AndAlso Not previas.Contains(f) AndAlso Not TypeOf f Is AgendaSecreta.Form1 Then tope = f
         Next
         Return tope
     End Function
