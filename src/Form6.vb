@@ -19,7 +19,7 @@ Public Class Form6
         InitializeComponent()
     End Sub
 
-    Public Function j(ByVal reg As String, ByVal modo As String)
+    Public Function Form6(ByVal reg As String, ByVal modo As String)
         modo_2 = modo
 
         id_ayuda = "Si el programa, funciona con cuentas de usuario, el ID de usuario sería el Nombre o Identificador de usuario que elegiste a la hora de crear tu cuenta en el programa."

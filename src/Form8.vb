@@ -33,7 +33,7 @@ Partial Public Class Form8
 
 #End Region
 
-    Public Function m(ByVal reg As String, ByVal modo As String)
+    Public Function Form8(ByVal reg As String, ByVal modo As String)
         modo_2 = modo
         tema_ayuda = "Temática del servidor de Noticias"
         nombre_usu_ayuda = "Nombre de usuario que elegiste al registrarte en el servidor de Noticias."
