@@ -139,6 +139,7 @@ Public Class Form6
                 TextBox8.Text = Convert.ToString(temp("Notas"))
 
                 If modo_2 = "m" Then
+                    DateTimePicker1.Value = Convert.ToDateTime(temp("Fecha_Registro"))
                     TextBox2.Text = contraseña
                     TextBox3.Text = c_opciones
 

@@ -250,7 +250,7 @@ Partial Public Class Form8
                 TextBox18.Text = Nombre_cuenta
 
                 'texto doble
-                Me.DateTimePicker1.Text = Convert.ToString(MyDR("Fecha"))
+                Me.DateTimePicker1.Value = Convert.ToDateTime(MyDR("Fecha"))
                 Me.TextBox4.Text = Convert.ToString(MyDR("Nombre_usuario"))
                 Me.TextBox5.Text = Convert.ToString(MyDR("email"))
                 Me.TextBox19.Text = Convert.ToString(MyDR("dirección_respuesta"))
