@@ -1,5 +1,5 @@
 ''' <summary>
-''' One dialog serves both adding and editing an alias; b picks the mode, the caption and which
+''' One dialog serves both adding and editing an alias; Form10 picks the mode, the caption and which
 ''' controls show.
 ''' </summary>
 Public Class Form10
@@ -23,7 +23,7 @@ Public Class Form10
     ''' row is loaded. Any other value sets neither id. The function always returns Nothing, and
     ''' only after the dialog closes.
     ''' </summary>
-    Public Function b(ByVal k As String, ByVal modo As String) As Object
+    Public Function Form10(ByVal k As String, ByVal modo As String) As Object
 
         modo_2 = modo
         fecha_ayuda = "Fecha de cuando creaste el alias."

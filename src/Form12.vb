@@ -16,7 +16,7 @@ Public Class Form12
      ''' and a new identity is added. With "m", i is the identity id to edit. Any other mode shows
      ''' that identity read-only.
      ''' </summary>
-     Public Function c(ByVal i As String, ByVal modo As String)
+     Public Function Form12(ByVal i As String, ByVal modo As String)
        
         'Si es "a" es porque nos quieren añadir a una identidad de remitente
         'a un correo de tipo email.

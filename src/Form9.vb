@@ -33,7 +33,7 @@ Public Class Form9
     ''' editing, and anything else loads read-only. Id_correo is the record key: Id_correoe when
     ''' boton is "10", otherwise Id_remite.
     ''' </summary>
-    Public Function n(ByVal modo As String, ByVal Id_correo As String, ByVal boton As String)
+    Public Function Form9(ByVal modo As String, ByVal Id_correo As String, ByVal boton As String)
         ' Necesita consultar un Id_correoe si estamos en modo ='m' , 
         ' en modo 'a' no consulta.
         modo_2 = modo
@@ -144,7 +144,7 @@ Public Class Form9
         ' several. If no row comes back, every field keeps its current content.
         While reader.Read() And estado = False
             ' With boton "10" the query already demands Principal=True, so every returned row
-            ' meets this. Otherwise the row's Id_remite must equal the Id passed to n.
+            ' meets this. Otherwise the row's Id_remite must equal the Id passed to Form9.
             If CBool(reader("Principal") = True) And boton_2 = "10" Then
                 seguir = True
             Else
