@@ -170,6 +170,8 @@ Public Class Form9Form12Tests
                                                    Marcar(f, "CheckBox2")
                                                    CType(Control(f, "ComboBox6"), ComboBox).SelectedItem = "ESPAÑA"
                                                    Assert.Equal("34", Control(f, "Label27").Text)
+                                                   Escribir(f, "TextBox8", "600111222")
+                                                   Escribir(f, "TextBox9", "600333444")
                                                    Escribir(f, "TextBox13", "Calle Mayor 1")
                                                    Escribir(f, "TextBox14", "Madrid")
                                                    Pulsar(f, "Button1")
@@ -179,7 +181,7 @@ Public Class Form9Form12Tests
                                          .Paso(Sub(f) Pulsar(f, "Button10")) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Ana", Control(f, "TextBox1").Text)
-                                                   Assert.Equal("912345678", Control(f, "TextBox5").Text)
+                                                   Assert.Equal({"912345678", "600111222", "600333444"}, {Control(f, "TextBox5").Text, Control(f, "TextBox8").Text, Control(f, "TextBox9").Text})
                                                    Assert.Equal("ESPAÑA", CType(Control(f, "ComboBox6"), ComboBox).SelectedItem)
                                                    Assert.Equal("Desconocido", CType(Control(f, "ComboBox1"), ComboBox).SelectedItem)
                                                    Assert.Equal("Calle Mayor 1", Control(f, "TextBox13").Text)
@@ -189,8 +191,8 @@ Public Class Form9Form12Tests
                       dlg.Form12(id, "m")
                       g.Verificar()
                       Dim fila = Filas("SELECT * FROM Remites")(0)
-                      Assert.Equal({"Ana", "Pérez", "ana@correo.es", "912345678", "ESPAÑA", "", "Calle Mayor 1", "Madrid", "Desconocido"},
-                                   {fila("T_nombre"), fila("T_apellidos"), fila("T_correo"), fila("T_telf_trabajo"), fila("T_pref_trabajo"),
+                      Assert.Equal({"Ana", "Pérez", "ana@correo.es", "912345678", "600111222", "600333444", "ESPAÑA", "", "Calle Mayor 1", "Madrid", "Desconocido"},
+                                   {fila("T_nombre"), fila("T_apellidos"), fila("T_correo"), fila("T_telf_trabajo"), fila("T_busca"), fila("T_movil"), fila("T_pref_trabajo"),
                                     fila("T_pref_hogar"), fila("T_dirección"), fila("T_población"), fila("T_Formato")})
 
                       dlg = New AgendaSecreta.Form12
