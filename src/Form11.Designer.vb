@@ -102,7 +102,7 @@ Partial Class Form11
         '
         Me.LinkLabel1.Location = New System.Drawing.Point(64, 196)
         Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(120, 16)
+        Me.LinkLabel1.Size = New System.Drawing.Size(160, 16)
         Me.LinkLabel1.TabIndex = 4
         Me.LinkLabel1.Text = "index.html"
         '
