@@ -1,0 +1,186 @@
+Public Class Form4
+    Inherits System.Windows.Forms.Form
+    Dim contraseña As String
+    Dim Nombre_Chat As String
+    Dim modo_2 As String
+    Dim nombre_ayuda As String
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    ' modo: "a" alta, "m" modificación, "p" propiedades, "b" borrar. reg es el Nombre_Chat de la fila.
+    Public Function Form4(ByVal reg As String, ByVal modo As String)
+        modo_2 = modo
+
+        If modo = "a" Then
+
+            Label1.Text = "Alta de una cuenta de CHAT"
+            Me.Text = "Formulario de altas"
+            nombre_ayuda = "Escribe aquí un Nombre descriptivo para esta cuenta de CHAT."
+
+        Else
+
+            carga_datos(reg)
+            nombre_ayuda = "Nombre descriptivo de esta cuenta de CHAT."
+
+            If modo = "m" Then
+
+                Label1.Text = "Modificación de una cuenta de CHAT"
+                Me.Text = "Formulario de Modificaciones"
+                TextBox4.ReadOnly = True
+
+            Else
+
+                Button1.Text = "Ver Contraseña"
+                Label1.Text = "Propiedades de una cuenta de CHAT"
+                Me.Text = "Propiedades"
+                Button3.Visible = False
+                TextBox1.ReadOnly = True
+                TextBox2.ReadOnly = True
+                TextBox3.ReadOnly = True
+                TextBox4.ReadOnly = True
+                TextBox5.ReadOnly = True
+                TextBox6.ReadOnly = True
+                TextBox7.ReadOnly = True
+                TextBox8.ReadOnly = True
+                DateTimePicker1.Visible = False
+                Label8.Visible = True
+                TextBox2.Text = "************************************"
+
+                If modo = "b" Then
+                    Button7.Visible = True
+                Else
+                    Button4.Text = "Cerrar"
+                End If
+            End If
+        End If
+
+        HelpProvider1.SetHelpString(Label5, nombre_ayuda)
+        HelpProvider1.SetHelpString(TextBox4, nombre_ayuda)
+        HelpProvider1.SetHelpString(TextBox5, "Dirección del servidor o de la web del CHAT, por ejemplo: irc.nombre_del_servidor.net")
+        HelpProvider1.SetHelpString(DateTimePicker1, "Fecha en la que creaste esta cuenta de CHAT.")
+        HelpProvider1.SetHelpString(Label8, "Fecha en la que creaste esta cuenta de CHAT.")
+        HelpProvider1.SetHelpString(TextBox1, "Nombre o Identificador de usuario que elegiste al crear la cuenta de CHAT.")
+        HelpProvider1.SetHelpString(TextBox2, "Contraseña que elegiste al crear la cuenta de CHAT.")
+        HelpProvider1.SetHelpString(TextBox3, "Alias o apodo con el que te muestras en el CHAT.")
+        HelpProvider1.SetHelpString(Button1, "Si deseas ver la Contraseña u ocultarla con asteriscos.")
+        HelpProvider1.SetHelpString(TabControl2, "En estos campos tú Describes, Comentas y Anotas información sobre esta cuenta de CHAT.")
+        HelpProvider1.SetHelpString(PictureBox1, "Los campos con solapa roja deben ser completados para agregar una nueva cuenta.")
+        HelpProvider1.SetHelpString(PictureBox2, "Los campos con solapa roja deben ser completados para agregar una nueva cuenta.")
+
+        ShowDialog()
+    End Function
+
+    Private Sub carga_datos(ByVal reg As String)
+        Dim conec As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim comando As OleDb.OleDbCommand
+        Dim temp As OleDb.OleDbDataReader
+
+        conec.Open()
+        comando = New OleDb.OleDbCommand("SELECT * FROM CHAT WHERE Nombre_Chat=?;", conec)
+        comando.Parameters.AddWithValue("?", reg)
+        temp = comando.ExecuteReader
+        If temp.Read Then
+            Nombre_Chat = Convert.ToString(temp("Nombre_Chat"))
+            contraseña = Convert.ToString(temp("Contraseña"))
+            TextBox4.Text = Nombre_Chat
+            TextBox5.Text = Convert.ToString(temp("web"))
+            Label8.Text = Convert.ToString(temp("Fecha"))
+            TextBox1.Text = Convert.ToString(temp("ID_Usuario"))
+            TextBox3.Text = Convert.ToString(temp("Alias"))
+            TextBox6.Text = Convert.ToString(temp("Descripción"))
+            TextBox7.Text = Convert.ToString(temp("Comentarios"))
+            TextBox8.Text = Convert.ToString(temp("Notas"))
+
+            If modo_2 = "m" Then
+                DateTimePicker1.Value = Convert.ToDateTime(temp("Fecha"))
+                TextBox2.Text = contraseña
+            End If
+        End If
+        temp.Close()
+        conec.Close()
+    End Sub
+
+    ' En "p" y "b" la caja sólo lleva asteriscos hasta que se pide ver la contraseña; en "a" y "m"
+    ' el botón sólo quita o pone el carácter de contraseña.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Button1.Text = "Ver Contraseña" Then
+            TextBox2.PasswordChar = Chr(0)
+            TextBox2.Text = contraseña
+            Button1.Text = "Ocultar"
+        ElseIf Button1.Text = "Ocultar" Then
+            TextBox2.PasswordChar = "*"
+            TextBox2.Text = "************************************"
+            Button1.Text = "Ver Contraseña"
+        ElseIf Button1.Text = "Sin asteriscos" Then
+            TextBox2.PasswordChar = Chr(0)
+            Button1.Text = "Oculta"
+        Else
+            TextBox2.PasswordChar = "*"
+            Button1.Text = "Sin asteriscos"
+        End If
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim conec As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim adaptador As OleDb.OleDbDataAdapter
+        Dim stringSQL As String
+
+        If TextBox4.Text = "" Or TextBox5.Text = "" Then
+            MsgBox("Algún campo con solapa roja está vacío.", 16)
+        Else
+            ' Los mismos valores en el mismo orden para las dos órdenes; el nombre del CHAT, al final.
+            If modo_2 = "a" Then
+                stringSQL = "INSERT INTO CHAT (web,Fecha,ID_Usuario,Contraseña,Alias,Descripción,Comentarios,Notas,Nombre_Chat) VALUES (?,?,?,?,?,?,?,?,?);"
+            Else
+                stringSQL = "UPDATE CHAT SET web=?,Fecha=?,ID_Usuario=?,Contraseña=?,Alias=?,Descripción=?,Comentarios=?,Notas=? WHERE Nombre_Chat=?;"
+            End If
+            adaptador = New OleDb.OleDbDataAdapter(stringSQL, conec)
+            For Each valor As String In New String() {TextBox5.Text, Convert.ToString(DateTimePicker1.Value), TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox4.Text}
+                adaptador.SelectCommand.Parameters.AddWithValue("?", valor)
+            Next
+
+            Try
+                adaptador.Fill(New DataSet(), "CHAT")
+                If modo_2 = "m" Then
+                    Button3.ForeColor = Color.DarkRed
+                Else
+                    Button3.Enabled = False
+                End If
+                Button4.Text = "Cerrar"
+            Catch
+                If modo_2 = "a" Then
+                    MsgBox("El nombre de esta cuenta de CHAT ya está registrado. Consulta la tabla CHAT.", 16)
+                Else
+                    MsgBox("No se ha podido actualizar este registro. Comprueba que la tabla CHAT no está siendo usada por otro programa, por ejemplo ACCESS.", 16)
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Dim conec As OleDb.OleDbConnection
+        Dim comando As OleDb.OleDbCommand
+
+        If MsgBox("¿Desea eliminar este registro?", vbYesNoCancel + vbExclamation + vbDefaultButton2 + vbSystemModal) = vbYes Then
+            conec = New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+            conec.Open()
+            comando = New OleDb.OleDbCommand("DELETE FROM CHAT WHERE Nombre_Chat=?;", conec)
+            comando.Parameters.AddWithValue("?", Nombre_Chat)
+            Try
+                comando.ExecuteReader.Close()
+                Button7.Visible = False
+                Button4.Text = "Cerrar"
+            Catch
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", 16)
+            End Try
+            conec.Close()
+        End If
+    End Sub
+End Class
