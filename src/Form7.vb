@@ -2,13 +2,13 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' One dialog for adding, modifying, viewing and deleting an FTP account in the FTP table of
-''' AS.mdb. The mode letter passed to l decides which.
+''' AS.mdb. The mode letter passed to Form7 decides which.
 ''' </summary>
 Public Class Form7
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' ID and contraseña hold the stored user ID and password. Nombre_Cuenta holds the loaded
-    ''' account name that the delete uses, and modo_2 the mode letter from l.
+    ''' account name that the delete uses, and modo_2 the mode letter from Form7.
     ''' </summary>
     Private ID, contraseña, Nombre_Cuenta, modo_2 As String
     ''' <summary>
@@ -38,7 +38,7 @@ Public Class Form7
     ''' other view mode turns Button4 into "Cerrar". reg is the Nombre_Cuenta to load and is not
     ''' used in "a" mode.
     ''' </summary>
-    Public Function l(ByVal reg As String, ByVal modo As String)
+    Public Function Form7(ByVal reg As String, ByVal modo As String)
         ' carga_datos and every click handler branch on modo_2, so it has to be set before
         ' carga_datos is called below.
         modo_2 = modo
@@ -372,7 +372,7 @@ Public Class Form7
                     If modo_2 = "p" Then
                         Label68.Visible = True
                     End If
-                    ' In view modes, l made both pictures of each yes/no pair visible, and
+                    ' In view modes, Form7 made both pictures of each yes/no pair visible, and
                     ' this hides the one that does not match. In add and modify modes they
                     ' were never shown, so hiding them changes nothing.
                     PictureBox9.Visible = False
