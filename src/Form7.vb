@@ -874,11 +874,12 @@ Public Class Form7
                     End If
                 Catch ex As Exception
                     MsgBox("El valor introducido en 'Tamaño de Buffer' no es un número.", 16)
+                    Exit Sub
                 End Try
 
             End If
-            ' Parsed a second time for the range check. When the text is empty or not a
-            ' number, this stays 0 and passes the check.
+            ' Parsed a second time for the range check. When the text is empty, this stays 0
+            ' and passes the check.
             Dim buffer2 As Int32
             Try
                 buffer2 = Convert.ToInt32(TextBox23.Text)
