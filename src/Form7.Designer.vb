@@ -721,7 +721,7 @@ Partial Class Form7
 		'PictureBox9
 		'
 		Me.PictureBox9.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox9.Location = New System.Drawing.Point(336, 74)
+		Me.PictureBox9.Location = New System.Drawing.Point(356, 74)
 		Me.PictureBox9.Name = "PictureBox9"
 		Me.PictureBox9.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox9.TabIndex = 9
@@ -887,7 +887,7 @@ Partial Class Form7
 		'PictureBox18
 		'
 		Me.PictureBox18.BackColor = System.Drawing.Color.Green
-		Me.PictureBox18.Location = New System.Drawing.Point(224, 22)
+		Me.PictureBox18.Location = New System.Drawing.Point(220, 22)
 		Me.PictureBox18.Name = "PictureBox18"
 		Me.PictureBox18.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox18.TabIndex = 2
@@ -896,7 +896,7 @@ Partial Class Form7
 		'PictureBox22
 		'
 		Me.PictureBox22.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox22.Location = New System.Drawing.Point(224, 22)
+		Me.PictureBox22.Location = New System.Drawing.Point(238, 22)
 		Me.PictureBox22.Name = "PictureBox22"
 		Me.PictureBox22.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox22.TabIndex = 3
@@ -925,7 +925,7 @@ Partial Class Form7
 		'PictureBox19
 		'
 		Me.PictureBox19.BackColor = System.Drawing.Color.Green
-		Me.PictureBox19.Location = New System.Drawing.Point(224, 50)
+		Me.PictureBox19.Location = New System.Drawing.Point(220, 50)
 		Me.PictureBox19.Name = "PictureBox19"
 		Me.PictureBox19.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox19.TabIndex = 6
@@ -934,7 +934,7 @@ Partial Class Form7
 		'PictureBox23
 		'
 		Me.PictureBox23.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox23.Location = New System.Drawing.Point(224, 50)
+		Me.PictureBox23.Location = New System.Drawing.Point(238, 50)
 		Me.PictureBox23.Name = "PictureBox23"
 		Me.PictureBox23.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox23.TabIndex = 7
@@ -963,7 +963,7 @@ Partial Class Form7
 		'PictureBox20
 		'
 		Me.PictureBox20.BackColor = System.Drawing.Color.Green
-		Me.PictureBox20.Location = New System.Drawing.Point(224, 78)
+		Me.PictureBox20.Location = New System.Drawing.Point(220, 78)
 		Me.PictureBox20.Name = "PictureBox20"
 		Me.PictureBox20.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox20.TabIndex = 10
@@ -972,7 +972,7 @@ Partial Class Form7
 		'PictureBox24
 		'
 		Me.PictureBox24.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox24.Location = New System.Drawing.Point(224, 78)
+		Me.PictureBox24.Location = New System.Drawing.Point(238, 78)
 		Me.PictureBox24.Name = "PictureBox24"
 		Me.PictureBox24.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox24.TabIndex = 11
@@ -1001,7 +1001,7 @@ Partial Class Form7
 		'PictureBox21
 		'
 		Me.PictureBox21.BackColor = System.Drawing.Color.Green
-		Me.PictureBox21.Location = New System.Drawing.Point(224, 106)
+		Me.PictureBox21.Location = New System.Drawing.Point(220, 106)
 		Me.PictureBox21.Name = "PictureBox21"
 		Me.PictureBox21.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox21.TabIndex = 14
@@ -1010,7 +1010,7 @@ Partial Class Form7
 		'PictureBox25
 		'
 		Me.PictureBox25.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox25.Location = New System.Drawing.Point(224, 106)
+		Me.PictureBox25.Location = New System.Drawing.Point(238, 106)
 		Me.PictureBox25.Name = "PictureBox25"
 		Me.PictureBox25.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox25.TabIndex = 15
@@ -1206,14 +1206,14 @@ Partial Class Form7
 		'
 		Me.CheckBox6.Location = New System.Drawing.Point(136, 90)
 		Me.CheckBox6.Name = "CheckBox6"
-		Me.CheckBox6.Size = New System.Drawing.Size(80, 20)
+		Me.CheckBox6.Size = New System.Drawing.Size(50, 20)
 		Me.CheckBox6.TabIndex = 10
 		Me.CheckBox6.Text = "Usar"
 		'
 		'PictureBox7
 		'
 		Me.PictureBox7.BackColor = System.Drawing.Color.Green
-		Me.PictureBox7.Location = New System.Drawing.Point(196, 92)
+		Me.PictureBox7.Location = New System.Drawing.Point(188, 92)
 		Me.PictureBox7.Name = "PictureBox7"
 		Me.PictureBox7.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox7.TabIndex = 11
@@ -1222,7 +1222,7 @@ Partial Class Form7
 		'PictureBox6
 		'
 		Me.PictureBox6.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox6.Location = New System.Drawing.Point(196, 92)
+		Me.PictureBox6.Location = New System.Drawing.Point(206, 92)
 		Me.PictureBox6.Name = "PictureBox6"
 		Me.PictureBox6.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox6.TabIndex = 12
@@ -1304,7 +1304,7 @@ Partial Class Form7
 		'PictureBox10
 		'
 		Me.PictureBox10.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox10.Location = New System.Drawing.Point(216, 10)
+		Me.PictureBox10.Location = New System.Drawing.Point(236, 10)
 		Me.PictureBox10.Name = "PictureBox10"
 		Me.PictureBox10.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox10.TabIndex = 3
@@ -1628,7 +1628,7 @@ Partial Class Form7
 		'PictureBox14
 		'
 		Me.PictureBox14.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox14.Location = New System.Drawing.Point(216, 10)
+		Me.PictureBox14.Location = New System.Drawing.Point(236, 10)
 		Me.PictureBox14.Name = "PictureBox14"
 		Me.PictureBox14.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox14.TabIndex = 3
@@ -1711,7 +1711,7 @@ Partial Class Form7
 		'PictureBox15
 		'
 		Me.PictureBox15.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox15.Location = New System.Drawing.Point(216, 102)
+		Me.PictureBox15.Location = New System.Drawing.Point(236, 102)
 		Me.PictureBox15.Name = "PictureBox15"
 		Me.PictureBox15.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox15.TabIndex = 12
@@ -1957,7 +1957,7 @@ Partial Class Form7
 		'PictureBox13
 		'
 		Me.PictureBox13.BackColor = System.Drawing.Color.Firebrick
-		Me.PictureBox13.Location = New System.Drawing.Point(296, 186)
+		Me.PictureBox13.Location = New System.Drawing.Point(316, 186)
 		Me.PictureBox13.Name = "PictureBox13"
 		Me.PictureBox13.Size = New System.Drawing.Size(16, 16)
 		Me.PictureBox13.TabIndex = 5
