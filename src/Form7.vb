@@ -584,6 +584,10 @@ Public Class Form7
 
                 If Lector3("Utiliza_PROXY") = True Then
                     CheckBox8.Checked = True
+                    If modo_2 = "m" Then
+                        TextBox28.ReadOnly = False
+                        TextBox29.ReadOnly = False
+                    End If
                     If modo_2 = "p" Then
                         Label65.Visible = True
                         PictureBox14.Visible = False

@@ -74,6 +74,7 @@ Public Class Form7Tests
                                                        Assert.True(Marcado(f, n), n)
                                                    Next
                                                    Assert.False(Marcado(f, "CheckBox3"))
+                                                   Assert.False(CType(Control(f, "TextBox28"), TextBox).ReadOnly)
                                                    Escribir(f, "TextBox6", "10.0.0.1")
                                                    Pulsar(f, "Button3")
                                                End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
