@@ -100,18 +100,17 @@ Public Class Form7Tests
                                                    Assert.True(CType(Control(f, "TextBox4"), TextBox).ReadOnly)
                                                    Assert.Equal({"Linux", "JUEGOS"}, {Control(f, "Label62").Text, Control(f, "Label64").Text})
                                                    ' Shown: the yes picture of each flag set, the no picture of each flag clear.
-                                                   Dim paginas As New Dictionary(Of String, String()) From {
-                                                       {"TabPage1", {"PictureBox8", "Label68"}}, {"TabPage2", {"PictureBox18", "Label15", "PictureBox23", "Label10"}},
-                                                       {"TabPage3", {"PictureBox6"}}, {"TabPage4", {"PictureBox11", "Label35", "Label40"}},
-                                                       {"TabPage5", {"PictureBox14", "PictureBox15"}}}
-                                                   Dim ocultos As String() = {"PictureBox9", "PictureBox22", "PictureBox19", "Label14", "PictureBox7", "PictureBox10", "PictureBox16", "Label65", "PictureBox17"}
-                                                   For Each p In paginas
-                                                       Ficha(f, p.Key)
-                                                       For Each n As String In p.Value
+                                                   For Each p In {("TabPage1", {"PictureBox8", "Label68"}, {"PictureBox9"}),
+                                                                  ("TabPage2", {"PictureBox18", "Label15", "PictureBox23", "Label10"}, {"PictureBox22", "PictureBox19", "Label14"}),
+                                                                  ("TabPage3", {"PictureBox6"}, {"PictureBox7"}),
+                                                                  ("TabPage4", {"PictureBox11", "Label35", "Label40"}, {"PictureBox10"}),
+                                                                  ("TabPage5", {"PictureBox14", "PictureBox15"}, {"PictureBox16", "Label65", "PictureBox17"})}
+                                                       Ficha(f, p.Item1)
+                                                       For Each n As String In p.Item2
                                                            Assert.True(Visto(f, n), n)
                                                        Next
-                                                       For Each n As String In ocultos
-                                                           If Control(f, n).Parent Is Control(f, p.Key) OrElse Control(f, n).Parent.Parent Is Control(f, p.Key) Then Assert.False(Visto(f, n), n)
+                                                       For Each n As String In p.Item3
+                                                           Assert.False(Visto(f, n), n)
                                                        Next
                                                    Next
                                                    Pulsar(f, "Button4")
