@@ -37,9 +37,9 @@ Partial Public Class Form5
     ''' <summary>
     ''' Sets up the dialog for one account and shows it modally. "a" builds an empty add form. "m"
     ''' loads reg for editing. Any other value loads reg read-only with the secrets masked, and "b"
-    ''' also shows Button11. h returns only after the dialog closes.
+    ''' also shows Button11. Form5 returns only after the dialog closes.
     ''' </summary>
-    Public Function h(ByVal reg As String, ByVal modo As String)
+    Public Function Form5(ByVal reg As String, ByVal modo As String)
         ' This is stored first because ayuda_p reads modo_2 to decide whether to resize the grids
         ' ("p") or hide Button7 and Button8 ("m").
         modo_2 = modo
