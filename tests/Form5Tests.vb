@@ -1,0 +1,69 @@
+Imports System.Reflection
+
+''' <summary>The mail account dialog (Form5), called as Form1 calls it: Form5(key, modo).</summary>
+Public Class Form5Tests
+
+    ''' <summary>Clicks a check box or radio button as a user would: it toggles and raises Click.</summary>
+    Private Shared Sub Marcar(ByVal f As Form, ByVal nombre As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, nombre), {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Elegir(ByVal f As Form, ByVal nombre As String, ByVal valor As String)
+        CType(Control(f, nombre), ComboBox).SelectedItem = valor
+    End Sub
+
+    ''' <summary>Fills the required fields of a new account.</summary>
+    Private Shared Sub Rellenar(ByVal f As Form, ByVal nombre As String)
+        Escribir(f, "TextBox18", nombre)
+        Elegir(f, "ComboBox2", "TRABAJO")
+        Escribir(f, "TextBox5", "yo@correo.es")
+        Elegir(f, "ComboBox1", "POP3")
+        Escribir(f, "TextBox1", "yo")
+        Escribir(f, "TextBox2", "secreta")
+        Escribir(f, "TextBox13", "110")
+        Escribir(f, "TextBox14", "25")
+    End Sub
+
+    <Fact>
+    Public Sub CuentaSeAgregaConSuRemitentePorDefecto()
+        NuevaBase()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f)
+                                                  Assert.Equal("Formulario de altas", f.Text)
+                                                  Rellenar(f, "trabajo")
+                                                  Escribir(f, "TextBox12", "pop.correo.es")
+                                                  Escribir(f, "TextBox15", "smtp.correo.es")
+                                                  Marcar(f, "CheckBox1")
+                                                  Marcar(f, "CheckBox6")
+                                                  Marcar(f, "RadioButton2")
+                                                  Marcar(f, "CheckBox3")
+                                                  Marcar(f, "RadioButton6")
+                                                  Escribir(f, "TextBox17", "yo2")
+                                                  Escribir(f, "TextBox26", "otra")
+                                                  Escribir(f, "TextBox25", "¿Color?")
+                                                  Escribir(f, "TextBox3", "azul")
+                                                  Escribir(f, "TextBox4", "Yo Mismo")
+                                                  Escribir(f, "TextBox19", "resp@correo.es")
+                                                  Marcar(f, "CheckBox4")
+                                                  Escribir(f, "TextBox21", "Saludos")
+                                                  Escribir(f, "TextBox9", "la del trabajo")
+                                                  Pulsar(f, "Button3")
+                                                  Assert.False(Control(f, "Button3").Enabled)
+                                                  Assert.Equal("Cerrar", Control(f, "Button4").Text)
+                                                  Pulsar(f, "Button4")
+                                              End Sub).Iniciar()
+                      dlg.Form5("", "a")
+                      g.Verificar()
+                      Dim c = Filas("SELECT * FROM correoe")
+                      Assert.Equal(1, c.Count)
+                      Assert.Equal({"trabajo", "yo@correo.es", "POP3", "smtp.correo.es", "25", "pop.correo.es", "110", "yo", "secreta", "yo2", "otra", "¿Color?", "azul", "la del trabajo", "TRABAJO"},
+                                   {c(0)("Nombre_Cuenta"), c(0)("email"), c(0)("Tipo_S_entrante"), c(0)("S_saliente"), c(0)("S_puerto"), c(0)("S_entrante"), c(0)("E_puerto"), c(0)("ID_Usuario"), c(0)("Contraseña"), c(0)("Nombre_"), c(0)("Contraseña_"), c(0)("Pregunta_Secreta"), c(0)("Respuesta"), c(0)("Descripción"), c(0)("Uso")})
+                      Assert.Equal({2L, True, False, True, False}, {c(0)("S_conexión_segura"), c(0)("E_conexión_segura"), c(0)("E_ACS"), c(0)("S_ACS"), c(0)("misma")})
+                      Dim r = Filas("SELECT * FROM Remites")
+                      Assert.Equal(1, r.Count)
+                      Assert.Equal({c(0)("Id_correoe"), True, "Yo Mismo", "yo@correo.es", "resp@correo.es", True, "Saludos", "Desconocido"},
+                                   {r(0)("Id_correoe"), r(0)("Principal"), r(0)("Nombre_Usuario"), r(0)("email"), r(0)("Dirección_respuesta"), r(0)("FirmaSN"), r(0)("Firma"), r(0)("T_Formato")})
+                  End Sub)
+    End Sub
+End Class
