@@ -66,4 +66,44 @@ Public Class Form5Tests
                                    {r(0)("Id_correoe"), r(0)("Principal"), r(0)("Nombre_Usuario"), r(0)("email"), r(0)("Dirección_respuesta"), r(0)("FirmaSN"), r(0)("Firma"), r(0)("T_Formato")})
                   End Sub)
     End Sub
+    ''' <summary>An account "casa" (Id_correoe 1) with every option set, and its principal sender.</summary>
+    Private Shared Sub Cuenta()
+        NuevaBase()
+        Sql("INSERT INTO correoe (Nombre_Cuenta, email, Tipo_S_entrante, S_saliente, S_puerto, S_conexión_segura, misma, Nombre_, Contraseña_, S_ACS, S_entrante, E_puerto, E_conexión_segura, E_ACS, ID_Usuario, Contraseña, Pregunta_Secreta, Respuesta, Fecha, Uso) VALUES ('casa', 'yo@casa.es', 'IMAP', 'smtp.casa.es', '587', 3, 0, 'yo2', 'otra', 1, 'imap.casa.es', '993', 1, 0, 'yo', 'secreta', '¿Color?', 'azul', ?, 'FAMILIAR')", CStr(New Date(2020, 5, 1)))
+        Sql("INSERT INTO Remites (Id_correoe, Principal, Nombre_Usuario, email, Organización, FirmaSN, Firma, Tarjeta) VALUES (1, 1, 'Yo', 'yo@casa.es', 'Casa', 1, 'Saludos', 0)")
+    End Sub
+
+    <Fact>
+    Public Sub CuentaSeAbreCargadaYSeModifica()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f)
+                                                  Assert.True(CType(Control(f, "TextBox18"), TextBox).ReadOnly)
+                                                  Assert.Equal({"casa", "yo@casa.es", "imap.casa.es", "993", "smtp.casa.es", "587", "yo", "secreta", "yo2", "otra", "¿Color?", "azul", "Yo", "Casa", "Saludos"},
+                                                               {"TextBox18", "TextBox5", "TextBox12", "TextBox13", "TextBox15", "TextBox14", "TextBox1", "TextBox2", "TextBox17", "TextBox26", "TextBox25", "TextBox3", "TextBox4", "TextBox20", "TextBox21"}.Select(Function(n) Control(f, n).Text).ToArray())
+                                                  Assert.Equal({"FAMILIAR", "IMAP"}, {Control(f, "ComboBox2").Text, Control(f, "ComboBox1").Text})
+                                                  Assert.Equal({True, False, True, True, True, False, True, False},
+                                                               {"CheckBox1", "CheckBox2", "CheckBox3", "CheckBox6", "RadioButton3", "RadioButton5", "RadioButton6", "CheckBox5"}.Select(Function(n) CType(Control(f, n), Object).Checked).Cast(Of Boolean).ToArray())
+                                                  Assert.True(CType(Control(f, "CheckBox4"), CheckBox).Checked)
+                                                  Assert.True(Control(f, "TextBox17").Enabled And Control(f, "RadioButton3").Enabled)
+                                                  Assert.Equal(New Date(2020, 5, 1), CType(Control(f, "DateTimePicker1"), DateTimePicker).Value.Date)
+                                                  Elegir(f, "ComboBox2", "EMPLEO")
+                                                  Escribir(f, "TextBox13", "143")
+                                                  Escribir(f, "TextBox4", "Yo Mismo")
+                                                  Marcar(f, "CheckBox4")
+                                                  Pulsar(f, "Button3")
+                                                  Assert.Equal("Cerrar", Control(f, "Button4").Text)
+                                                  Pulsar(f, "Button4")
+                                              End Sub).Iniciar()
+                      dlg.Form5("casa", "m")
+                      g.Verificar()
+                      Dim c = Filas("SELECT * FROM correoe")
+                      Assert.Equal({"EMPLEO", "143", "IMAP", "yo2", "secreta"}, {c(0)("Uso"), c(0)("E_puerto"), c(0)("Tipo_S_entrante"), c(0)("Nombre_"), c(0)("Contraseña")})
+                      Assert.Equal({3L, False, True}, {c(0)("S_conexión_segura"), c(0)("misma"), c(0)("S_ACS")})
+                      Dim r = Filas("SELECT * FROM Remites")
+                      Assert.Equal(1, r.Count)
+                      Assert.Equal({"Yo Mismo", "Casa", False, ""}, {r(0)("Nombre_Usuario"), r(0)("Organización"), r(0)("FirmaSN"), r(0)("Firma")})
+                  End Sub)
+    End Sub
 End Class
