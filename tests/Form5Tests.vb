@@ -8,6 +8,17 @@ Public Class Form5Tests
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, nombre), {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Brings up the page of the main tab control that holds the control, as a user would.</summary>
+    Private Shared Function Ver(ByVal f As Form, ByVal nombre As String) As Control
+        Dim c As Control = Control(f, nombre)
+        Dim p As Control = c
+        While Not TypeOf p.Parent Is TabControl OrElse p.Parent.Name <> "TabControl1"
+            p = p.Parent
+        End While
+        CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+        Return c
+    End Function
+
     Private Shared Sub Elegir(ByVal f As Form, ByVal nombre As String, ByVal valor As String)
         CType(Control(f, nombre), ComboBox).SelectedItem = valor
     End Sub
@@ -104,6 +115,55 @@ Public Class Form5Tests
                       Dim r = Filas("SELECT * FROM Remites")
                       Assert.Equal(1, r.Count)
                       Assert.Equal({"Yo Mismo", "Casa", False, ""}, {r(0)("Nombre_Usuario"), r(0)("Organización"), r(0)("FirmaSN"), r(0)("Firma")})
+                  End Sub)
+    End Sub
+    <Fact>
+    Public Sub CuentaSeMuestraConLosSecretosOcultos()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f)
+                                                  Assert.Equal("Propiedades", f.Text)
+                                                  Assert.False(Control(f, "Button3").Visible)
+                                                  Assert.False(Control(f, "Button11").Visible)
+                                                  Assert.Equal("Cerrar", Control(f, "Button4").Text)
+                                                  Assert.True(CType(Control(f, "TextBox5"), TextBox).ReadOnly)
+                                                  Assert.True(Ver(f, "Label15").Visible)
+                                                  Assert.Equal({"FAMILIAR", "IMAP"}, {Control(f, "Label36").Text, Control(f, "Label37").Text})
+                                                  For Each par In {({"Button13", "TextBox1", "yo"}), ({"Button1", "TextBox2", "secreta"}), ({"Button15", "TextBox25", "¿Color?"}),
+                                                                   ({"Button2", "TextBox3", "azul"}), ({"Button9", "TextBox17", "yo2"}), ({"Button14", "TextBox26", "otra"})}
+                                                      Dim caja = CType(Control(f, par(1)), TextBox)
+                                                      Assert.Matches("^\*+$", caja.Text)
+                                                      Ver(f, par(0))
+                                                      Pulsar(f, par(0))
+                                                      Assert.Equal(par(2), caja.Text)
+                                                      Assert.Equal(ChrW(0), caja.PasswordChar)
+                                                      Pulsar(f, par(0))
+                                                      Assert.Matches("^\*+$", caja.Text)
+                                                  Next
+                                                  Pulsar(f, "Button4")
+                                              End Sub).Iniciar()
+                      dlg.Form5("casa", "p")
+                      g.Verificar()
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CuentaSeBorra()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button11")).Mensaje(DialogResult.Yes) _
+                                         .Paso(Sub(f)
+                                                   Assert.False(Control(f, "Button11").Visible)
+                                                   Assert.Equal("Cerrar", Control(f, "Button4").Text)
+                                                   Pulsar(f, "Button4")
+                                               End Sub).Iniciar()
+                      dlg.Form5("casa", "b")
+                      g.Verificar()
+                      Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Assert.Equal(0, Filas("SELECT * FROM correoe").Count)
+                      Assert.Equal(0, Filas("SELECT * FROM Remites").Count)
                   End Sub)
     End Sub
 End Class
