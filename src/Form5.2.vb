@@ -377,8 +377,8 @@ Partial Public Class Form5
         HelpProvider1.SetHelpString(TabControl3, "En estos campos se Describe, se Comenta y se Anota información sobre cada Alias.")
         PictureBox11.Visible = True
         HelpProvider1.SetHelpString(PictureBox11, "Ningún alias fue creado para esta cuenta de correo.")
-        ' CurrentRowIndex is -1 when the grid has no current row. Any row hides the placeholder.
-        If DataGrid11.CurrentRowIndex > -1 Then
+        ' The grid's list counts its rows (under Mono an empty grid's CurrentRowIndex is 0). Any row hides the placeholder.
+        If DataGrid11.BindingContext(DataGrid11.DataSource, DataGrid11.DataMember).Count > 0 Then
             PictureBox11.Visible = False
             If modo_2 = "p" Then
                 ' Only mode "p" enlarges the alias grid. Every other mode keeps the designer size.
@@ -396,7 +396,7 @@ Partial Public Class Form5
         HelpProvider1.SetHelpString(TabControl4, "En estos campos se Describe, se Comenta y se Anota información sobre cada Remitente.")
         PictureBox12.Visible = True
         HelpProvider1.SetHelpString(PictureBox12, "Ningún Remitente, salvo el de por defecto, fue creado para esta cuenta.")
-        If DataGrid2.CurrentRowIndex > -1 Then
+        If DataGrid2.BindingContext(DataGrid2.DataSource, DataGrid2.DataMember).Count > 0 Then
             PictureBox12.Visible = False
             If modo_2 = "p" Then
                 ' The column is widened together with the grid so it fills the larger "p" layout.
@@ -404,11 +404,11 @@ Partial Public Class Form5
                 DataGridTextBoxColumn1.Width = 224
             End If
         Else : PictureBox12.Visible = True
-            ' These are the same Button7 and Button8 as in the alias check. In "m", an empty
-            ' DataGrid2 hides them even when aliases exist.
+            ' With no sender in "m", Button17 and Button16 are hidden, since there is no row to
+            ' modify or delete.
             If modo_2 = "m" Then
-                Button7.Visible = False
-                Button8.Visible = False
+                Button17.Visible = False
+                Button16.Visible = False
             End If
         End If
     End Sub

@@ -364,7 +364,7 @@ Partial Public Class Form5
         Dim DNV As DataSet
         DNV = New DataSet
         adap_alias.Fill(DNV, "Alias")
-        Me.DataGrid11.DataSource = DNV.DefaultViewManager
+        Me.DataGrid11.SetDataBinding(DNV.DefaultViewManager, "Alias")
         Me.DataGrid11.DataMember = "Alias"
         DNV.Tables.Clear()
         DNV.Clear()
@@ -381,7 +381,7 @@ Partial Public Class Form5
         Dim DNV As DataSet
         DNV = New DataSet
         adap_remites.Fill(DNV, "Remites")
-        Me.DataGrid2.DataSource = DNV.DefaultViewManager
+        Me.DataGrid2.SetDataBinding(DNV.DefaultViewManager, "Remites")
         Me.DataGrid2.DataMember = "Remites"
         DNV.Tables.Clear()
         DNV.Clear()

@@ -137,8 +137,14 @@ Partial Public Class Form5
         Me.Close()
     End Sub
 
+    'Al mostrar la página de los alias o la de los remitentes, su fila actual queda seleccionada.
     Private Sub TabControl2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl2.SelectedIndexChanged
-        TabControl2.SelectedTab.Refresh()
+        Dim evento_raton As System.Windows.Forms.MouseEventArgs
+        If TabControl2.SelectedTab Is TabPage5 And DataGrid11.VisibleRowCount > 0 Then
+            DataGrid11_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+        ElseIf TabControl2.SelectedTab Is TabPage12 And DataGrid2.VisibleRowCount > 0 Then
+            DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
+        End If
     End Sub
 
     'Los botones que muestran u ocultan con asteriscos un dato secreto.

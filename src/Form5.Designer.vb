@@ -5,7 +5,6 @@ Partial Public Class Form5
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
@@ -20,8 +19,6 @@ Partial Public Class Form5
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
@@ -75,6 +72,8 @@ Partial Public Class Form5
     Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
 
@@ -84,7 +83,7 @@ Partial Public Class Form5
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider
         Me.Label1 = New System.Windows.Forms.Label
-        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabControl2 = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.Label5 = New System.Windows.Forms.Label
@@ -102,13 +101,6 @@ Partial Public Class Form5
         Me.Label4 = New System.Windows.Forms.Label
         Me.TextBox3 = New System.Windows.Forms.TextBox
         Me.Button2 = New System.Windows.Forms.Button
-        Me.TabControl2 = New System.Windows.Forms.TabControl
-        Me.TabPage8 = New System.Windows.Forms.TabPage
-        Me.TextBox9 = New System.Windows.Forms.TextBox
-        Me.TabPage9 = New System.Windows.Forms.TabPage
-        Me.TextBox10 = New System.Windows.Forms.TextBox
-        Me.TabPage10 = New System.Windows.Forms.TabPage
-        Me.TextBox11 = New System.Windows.Forms.TextBox
         Me.TextBox6 = New System.Windows.Forms.TextBox
         Me.TextBox7 = New System.Windows.Forms.TextBox
         Me.TextBox8 = New System.Windows.Forms.TextBox
@@ -245,15 +237,17 @@ Partial Public Class Form5
         Me.TextBox29 = New System.Windows.Forms.TextBox
         Me.TabPage7 = New System.Windows.Forms.TabPage
         Me.TextBox30 = New System.Windows.Forms.TextBox
+        Me.TabPage8 = New System.Windows.Forms.TabPage
+        Me.TextBox9 = New System.Windows.Forms.TextBox
+        Me.TabPage9 = New System.Windows.Forms.TabPage
+        Me.TextBox10 = New System.Windows.Forms.TextBox
+        Me.TabPage10 = New System.Windows.Forms.TabPage
+        Me.TextBox11 = New System.Windows.Forms.TextBox
         Me.Button11 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button4 = New System.Windows.Forms.Button
-        Me.TabControl1.SuspendLayout()
-        Me.TabPage1.SuspendLayout()
         Me.TabControl2.SuspendLayout()
-        Me.TabPage8.SuspendLayout()
-        Me.TabPage9.SuspendLayout()
-        Me.TabPage10.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.Panel1.SuspendLayout()
@@ -269,6 +263,9 @@ Partial Public Class Form5
         Me.TabPage14.SuspendLayout()
         Me.TabPage15.SuspendLayout()
         Me.TabPage7.SuspendLayout()
+        Me.TabPage8.SuspendLayout()
+        Me.TabPage9.SuspendLayout()
+        Me.TabPage10.SuspendLayout()
         CType(Me.DataGrid11, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -282,21 +279,22 @@ Partial Public Class Form5
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Cuenta de Correo-e"
         '
-        'TabControl1
+        'TabControl2
         '
-        Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage12})
-        Me.TabControl1.Location = New System.Drawing.Point(8, 32)
-        Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(440, 410)
-        Me.TabControl1.TabIndex = 1
+        Me.TabControl2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage12, Me.TabPage8, Me.TabPage9, Me.TabPage10})
+        Me.TabControl2.Location = New System.Drawing.Point(8, 32)
+        Me.TabControl2.Multiline = True
+        Me.TabControl2.Name = "TabControl2"
+        Me.TabControl2.SelectedIndex = 0
+        Me.TabControl2.Size = New System.Drawing.Size(440, 430)
+        Me.TabControl2.TabIndex = 1
         '
         'TabPage1
         '
-        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureBox1, Me.Label5, Me.TextBox18, Me.PictureBox2, Me.Label13, Me.ComboBox2, Me.Label36, Me.Label7, Me.DateTimePicker1, Me.Label35, Me.Label31, Me.TextBox25, Me.Button15, Me.Label4, Me.TextBox3, Me.Button2, Me.TabControl2, Me.TextBox6, Me.TextBox7, Me.TextBox8})
-        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureBox1, Me.Label5, Me.TextBox18, Me.PictureBox2, Me.Label13, Me.ComboBox2, Me.Label36, Me.Label7, Me.DateTimePicker1, Me.Label35, Me.Label31, Me.TextBox25, Me.Button15, Me.Label4, Me.TextBox3, Me.Button2, Me.TextBox6, Me.TextBox7, Me.TextBox8})
+        Me.TabPage1.Location = New System.Drawing.Point(4, 40)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage1.Size = New System.Drawing.Size(432, 386)
         Me.TabPage1.Text = "Cuenta"
         '
         'PictureBox1
@@ -431,102 +429,39 @@ Partial Public Class Form5
         Me.Button2.TabIndex = 15
         Me.Button2.Text = "Sin asteriscos"
         '
-        'TabControl2
-        '
-        Me.TabControl2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage8, Me.TabPage9, Me.TabPage10})
-        Me.TabControl2.Location = New System.Drawing.Point(8, 156)
-        Me.TabControl2.Name = "TabControl2"
-        Me.TabControl2.SelectedIndex = 0
-        Me.TabControl2.Size = New System.Drawing.Size(416, 200)
-        Me.TabControl2.TabIndex = 16
-        '
-        'TabPage8
-        '
-        Me.TabPage8.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox9})
-        Me.TabPage8.Location = New System.Drawing.Point(4, 22)
-        Me.TabPage8.Name = "TabPage8"
-        Me.TabPage8.Size = New System.Drawing.Size(408, 174)
-        Me.TabPage8.Text = "Descripción"
-        '
-        'TextBox9
-        '
-        Me.TextBox9.Location = New System.Drawing.Point(0, 0)
-        Me.TextBox9.Multiline = True
-        Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox9.Size = New System.Drawing.Size(408, 174)
-        Me.TextBox9.TabIndex = 0
-        Me.TextBox9.Text = ""
-        '
-        'TabPage9
-        '
-        Me.TabPage9.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox10})
-        Me.TabPage9.Location = New System.Drawing.Point(4, 22)
-        Me.TabPage9.Name = "TabPage9"
-        Me.TabPage9.Size = New System.Drawing.Size(408, 174)
-        Me.TabPage9.Text = "Comentarios"
-        '
-        'TextBox10
-        '
-        Me.TextBox10.Location = New System.Drawing.Point(0, 0)
-        Me.TextBox10.Multiline = True
-        Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox10.Size = New System.Drawing.Size(408, 174)
-        Me.TextBox10.TabIndex = 0
-        Me.TextBox10.Text = ""
-        '
-        'TabPage10
-        '
-        Me.TabPage10.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox11})
-        Me.TabPage10.Location = New System.Drawing.Point(4, 22)
-        Me.TabPage10.Name = "TabPage10"
-        Me.TabPage10.Size = New System.Drawing.Size(408, 174)
-        Me.TabPage10.Text = "Notas"
-        '
-        'TextBox11
-        '
-        Me.TextBox11.Location = New System.Drawing.Point(0, 0)
-        Me.TextBox11.Multiline = True
-        Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox11.Size = New System.Drawing.Size(408, 174)
-        Me.TextBox11.TabIndex = 0
-        Me.TextBox11.Text = ""
-        '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(8, 360)
+        Me.TextBox6.Location = New System.Drawing.Point(8, 156)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(20, 20)
-        Me.TextBox6.TabIndex = 17
+        Me.TextBox6.TabIndex = 16
         Me.TextBox6.Text = ""
         Me.TextBox6.Visible = False
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(8, 360)
+        Me.TextBox7.Location = New System.Drawing.Point(8, 156)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(20, 20)
-        Me.TextBox7.TabIndex = 18
+        Me.TextBox7.TabIndex = 17
         Me.TextBox7.Text = ""
         Me.TextBox7.Visible = False
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(8, 360)
+        Me.TextBox8.Location = New System.Drawing.Point(8, 156)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(20, 20)
-        Me.TextBox8.TabIndex = 19
+        Me.TextBox8.TabIndex = 18
         Me.TextBox8.Text = ""
         Me.TextBox8.Visible = False
         '
         'TabPage2
         '
         Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureBox3, Me.Label12, Me.ComboBox1, Me.Label37, Me.PictureBox9, Me.Label8, Me.TextBox12, Me.PictureBox4, Me.Label10, Me.TextBox13, Me.Label16, Me.CheckBox1, Me.PictureBox17, Me.PictureBox18, Me.Label30, Me.PictureBox5, Me.Label2, Me.TextBox1, Me.Button13, Me.PictureBox6, Me.Label3, Me.TextBox2, Me.Button1, Me.CheckBox2, Me.PictureBox19, Me.PictureBox20, Me.Label38, Me.Label9, Me.TextBox15, Me.PictureBox7, Me.Label11, Me.TextBox14, Me.Label23, Me.CheckBox6, Me.PictureBox23, Me.PictureBox24, Me.Label25, Me.Panel2, Me.CheckBox3, Me.PictureBox21, Me.PictureBox22, Me.Label29, Me.Panel1, Me.Label22, Me.TextBox17, Me.Button9, Me.Label32, Me.TextBox26, Me.Button14})
-        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 40)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage2.Size = New System.Drawing.Size(432, 386)
         Me.TabPage2.Text = "Servidores"
         '
         'PictureBox3
@@ -1019,9 +954,9 @@ Partial Public Class Form5
         'TabPage3
         '
         Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label26, Me.TextBox4, Me.PictureBox8, Me.Label6, Me.TextBox5, Me.Label27, Me.TextBox19, Me.Label28, Me.TextBox20, Me.CheckBox4, Me.PictureBox13, Me.PictureBox14, Me.Label15, Me.TextBox21, Me.CheckBox5, Me.PictureBox15, Me.PictureBox16, Me.Label24, Me.Button10})
-        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 40)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage3.Size = New System.Drawing.Size(432, 386)
         Me.TabPage3.Text = "Remitente"
         '
         'Label26
@@ -1185,9 +1120,9 @@ Partial Public Class Form5
         'TabPage4
         '
         Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label20, Me.Label17, Me.TextBox16, Me.Label18, Me.Label19, Me.Label33, Me.TextBox27, Me.Label34, Me.ComboBox3, Me.PictureBox10, Me.Label14})
-        Me.TabPage4.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 40)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage4.Size = New System.Drawing.Size(432, 386)
         Me.TabPage4.Text = "Seguridad"
         '
         'Label20
@@ -1282,9 +1217,9 @@ Partial Public Class Form5
         'TabPage5
         '
         Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label44, Me.DataGrid11, Me.PictureBox11, Me.Button6, Me.Button7, Me.Button8, Me.TabControl3})
-        Me.TabPage5.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 40)
         Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage5.Size = New System.Drawing.Size(432, 386)
         Me.TabPage5.Text = "Alias"
         '
         'Label44
@@ -1441,9 +1376,9 @@ Partial Public Class Form5
         'TabPage12
         '
         Me.TabPage12.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label45, Me.DataGrid2, Me.PictureBox12, Me.Button18, Me.Button17, Me.Button16, Me.Button12, Me.TabControl4})
-        Me.TabPage12.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage12.Location = New System.Drawing.Point(4, 40)
         Me.TabPage12.Name = "TabPage12"
-        Me.TabPage12.Size = New System.Drawing.Size(432, 384)
+        Me.TabPage12.Size = New System.Drawing.Size(432, 386)
         Me.TabPage12.Text = "Remitentes"
         '
         'Label45
@@ -1640,9 +1575,63 @@ Partial Public Class Form5
         Me.TextBox30.TabIndex = 0
         Me.TextBox30.Text = ""
         '
+        'TabPage8
+        '
+        Me.TabPage8.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox9})
+        Me.TabPage8.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage8.Text = "Descripción"
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Location = New System.Drawing.Point(8, 8)
+        Me.TextBox9.Multiline = True
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBox9.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox9.TabIndex = 0
+        Me.TextBox9.Text = ""
+        '
+        'TabPage9
+        '
+        Me.TabPage9.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox10})
+        Me.TabPage9.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage9.Name = "TabPage9"
+        Me.TabPage9.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage9.Text = "Comentarios"
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Location = New System.Drawing.Point(8, 8)
+        Me.TextBox10.Multiline = True
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBox10.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox10.TabIndex = 0
+        Me.TextBox10.Text = ""
+        '
+        'TabPage10
+        '
+        Me.TabPage10.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox11})
+        Me.TabPage10.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage10.Name = "TabPage10"
+        Me.TabPage10.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage10.Text = "Notas"
+        '
+        'TextBox11
+        '
+        Me.TextBox11.Location = New System.Drawing.Point(8, 8)
+        Me.TextBox11.Multiline = True
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBox11.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox11.TabIndex = 0
+        Me.TextBox11.Text = ""
+        '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(192, 452)
+        Me.Button11.Location = New System.Drawing.Point(192, 472)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(80, 24)
         Me.Button11.TabIndex = 2
@@ -1651,7 +1640,7 @@ Partial Public Class Form5
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(280, 452)
+        Me.Button3.Location = New System.Drawing.Point(280, 472)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(80, 24)
         Me.Button3.TabIndex = 3
@@ -1659,7 +1648,7 @@ Partial Public Class Form5
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(368, 452)
+        Me.Button4.Location = New System.Drawing.Point(368, 472)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(80, 24)
         Me.Button4.TabIndex = 4
@@ -1668,8 +1657,8 @@ Partial Public Class Form5
         'Form5
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(456, 484)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.TabControl1, Me.Button11, Me.Button3, Me.Button4})
+        Me.ClientSize = New System.Drawing.Size(456, 504)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.TabControl2, Me.Button11, Me.Button3, Me.Button4})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -1678,12 +1667,8 @@ Partial Public Class Form5
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Cuenta de Correo-e"
-        Me.TabControl1.ResumeLayout(False)
-        Me.TabPage1.ResumeLayout(False)
         Me.TabControl2.ResumeLayout(False)
-        Me.TabPage8.ResumeLayout(False)
-        Me.TabPage9.ResumeLayout(False)
-        Me.TabPage10.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
         Me.TabPage2.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
@@ -1699,6 +1684,9 @@ Partial Public Class Form5
         Me.TabPage14.ResumeLayout(False)
         Me.TabPage15.ResumeLayout(False)
         Me.TabPage7.ResumeLayout(False)
+        Me.TabPage8.ResumeLayout(False)
+        Me.TabPage9.ResumeLayout(False)
+        Me.TabPage10.ResumeLayout(False)
         CType(Me.DataGrid11, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -12,12 +12,17 @@ Public Class Form5Tests
     Private Shared Function Ver(ByVal f As Form, ByVal nombre As String) As Control
         Dim c As Control = Control(f, nombre)
         Dim p As Control = c
-        While Not TypeOf p.Parent Is TabControl OrElse p.Parent.Name <> "TabControl1"
+        While Not TypeOf p.Parent Is TabControl OrElse p.Parent.Name <> "TabControl2"
             p = p.Parent
         End While
         CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
         Return c
     End Function
+
+    Private Shared Sub PulsarEn(ByVal f As Form, ByVal nombre As String)
+        Ver(f, nombre)
+        Pulsar(f, nombre)
+    End Sub
 
     Private Shared Sub Elegir(ByVal f As Form, ByVal nombre As String, ByVal valor As String)
         CType(Control(f, nombre), ComboBox).SelectedItem = valor
@@ -164,6 +169,88 @@ Public Class Form5Tests
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
                       Assert.Equal(0, Filas("SELECT * FROM correoe").Count)
                       Assert.Equal(0, Filas("SELECT * FROM Remites").Count)
+                  End Sub)
+    End Sub
+    <Fact>
+    Public Sub AliasSeAgreganModificanYBorranDesdeLaCuenta()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f)
+                                                  Assert.False(Ver(f, "Button7").Visible)
+                                                  Pulsar(f, "Button6")
+                                              End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Nuevo Alias", f.Text)
+                                                   Escribir(f, "TextBox1", "otro@casa.es")
+                                                   Escribir(f, "TextBox2", "para listas")
+                                                   Pulsar(f, "Button2")
+                                                   Pulsar(f, "Button3")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("para listas", Control(f, "TextBox22").Text)
+                                                   Assert.True(Control(f, "Button7").Visible)
+                                                   Pulsar(f, "Button7")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("otro@casa.es", Control(f, "TextBox1").Text)
+                                                   Escribir(f, "TextBox2", "para foros")
+                                                   Pulsar(f, "Button2")
+                                                   Pulsar(f, "Button3")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("para foros", Control(f, "TextBox22").Text)
+                                                   Pulsar(f, "Button8")
+                                               End Sub).Mensaje(DialogResult.Yes) _
+                                         .Paso(Sub(f)
+                                                   Assert.False(Control(f, "Button8").Visible)
+                                                   Pulsar(f, "Button4")
+                                               End Sub).Iniciar()
+                      dlg.Form5("casa", "m")
+                      g.Verificar()
+                      Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Assert.Equal(0, Filas("SELECT * FROM Alias").Count)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemitentesSeAgreganModificanMuestranYBorranDesdeLaCuenta()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button18")) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Nueva identidad de Remitente", f.Text)
+                                                   Escribir(f, "TextBox4", "Ana")
+                                                   Escribir(f, "TextBox5", "ana@casa.es")
+                                                   Escribir(f, "TextBox9", "la de Ana")
+                                                   Pulsar(f, "Button1")
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("la de Ana", Control(f, "TextBox28").Text)
+                                                   Pulsar(f, "Button17")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("ana@casa.es", Control(f, "TextBox5").Text)
+                                                   Escribir(f, "TextBox4", "Ana María")
+                                                   Pulsar(f, "Button1")
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f) Pulsar(f, "Button12")) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Propiedades", f.Text)
+                                                   Assert.Equal("Ana María", Control(f, "TextBox4").Text)
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f) Pulsar(f, "Button16")).Mensaje(DialogResult.Yes) _
+                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                      dlg.Form5("casa", "m")
+                      g.Verificar()
+                      Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Dim r = Filas("SELECT * FROM Remites")
+                      Assert.Equal(1, r.Count)
+                      Assert.True(CBool(r(0)("Principal")))
                   End Sub)
     End Sub
 End Class
