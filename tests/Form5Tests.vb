@@ -253,4 +253,78 @@ Public Class Form5Tests
                       Assert.True(CBool(r(0)("Principal")))
                   End Sub)
     End Sub
+    <Fact>
+    Public Sub TarjetaDeVisitaDeLaCuenta()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button10")) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Tarjeta de visita", f.Text)
+                                                   Escribir(f, "TextBox1", "Yo")
+                                                   Escribir(f, "TextBox4", "yo@casa.es")
+                                                   Pulsar(f, "Button1")
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                      dlg.Form5("casa", "m")
+                      g.Verificar()
+                      Dim r = Filas("SELECT * FROM Remites")
+                      Assert.Equal({"Yo", "yo@casa.es"}, {r(0)("T_nombre"), r(0)("T_correo")})
+                  End Sub)
+    End Sub
+    <Fact>
+    Public Sub CuentaConErroresNoSeGuarda()
+        Cuenta()
+        EnVentana(Sub()
+                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button3")).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Rellenar(f, "casa")
+                                                   Escribir(f, "TextBox13", "70000")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox13", "x")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox13", "110")
+                                                   Escribir(f, "TextBox14", "-1")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox14", "25a")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox14", "25")
+                                                   Marcar(f, "CheckBox3")
+                                                   Marcar(f, "RadioButton6")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox17", "yo2")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Marcar(f, "RadioButton5")
+                                                   Pulsar(f, "Button3")
+                                               End Sub).Mensaje().Mensaje() _
+                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                      dlg.Form5("", "a")
+                      g.Verificar()
+                      Assert.Equal({"Algún campo con solapa roja está vacío.",
+                                    "El valor introducido en el puerto del servidor Entrante está fuera del rango 0...65535.",
+                                    "El campo puerto del servidor Entrante está vacío o no es número.",
+                                    "El valor introducido en el puerto del servidor Saliente está fuera del rango 0...65535.",
+                                    "El campo puerto del servidor Saliente está vacío o no es un número.",
+                                    "Los campos nombre y contraseña del servidor saliente están vacíos.",
+                                    "Los campos nombre y contraseña del servidor saliente están vacíos.",
+                                    "_El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e.",
+                                    "El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e."}, g.Mensajes)
+                      Assert.Equal(1, Filas("SELECT * FROM correoe").Count)
+                      Assert.Equal(1, Filas("SELECT * FROM Remites").Count)
+                  End Sub)
+    End Sub
 End Class
