@@ -22,7 +22,6 @@ Partial Public Class Form5
     End Sub
 
     Sub carga_datos(ByVal reg As String, ByVal modo As String)
-        Dim evento_raton As System.Windows.Forms.MouseEventArgs
         Dim conexión As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
         conexión.Open()
         Dim comando As New OleDb.OleDbCommand("SELECT * FROM correoe WHERE Nombre_Cuenta = ?", conexión)
@@ -115,22 +114,9 @@ Partial Public Class Form5
         lector.Close()
         conexión.Close()
 
+        'La fila actual de cada lista se selecciona al mostrar su página (TabControl2).
         refrescar_alias()
         refrescar_id()
-        With DataGrid11
-            If .VisibleRowCount > 0 Then
-                .CurrentRowIndex = fila
-                .Select(fila)
-                DataGrid11_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
-            End If
-        End With
-        With DataGrid2
-            If .VisibleRowCount > 0 Then
-                .CurrentRowIndex = fila_r
-                .Select(fila_r)
-                DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
-            End If
-        End With
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

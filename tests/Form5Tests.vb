@@ -125,6 +125,7 @@ Public Class Form5Tests
     <Fact>
     Public Sub CuentaSeMuestraConLosSecretosOcultos()
         Cuenta()
+        Sql("INSERT INTO Remites (Id_correoe, Nombre_Usuario, email, Descripción) VALUES (1, 'Ana', 'ana@casa.es', 'la de Ana')")
         EnVentana(Sub()
                       Dim dlg As Object = New AgendaSecreta.Form5
                       Dim g = New Guion().Paso(Sub(f)
@@ -146,8 +147,16 @@ Public Class Form5Tests
                                                       Pulsar(f, par(0))
                                                       Assert.Matches("^\*+$", caja.Text)
                                                   Next
-                                                  Pulsar(f, "Button4")
-                                              End Sub).Iniciar()
+                                                  Ver(f, "DataGrid2")
+                                                  Assert.Equal("la de Ana", Control(f, "TextBox28").Text)
+                                                  GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, "DataGrid2"), {EventArgs.Empty})
+                                              End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Propiedades", f.Text)
+                                                   Assert.Equal("ana@casa.es", Control(f, "TextBox5").Text)
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
                       dlg.Form5("casa", "p")
                       g.Verificar()
                   End Sub)
