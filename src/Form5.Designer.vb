@@ -275,7 +275,7 @@ Partial Public Class Form5
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(8, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(440, 20)
+        Me.Label1.Size = New System.Drawing.Size(504, 20)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Cuenta de Correo-e"
         '
@@ -283,18 +283,17 @@ Partial Public Class Form5
         '
         Me.TabControl2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage12, Me.TabPage8, Me.TabPage9, Me.TabPage10})
         Me.TabControl2.Location = New System.Drawing.Point(8, 32)
-        Me.TabControl2.Multiline = True
         Me.TabControl2.Name = "TabControl2"
         Me.TabControl2.SelectedIndex = 0
-        Me.TabControl2.Size = New System.Drawing.Size(440, 430)
+        Me.TabControl2.Size = New System.Drawing.Size(504, 410)
         Me.TabControl2.TabIndex = 1
         '
         'TabPage1
         '
         Me.TabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureBox1, Me.Label5, Me.TextBox18, Me.PictureBox2, Me.Label13, Me.ComboBox2, Me.Label36, Me.Label7, Me.DateTimePicker1, Me.Label35, Me.Label31, Me.TextBox25, Me.Button15, Me.Label4, Me.TextBox3, Me.Button2, Me.TextBox6, Me.TextBox7, Me.TextBox8})
-        Me.TabPage1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage1.Size = New System.Drawing.Size(496, 384)
         Me.TabPage1.Text = "Cuenta"
         '
         'PictureBox1
@@ -459,9 +458,9 @@ Partial Public Class Form5
         'TabPage2
         '
         Me.TabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureBox3, Me.Label12, Me.ComboBox1, Me.Label37, Me.PictureBox9, Me.Label8, Me.TextBox12, Me.PictureBox4, Me.Label10, Me.TextBox13, Me.Label16, Me.CheckBox1, Me.PictureBox17, Me.PictureBox18, Me.Label30, Me.PictureBox5, Me.Label2, Me.TextBox1, Me.Button13, Me.PictureBox6, Me.Label3, Me.TextBox2, Me.Button1, Me.CheckBox2, Me.PictureBox19, Me.PictureBox20, Me.Label38, Me.Label9, Me.TextBox15, Me.PictureBox7, Me.Label11, Me.TextBox14, Me.Label23, Me.CheckBox6, Me.PictureBox23, Me.PictureBox24, Me.Label25, Me.Panel2, Me.CheckBox3, Me.PictureBox21, Me.PictureBox22, Me.Label29, Me.Panel1, Me.Label22, Me.TextBox17, Me.Button9, Me.Label32, Me.TextBox26, Me.Button14})
-        Me.TabPage2.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage2.Size = New System.Drawing.Size(496, 384)
         Me.TabPage2.Text = "Servidores"
         '
         'PictureBox3
@@ -954,9 +953,9 @@ Partial Public Class Form5
         'TabPage3
         '
         Me.TabPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label26, Me.TextBox4, Me.PictureBox8, Me.Label6, Me.TextBox5, Me.Label27, Me.TextBox19, Me.Label28, Me.TextBox20, Me.CheckBox4, Me.PictureBox13, Me.PictureBox14, Me.Label15, Me.TextBox21, Me.CheckBox5, Me.PictureBox15, Me.PictureBox16, Me.Label24, Me.Button10})
-        Me.TabPage3.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage3.Size = New System.Drawing.Size(496, 384)
         Me.TabPage3.Text = "Remitente"
         '
         'Label26
@@ -1120,9 +1119,9 @@ Partial Public Class Form5
         'TabPage4
         '
         Me.TabPage4.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label20, Me.Label17, Me.TextBox16, Me.Label18, Me.Label19, Me.Label33, Me.TextBox27, Me.Label34, Me.ComboBox3, Me.PictureBox10, Me.Label14})
-        Me.TabPage4.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage4.Size = New System.Drawing.Size(496, 384)
         Me.TabPage4.Text = "Seguridad"
         '
         'Label20
@@ -1217,9 +1216,9 @@ Partial Public Class Form5
         'TabPage5
         '
         Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label44, Me.DataGrid11, Me.PictureBox11, Me.Button6, Me.Button7, Me.Button8, Me.TabControl3})
-        Me.TabPage5.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage5.Size = New System.Drawing.Size(496, 384)
         Me.TabPage5.Text = "Alias"
         '
         'Label44
@@ -1263,6 +1262,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn6.Format = ""
         Me.DataGridTextBoxColumn6.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn6.NullText = ""
         Me.DataGridTextBoxColumn6.HeaderText = "Alias"
         Me.DataGridTextBoxColumn6.MappingName = "alias"
         Me.DataGridTextBoxColumn6.ReadOnly = True
@@ -1272,6 +1272,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn7.Format = ""
         Me.DataGridTextBoxColumn7.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn7.NullText = ""
         Me.DataGridTextBoxColumn7.HeaderText = "Fecha"
         Me.DataGridTextBoxColumn7.MappingName = "Fecha"
         Me.DataGridTextBoxColumn7.ReadOnly = True
@@ -1376,9 +1377,9 @@ Partial Public Class Form5
         'TabPage12
         '
         Me.TabPage12.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label45, Me.DataGrid2, Me.PictureBox12, Me.Button18, Me.Button17, Me.Button16, Me.Button12, Me.TabControl4})
-        Me.TabPage12.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage12.Location = New System.Drawing.Point(4, 22)
         Me.TabPage12.Name = "TabPage12"
-        Me.TabPage12.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage12.Size = New System.Drawing.Size(496, 384)
         Me.TabPage12.Text = "Remitentes"
         '
         'Label45
@@ -1414,6 +1415,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn1.Format = ""
         Me.DataGridTextBoxColumn1.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn1.NullText = ""
         Me.DataGridTextBoxColumn1.HeaderText = "Nombre"
         Me.DataGridTextBoxColumn1.MappingName = "Nombre_Usuario"
         Me.DataGridTextBoxColumn1.ReadOnly = True
@@ -1423,6 +1425,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn2.Format = ""
         Me.DataGridTextBoxColumn2.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn2.NullText = ""
         Me.DataGridTextBoxColumn2.HeaderText = "Correo-e"
         Me.DataGridTextBoxColumn2.MappingName = "email"
         Me.DataGridTextBoxColumn2.ReadOnly = True
@@ -1432,6 +1435,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn3.Format = ""
         Me.DataGridTextBoxColumn3.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn3.NullText = ""
         Me.DataGridTextBoxColumn3.HeaderText = "Responder a"
         Me.DataGridTextBoxColumn3.MappingName = "Dirección_respuesta"
         Me.DataGridTextBoxColumn3.ReadOnly = True
@@ -1441,6 +1445,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn4.Format = ""
         Me.DataGridTextBoxColumn4.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn4.NullText = ""
         Me.DataGridTextBoxColumn4.HeaderText = "Organización"
         Me.DataGridTextBoxColumn4.MappingName = "Organización"
         Me.DataGridTextBoxColumn4.ReadOnly = True
@@ -1466,6 +1471,7 @@ Partial Public Class Form5
         '
         Me.DataGridTextBoxColumn5.Format = ""
         Me.DataGridTextBoxColumn5.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn5.NullText = ""
         Me.DataGridTextBoxColumn5.HeaderText = "Id"
         Me.DataGridTextBoxColumn5.MappingName = "Id_remite"
         Me.DataGridTextBoxColumn5.ReadOnly = True
@@ -1578,9 +1584,9 @@ Partial Public Class Form5
         'TabPage8
         '
         Me.TabPage8.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox9})
-        Me.TabPage8.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
-        Me.TabPage8.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage8.Size = New System.Drawing.Size(496, 384)
         Me.TabPage8.Text = "Descripción"
         '
         'TextBox9
@@ -1589,16 +1595,16 @@ Partial Public Class Form5
         Me.TextBox9.Multiline = True
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox9.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox9.Size = New System.Drawing.Size(480, 368)
         Me.TextBox9.TabIndex = 0
         Me.TextBox9.Text = ""
         '
         'TabPage9
         '
         Me.TabPage9.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox10})
-        Me.TabPage9.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage9.Location = New System.Drawing.Point(4, 22)
         Me.TabPage9.Name = "TabPage9"
-        Me.TabPage9.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage9.Size = New System.Drawing.Size(496, 384)
         Me.TabPage9.Text = "Comentarios"
         '
         'TextBox10
@@ -1607,16 +1613,16 @@ Partial Public Class Form5
         Me.TextBox10.Multiline = True
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox10.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox10.Size = New System.Drawing.Size(480, 368)
         Me.TextBox10.TabIndex = 0
         Me.TextBox10.Text = ""
         '
         'TabPage10
         '
         Me.TabPage10.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox11})
-        Me.TabPage10.Location = New System.Drawing.Point(4, 40)
+        Me.TabPage10.Location = New System.Drawing.Point(4, 22)
         Me.TabPage10.Name = "TabPage10"
-        Me.TabPage10.Size = New System.Drawing.Size(432, 386)
+        Me.TabPage10.Size = New System.Drawing.Size(496, 384)
         Me.TabPage10.Text = "Notas"
         '
         'TextBox11
@@ -1625,13 +1631,13 @@ Partial Public Class Form5
         Me.TextBox11.Multiline = True
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox11.Size = New System.Drawing.Size(416, 370)
+        Me.TextBox11.Size = New System.Drawing.Size(480, 368)
         Me.TextBox11.TabIndex = 0
         Me.TextBox11.Text = ""
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(192, 472)
+        Me.Button11.Location = New System.Drawing.Point(256, 452)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(80, 24)
         Me.Button11.TabIndex = 2
@@ -1640,7 +1646,7 @@ Partial Public Class Form5
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(280, 472)
+        Me.Button3.Location = New System.Drawing.Point(344, 452)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(80, 24)
         Me.Button3.TabIndex = 3
@@ -1648,7 +1654,7 @@ Partial Public Class Form5
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(368, 472)
+        Me.Button4.Location = New System.Drawing.Point(432, 452)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(80, 24)
         Me.Button4.TabIndex = 4
@@ -1657,7 +1663,7 @@ Partial Public Class Form5
         'Form5
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(456, 504)
+        Me.ClientSize = New System.Drawing.Size(520, 484)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.TabControl2, Me.Button11, Me.Button3, Me.Button4})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
