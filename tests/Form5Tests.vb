@@ -181,28 +181,18 @@ Public Class Form5Tests
                   End Sub)
     End Sub
     <Fact>
-    Public Sub AliasSeAgreganModificanYBorranDesdeLaCuenta()
+    Public Sub AliasSeModificanBorranYAgreganDesdeLaCuenta()
         Cuenta()
+        Sql("INSERT INTO Alias (alias, Id_correoe, en_uso, Fecha, Descripción) VALUES ('viejo@casa.es', 1, 1, ?, 'para listas')", CStr(New Date(2021, 2, 3)))
         EnVentana(Sub()
                       Dim dlg As Object = New AgendaSecreta.Form5
                       Dim g = New Guion().Paso(Sub(f)
-                                                  Assert.False(Ver(f, "Button7").Visible)
-                                                  Pulsar(f, "Button6")
+                                                  Assert.True(Ver(f, "Button7").Visible)
+                                                  Assert.Equal("para listas", Control(f, "TextBox22").Text)
+                                                  Pulsar(f, "Button7")
                                               End Sub) _
                                          .Paso(Sub(f)
-                                                   Assert.Equal("Nuevo Alias", f.Text)
-                                                   Escribir(f, "TextBox1", "otro@casa.es")
-                                                   Escribir(f, "TextBox2", "para listas")
-                                                   Pulsar(f, "Button2")
-                                                   Pulsar(f, "Button3")
-                                               End Sub) _
-                                         .Paso(Sub(f)
-                                                   Assert.Equal("para listas", Control(f, "TextBox22").Text)
-                                                   Assert.True(Control(f, "Button7").Visible)
-                                                   Pulsar(f, "Button7")
-                                               End Sub) _
-                                         .Paso(Sub(f)
-                                                   Assert.Equal("otro@casa.es", Control(f, "TextBox1").Text)
+                                                   Assert.Equal("viejo@casa.es", Control(f, "TextBox1").Text)
                                                    Escribir(f, "TextBox2", "para foros")
                                                    Pulsar(f, "Button2")
                                                    Pulsar(f, "Button3")
@@ -213,12 +203,26 @@ Public Class Form5Tests
                                                End Sub).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f)
                                                    Assert.False(Control(f, "Button8").Visible)
+                                                   Pulsar(f, "Button6")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Nuevo Alias", f.Text)
+                                                   Escribir(f, "TextBox1", "otro@casa.es")
+                                                   Escribir(f, "TextBox2", "nuevo")
+                                                   Pulsar(f, "Button2")
+                                                   Pulsar(f, "Button3")
+                                               End Sub) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("nuevo", Control(f, "TextBox22").Text)
+                                                   Assert.True(Control(f, "Button7").Visible)
                                                    Pulsar(f, "Button4")
                                                End Sub).Iniciar()
                       dlg.Form5("casa", "m")
                       g.Verificar()
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
-                      Assert.Equal(0, Filas("SELECT * FROM Alias").Count)
+                      Dim a = Filas("SELECT * FROM Alias")
+                      Assert.Equal(1, a.Count)
+                      Assert.Equal({"otro@casa.es", 1L}, {a(0)("alias"), a(0)("Id_correoe")})
                   End Sub)
     End Sub
 
