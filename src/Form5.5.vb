@@ -89,6 +89,14 @@ Partial Public Class Form5
                 ComboBox1.Visible = False
                 Label37.Text = Convert.ToString(lector("Tipo_S_entrante"))
                 Label37.Visible = True
+                PictureBox17.Visible = CheckBox1.Checked
+                PictureBox18.Visible = Not CheckBox1.Checked
+                PictureBox19.Visible = CheckBox2.Checked
+                PictureBox20.Visible = Not CheckBox2.Checked
+                PictureBox21.Visible = CheckBox3.Checked
+                PictureBox22.Visible = Not CheckBox3.Checked
+                PictureBox23.Visible = CheckBox6.Checked
+                PictureBox24.Visible = Not CheckBox6.Checked
             End If
         End If
         lector.Close()
@@ -109,6 +117,10 @@ Partial Public Class Form5
             Else
                 Label15.Visible = CheckBox4.Checked
                 Label24.Visible = CheckBox5.Checked
+                PictureBox13.Visible = CheckBox4.Checked
+                PictureBox14.Visible = Not CheckBox4.Checked
+                PictureBox15.Visible = CheckBox5.Checked
+                PictureBox16.Visible = Not CheckBox5.Checked
             End If
         End If
         lector.Close()

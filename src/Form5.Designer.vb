@@ -563,7 +563,8 @@ Partial Public Class Form5
         '
         'PictureBox17
         '
-        Me.PictureBox17.Location = New System.Drawing.Point(296, 62)
+        Me.PictureBox17.BackColor = System.Drawing.Color.LimeGreen
+        Me.PictureBox17.Location = New System.Drawing.Point(440, 62)
         Me.PictureBox17.Name = "PictureBox17"
         Me.PictureBox17.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox17.TabIndex = 12
@@ -571,7 +572,8 @@ Partial Public Class Form5
         '
         'PictureBox18
         '
-        Me.PictureBox18.Location = New System.Drawing.Point(296, 62)
+        Me.PictureBox18.BackColor = System.Drawing.Color.Red
+        Me.PictureBox18.Location = New System.Drawing.Point(440, 62)
         Me.PictureBox18.Name = "PictureBox18"
         Me.PictureBox18.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox18.TabIndex = 13
@@ -661,7 +663,8 @@ Partial Public Class Form5
         '
         'PictureBox19
         '
-        Me.PictureBox19.Location = New System.Drawing.Point(16, 140)
+        Me.PictureBox19.BackColor = System.Drawing.Color.LimeGreen
+        Me.PictureBox19.Location = New System.Drawing.Point(440, 140)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox19.TabIndex = 24
@@ -669,7 +672,8 @@ Partial Public Class Form5
         '
         'PictureBox20
         '
-        Me.PictureBox20.Location = New System.Drawing.Point(16, 140)
+        Me.PictureBox20.BackColor = System.Drawing.Color.Red
+        Me.PictureBox20.Location = New System.Drawing.Point(440, 140)
         Me.PictureBox20.Name = "PictureBox20"
         Me.PictureBox20.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox20.TabIndex = 25
@@ -741,7 +745,8 @@ Partial Public Class Form5
         '
         'PictureBox23
         '
-        Me.PictureBox23.Location = New System.Drawing.Point(16, 226)
+        Me.PictureBox23.BackColor = System.Drawing.Color.LimeGreen
+        Me.PictureBox23.Location = New System.Drawing.Point(440, 226)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox23.TabIndex = 35
@@ -749,7 +754,8 @@ Partial Public Class Form5
         '
         'PictureBox24
         '
-        Me.PictureBox24.Location = New System.Drawing.Point(16, 226)
+        Me.PictureBox24.BackColor = System.Drawing.Color.Red
+        Me.PictureBox24.Location = New System.Drawing.Point(440, 226)
         Me.PictureBox24.Name = "PictureBox24"
         Me.PictureBox24.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox24.TabIndex = 36
@@ -833,7 +839,8 @@ Partial Public Class Form5
         '
         'PictureBox21
         '
-        Me.PictureBox21.Location = New System.Drawing.Point(16, 254)
+        Me.PictureBox21.BackColor = System.Drawing.Color.LimeGreen
+        Me.PictureBox21.Location = New System.Drawing.Point(440, 254)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox21.TabIndex = 39
@@ -841,7 +848,8 @@ Partial Public Class Form5
         '
         'PictureBox22
         '
-        Me.PictureBox22.Location = New System.Drawing.Point(16, 254)
+        Me.PictureBox22.BackColor = System.Drawing.Color.Red
+        Me.PictureBox22.Location = New System.Drawing.Point(440, 254)
         Me.PictureBox22.Name = "PictureBox22"
         Me.PictureBox22.Size = New System.Drawing.Size(16, 16)
         Me.PictureBox22.TabIndex = 40
@@ -1040,6 +1048,7 @@ Partial Public Class Form5
         '
         'PictureBox13
         '
+        Me.PictureBox13.BackColor = System.Drawing.Color.LimeGreen
         Me.PictureBox13.Location = New System.Drawing.Point(130, 120)
         Me.PictureBox13.Name = "PictureBox13"
         Me.PictureBox13.Size = New System.Drawing.Size(16, 16)
@@ -1048,6 +1057,7 @@ Partial Public Class Form5
         '
         'PictureBox14
         '
+        Me.PictureBox14.BackColor = System.Drawing.Color.Red
         Me.PictureBox14.Location = New System.Drawing.Point(130, 120)
         Me.PictureBox14.Name = "PictureBox14"
         Me.PictureBox14.Size = New System.Drawing.Size(16, 16)
@@ -1085,6 +1095,7 @@ Partial Public Class Form5
         '
         'PictureBox15
         '
+        Me.PictureBox15.BackColor = System.Drawing.Color.LimeGreen
         Me.PictureBox15.Location = New System.Drawing.Point(130, 234)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(16, 16)
@@ -1093,6 +1104,7 @@ Partial Public Class Form5
         '
         'PictureBox16
         '
+        Me.PictureBox16.BackColor = System.Drawing.Color.Red
         Me.PictureBox16.Location = New System.Drawing.Point(130, 234)
         Me.PictureBox16.Name = "PictureBox16"
         Me.PictureBox16.Size = New System.Drawing.Size(16, 16)

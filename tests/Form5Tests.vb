@@ -135,6 +135,7 @@ Public Class Form5Tests
                                                   Assert.Equal("Cerrar", Control(f, "Button4").Text)
                                                   Assert.True(CType(Control(f, "TextBox5"), TextBox).ReadOnly)
                                                   Assert.True(Ver(f, "Label15").Visible)
+                                                  Assert.Equal({True, False, False, True}, {"PictureBox13", "PictureBox14", "PictureBox15", "PictureBox16"}.Select(Function(n) Control(f, n).Visible).ToArray())
                                                   Assert.Equal({"FAMILIAR", "IMAP"}, {Control(f, "Label36").Text, Control(f, "Label37").Text})
                                                   For Each par In {({"Button13", "TextBox1", "yo"}), ({"Button1", "TextBox2", "secreta"}), ({"Button15", "TextBox25", "¿Color?"}),
                                                                    ({"Button2", "TextBox3", "azul"}), ({"Button9", "TextBox17", "yo2"}), ({"Button14", "TextBox26", "otra"})}
