@@ -55,6 +55,7 @@ Partial Public Class Form5
             CheckBox3.Checked = Convert.ToBoolean(lector("S_ACS"))
             RadioButton5.Checked = Convert.ToBoolean(lector("misma"))
             RadioButton6.Checked = Not RadioButton5.Checked
+            'S_conexión_segura: 0 sin conexión segura, 1-3 la opción elegida.
             Select Case Convert.ToInt32(lector("S_conexión_segura"))
                 Case 1
                     RadioButton1.Checked = True
@@ -72,13 +73,9 @@ Partial Public Class Form5
                 TextBox3.Text = respuesta
                 TextBox17.Text = nombre_s
                 TextBox26.Text = contraseña_s
-                RadioButton5.Enabled = CheckBox3.Checked
-                RadioButton6.Enabled = CheckBox3.Checked
-                TextBox17.Enabled = CheckBox3.Checked
-                TextBox26.Enabled = CheckBox3.Checked
-                RadioButton1.Enabled = CheckBox6.Checked
-                RadioButton2.Enabled = CheckBox6.Checked
-                RadioButton3.Enabled = CheckBox6.Checked
+                'Checked puesto desde el código no provoca Click.
+                CheckBox3_Click(CheckBox3, EventArgs.Empty)
+                CheckBox6_Click(CheckBox6, EventArgs.Empty)
             Else
                 DateTimePicker1.Visible = False
                 Label35.Text = Convert.ToString(lector("Fecha"))
