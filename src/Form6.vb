@@ -19,7 +19,7 @@ Public Class Form6
         InitializeComponent()
     End Sub
 
-    Public Function j(ByVal reg As String, ByVal modo As String)
+    Public Function Form6(ByVal reg As String, ByVal modo As String)
         modo_2 = modo
 
         id_ayuda = "Si el programa, funciona con cuentas de usuario, el ID de usuario sería el Nombre o Identificador de usuario que elegiste a la hora de crear tu cuenta en el programa."
@@ -139,6 +139,7 @@ Public Class Form6
                 TextBox8.Text = Convert.ToString(temp("Notas"))
 
                 If modo_2 = "m" Then
+                    DateTimePicker1.Value = Convert.ToDateTime(temp("Fecha_Registro"))
                     TextBox2.Text = contraseña
                     TextBox3.Text = c_opciones
 

@@ -33,7 +33,7 @@ Partial Public Class Form8
 
 #End Region
 
-    Public Function m(ByVal reg As String, ByVal modo As String)
+    Public Function Form8(ByVal reg As String, ByVal modo As String)
         modo_2 = modo
         tema_ayuda = "Temática del servidor de Noticias"
         nombre_usu_ayuda = "Nombre de usuario que elegiste al registrarte en el servidor de Noticias."
@@ -250,7 +250,7 @@ Partial Public Class Form8
                 TextBox18.Text = Nombre_cuenta
 
                 'texto doble
-                Me.DateTimePicker1.Text = Convert.ToString(MyDR("Fecha"))
+                Me.DateTimePicker1.Value = Convert.ToDateTime(MyDR("Fecha"))
                 Me.TextBox4.Text = Convert.ToString(MyDR("Nombre_usuario"))
                 Me.TextBox5.Text = Convert.ToString(MyDR("email"))
                 Me.TextBox19.Text = Convert.ToString(MyDR("dirección_respuesta"))
