@@ -104,31 +104,24 @@ Partial Public Class Form1
         objAdaptador6.Fill(objData6, "FTP")
         objAdaptador7.Fill(objData7, "Noticias")
 
-        Me.DataGrid1.DataSource = objData1.DefaultViewManager
-        Me.DataGrid1.DataMember = "Webs"
+        Me.DataGrid1.SetDataBinding(objData1.DefaultViewManager, "Webs")
 
-        Me.DataGrid2.DataSource = objData2.DefaultViewManager
         ' The Fill name is "CHAT". The DataSet matches a table name case-insensitively when only
         ' one table fits, so "Chat" still binds.
-        Me.DataGrid2.DataMember = "Chat"
+        Me.DataGrid2.SetDataBinding(objData2.DefaultViewManager, "Chat")
 
-        Me.DataGrid3.DataSource = objData3.DefaultViewManager
-        Me.DataGrid3.DataMember = "correoe"
+        Me.DataGrid3.SetDataBinding(objData3.DefaultViewManager, "correoe")
 
-        Me.DataGrid4.DataSource = objData4.DefaultViewManager
-        Me.DataGrid4.DataMember = "Programas"
+        Me.DataGrid4.SetDataBinding(objData4.DefaultViewManager, "Programas")
 
-        Me.DataGrid5.DataSource = objData5.DefaultViewManager
         ' Filled as "listas", and bound through the same case-insensitive lookup.
-        Me.DataGrid5.DataMember = "Listas"
+        Me.DataGrid5.SetDataBinding(objData5.DefaultViewManager, "Listas")
 
         ' FTP is shown in DataGrid7 and Noticias in DataGrid6. The grid numbers do not follow the
         ' table order.
-        Me.DataGrid7.DataSource = objData6.DefaultViewManager
-        Me.DataGrid7.DataMember = "FTP"
+        Me.DataGrid7.SetDataBinding(objData6.DefaultViewManager, "FTP")
 
-        Me.DataGrid6.DataSource = objData7.DefaultViewManager
-        Me.DataGrid6.DataMember = "Noticias"
+        Me.DataGrid6.SetDataBinding(objData7.DefaultViewManager, "Noticias")
 
         objData1.Tables.Clear()
         objData1.Clear()
@@ -168,9 +161,8 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData1, "Webs")
 
-        Me.DataGrid1.DataSource = objData1.DefaultViewManager
         ' DataMember must name the table given to Fill, otherwise the grid has nothing to show.
-        Me.DataGrid1.DataMember = "Webs"
+        Me.DataGrid1.SetDataBinding(objData1.DefaultViewManager, "Webs")
 
         objData1.Tables.Clear()
         objData1.Clear()
@@ -187,8 +179,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData2, "CHAT")
 
-        Me.DataGrid2.DataSource = objData2.DefaultViewManager
-        Me.DataGrid2.DataMember = "CHAT"
+        Me.DataGrid2.SetDataBinding(objData2.DefaultViewManager, "CHAT")
 
         objData2.Tables.Clear()
         objData2.Clear()
@@ -204,8 +195,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData3, "correoe")
 
-        Me.DataGrid3.DataSource = objData3.DefaultViewManager
-        Me.DataGrid3.DataMember = "correoe"
+        Me.DataGrid3.SetDataBinding(objData3.DefaultViewManager, "correoe")
 
         objData3.Tables.Clear()
         objData3.Clear()
@@ -221,8 +211,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData4, "Programas")
 
-        Me.DataGrid4.DataSource = objData4.DefaultViewManager
-        Me.DataGrid4.DataMember = "Programas"
+        Me.DataGrid4.SetDataBinding(objData4.DefaultViewManager, "Programas")
 
         objData4.Tables.Clear()
         objData4.Clear()
@@ -237,8 +226,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData5, "listas")
 
-        Me.DataGrid5.DataSource = objData5.DefaultViewManager
-        Me.DataGrid5.DataMember = "listas"
+        Me.DataGrid5.SetDataBinding(objData5.DefaultViewManager, "listas")
 
         objData5.Tables.Clear()
         objData5.Clear()
@@ -254,8 +242,7 @@ Partial Public Class Form1
         objAdaptador1.Fill(objData6, "FTP")
 
         ' FTP goes to DataGrid7, matching the binding in CargarDatos.
-        Me.DataGrid7.DataSource = objData6.DefaultViewManager
-        Me.DataGrid7.DataMember = "FTP"
+        Me.DataGrid7.SetDataBinding(objData6.DefaultViewManager, "FTP")
 
         objData6.Tables.Clear()
         objData6.Clear()
@@ -271,8 +258,7 @@ Partial Public Class Form1
         objAdaptador1.Fill(objData7, "Noticias")
 
         ' Noticias goes to DataGrid6, matching the binding in CargarDatos.
-        Me.DataGrid6.DataSource = objData7.DefaultViewManager
-        Me.DataGrid6.DataMember = "Noticias"
+        Me.DataGrid6.SetDataBinding(objData7.DefaultViewManager, "Noticias")
 
         objData7.Tables.Clear()
         objData7.Clear()

@@ -449,8 +449,7 @@ Partial Public Class Form1
                 ' The table name given to Fill is the name DataMember selects. Both must change
                 ' together.
                 dat1.Fill(ds1, "Webs")
-                DataGrid1.DataSource = ds1.DefaultViewManager
-                DataGrid1.DataMember = "Webs"
+                DataGrid1.SetDataBinding(ds1.DefaultViewManager, "Webs")
                 ds1.Tables.Clear()
                 ds1.Clear()
 #End Region
@@ -492,8 +491,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds3 = New DataSet()
                 dat3.Fill(ds3, "correoe")
-                DataGrid3.DataSource = ds3.DefaultViewManager
-                DataGrid3.DataMember = "correoe"
+                DataGrid3.SetDataBinding(ds3.DefaultViewManager, "correoe")
                 ds3.Tables.Clear()
                 ds3.Clear()
 #End Region
@@ -560,8 +558,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds4 = New DataSet()
                 dat4.Fill(ds4, "listas")
-                DataGrid5.DataSource = ds4.DefaultViewManager
-                DataGrid5.DataMember = "Listas"
+                DataGrid5.SetDataBinding(ds4.DefaultViewManager, "Listas")
                 ds4.Tables.Clear()
                 ds4.Clear()
 #End Region
@@ -619,8 +616,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds5 = New DataSet()
                 dat5.Fill(ds5, "Noticias")
-                DataGrid6.DataSource = ds5.DefaultViewManager
-                DataGrid6.DataMember = "Noticias"
+                DataGrid6.SetDataBinding(ds5.DefaultViewManager, "Noticias")
                 ds5.Tables.Clear()
                 ds5.Clear()
 #End Region
@@ -672,8 +668,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds7 = New DataSet()
                 dat7.Fill(ds7, "FTP")
-                DataGrid7.DataSource = ds7.DefaultViewManager
-                DataGrid7.DataMember = "FTP"
+                DataGrid7.SetDataBinding(ds7.DefaultViewManager, "FTP")
                 ds7.Tables.Clear()
                 ds7.Clear()
 #End Region

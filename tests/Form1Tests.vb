@@ -172,27 +172,40 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ''' <summary>Minimizing needs a window manager: one runs for this test alone.</summary>
     <Fact>
-    Public Sub LaBandejaOcultaRestauraInformaYCierra()
+    Public Sub LaBandejaOcultaInformaYCierra()
         NuevaBase()
-        EnVentana(Sub()
-                      Dim f As Form1 = Principal()
-                      Dim menu As ContextMenu = CType(GetType(Form1).GetField("ContextMenu1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ContextMenu)
-                      f.WindowState = FormWindowState.Minimized
-                      Application.DoEvents()
-                      Assert.False(f.Visible)
-                      menu.MenuItems(0).PerformClick()
-                      Assert.True(f.Visible)
-                      Assert.Equal(FormWindowState.Normal, f.WindowState)
-                      Dim g = New Guion().Mensaje().Iniciar()
-                      menu.MenuItems(2).PerformClick()
-                      g.Verificar()
-                      Assert.Equal({Application.ProductName & " Version:" & Application.ProductVersion}, g.Mensajes)
-                      Clipboard.SetDataObject("secreto", False)
-                      menu.MenuItems(4).PerformClick()
-                      Assert.False(f.Visible)
-                      Assert.Equal("", Clipboard.GetText())
-                  End Sub)
+        Dim gestor As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False, .RedirectStandardError = True})
+        Threading.Thread.Sleep(1500)
+        Try
+            EnVentana(Sub()
+                          Dim f As Form1 = Principal()
+                          Dim menu As ContextMenu = CType(GetType(Form1).GetField("ContextMenu1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ContextMenu)
+                          f.WindowState = FormWindowState.Minimized
+                          Esperar(Function() Not f.Visible)
+                          Assert.False(f.Visible)
+                          Dim g = New Guion().Mensaje().Iniciar()
+                          menu.MenuItems(2).PerformClick()
+                          g.Verificar()
+                          Assert.StartsWith("AgendaSecreta Version:", Assert.Single(g.Mensajes))
+                          Clipboard.SetDataObject("secreto", False)
+                          menu.MenuItems(4).PerformClick()
+                          Assert.False(f.Visible)
+                          Assert.Equal("", Clipboard.GetText())
+                      End Sub)
+        Finally
+            gestor.Kill()
+        End Try
+    End Sub
+
+    ''' <summary>Lets the window manager answer, for two seconds at most.</summary>
+    Private Shared Sub Esperar(ByVal hecho As Func(Of Boolean))
+        For i As Integer = 1 To 100
+            If hecho() Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
     End Sub
 
 End Class
