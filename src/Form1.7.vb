@@ -105,14 +105,14 @@ Partial Public Class Form1
                         DataGrid1.Select(f1)
                         DataGrid1_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        ' After a delete the field stops holding a row index and holds the visible
-                        ' row count, which decides below whether anything is left to change, view
-                        ' or delete.
-                        f1 = DataGrid1.VisibleRowCount
+                        ' After a delete the reload makes the first row current again, and the field
+                        ' follows it; the visible row count decides below whether anything is left
+                        ' to change, view or delete.
+                        f1 = DataGrid1.CurrentRowIndex
                         ' With no rows left, this grid's buttons and the three context menu items
                         ' are turned off. The else branch turns only the buttons back on; the menu
                         ' items follow the tab's Paint handler.
-                        If f1 < 1 Then
+                        If DataGrid1.VisibleRowCount < 1 Then
                             Me.Button4.ForeColor = System.Drawing.Color.Blue
                             Me.Button4.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button5.ForeColor = System.Drawing.Color.Blue
@@ -148,8 +148,8 @@ Partial Public Class Form1
                         DataGrid5.Select(f5)
                         DataGrid5_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f5 = DataGrid5.VisibleRowCount
-                        If f5 < 1 Then
+                        f5 = DataGrid5.CurrentRowIndex
+                        If DataGrid5.VisibleRowCount < 1 Then
                             Me.Button15.ForeColor = System.Drawing.Color.Blue
                             Me.Button15.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button14.ForeColor = System.Drawing.Color.Blue
@@ -187,8 +187,8 @@ Partial Public Class Form1
                         DataGrid2.Select(f2)
                         DataGrid2_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f2 = DataGrid2.VisibleRowCount
-                        If f2 < 1 Then
+                        f2 = DataGrid2.CurrentRowIndex
+                        If DataGrid2.VisibleRowCount < 1 Then
                             Me.Button9.ForeColor = System.Drawing.Color.Blue
                             Me.Button9.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button8.ForeColor = System.Drawing.Color.Blue
@@ -226,8 +226,8 @@ Partial Public Class Form1
                         DataGrid3.Select(f3)
                         DataGrid3_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f3 = DataGrid3.VisibleRowCount
-                        If f3 < 1 Then
+                        f3 = DataGrid3.CurrentRowIndex
+                        If DataGrid3.VisibleRowCount < 1 Then
                             Me.Button12.ForeColor = System.Drawing.Color.Blue
                             Me.Button12.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button11.ForeColor = System.Drawing.Color.Blue
@@ -265,8 +265,8 @@ Partial Public Class Form1
                         DataGrid4.Select(f4)
                         DataGrid4_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f4 = DataGrid4.VisibleRowCount
-                        If f4 < 1 Then
+                        f4 = DataGrid4.CurrentRowIndex
+                        If DataGrid4.VisibleRowCount < 1 Then
                             Me.Button3.ForeColor = System.Drawing.Color.Blue
                             Me.Button3.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button16.ForeColor = System.Drawing.Color.Blue
@@ -306,8 +306,8 @@ Partial Public Class Form1
                         DataGrid7.Select(f7)
                         DataGrid7_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f7 = DataGrid7.VisibleRowCount
-                        If f7 < 1 Then
+                        f7 = DataGrid7.CurrentRowIndex
+                        If DataGrid7.VisibleRowCount < 1 Then
                             Me.Button20.ForeColor = System.Drawing.Color.Blue
                             Me.Button20.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button21.ForeColor = System.Drawing.Color.Blue
@@ -339,8 +339,8 @@ Partial Public Class Form1
                         DataGrid6.Select(f6)
                         DataGrid6_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f6 = DataGrid6.VisibleRowCount
-                        If f6 < 1 Then
+                        f6 = DataGrid6.CurrentRowIndex
+                        If DataGrid6.VisibleRowCount < 1 Then
                             Me.Button2.ForeColor = System.Drawing.Color.Blue
                             Me.Button2.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
                             Me.Button1.ForeColor = System.Drawing.Color.Blue

@@ -4,14 +4,6 @@ Imports AgendaSecreta
 
 Public Class Form1Tests
 
-    Private Shared Function Nombres(ByVal f As Form, ByVal grid As DataGrid) As List(Of String)
-        Dim lista As New List(Of String)
-        For i As Integer = 0 To f.BindingContext(grid.DataSource, grid.DataMember).Count - 1
-            lista.Add(CStr(grid(i, 0)))
-        Next
-        Return lista
-    End Function
-
     ''' <summary>A mouse button let go on the grid, or a double click, as the user makes them.</summary>
     Private Shared Sub Raton(ByVal grid As DataGrid, ByVal evento As String, ByVal args As EventArgs)
         GetType(Control).GetMethod(evento, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
@@ -88,6 +80,29 @@ Public Class Form1Tests
                       g.Verificar()
                       Assert.Equal({"No existen Cuentas Web registradas."}, g.Mensajes)
                       Assert.False(f.Button4.Enabled)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ModificarTrasBorrarAbreLaFilaQueQueda()
+        NuevaBase()
+        Sql("INSERT INTO Webs (Nombre_Cuenta, Fecha) VALUES ('banco', ?), ('tienda', ?)", CStr(Now), CStr(Now))
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      f.DataGrid1.CurrentRowIndex = 1
+                      Clic(f.DataGrid1)
+                      Dim g = New Guion().Paso(Sub(d) Pulsar(d, "Button7")).Mensaje(DialogResult.Yes).Paso(Sub(d) Pulsar(d, "Button4")).Iniciar()
+                      Registro(f, 0, "b")
+                      g.Verificar()
+                      Dim abierta As String = Nothing
+                      g = New Guion().Paso(Sub(d)
+                                               abierta = Control(d, "TextBox4").Text
+                                               Pulsar(d, "Button4")
+                                           End Sub).Iniciar()
+                      Registro(f, 0, "m")
+                      g.Verificar()
+                      Assert.Equal("banco", abierta)
+                      Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
                   End Sub)
     End Sub
 

@@ -91,6 +91,15 @@ Friend Module Prueba
         End Select
     End Sub
 
+    ''' <summary>The keys (column 0) of the rows a grid of the main window shows.</summary>
+    Friend Function Nombres(ByVal f As Form, ByVal grid As DataGrid) As List(Of String)
+        Dim lista As New List(Of String)
+        For i As Integer = 0 To f.BindingContext(grid.DataSource, grid.DataMember).Count - 1
+            lista.Add(CStr(grid(i, 0)))
+        Next
+        Return lista
+    End Function
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Friend Function Control(ByVal f As Form, ByVal nombre As String) As Control
         Dim hallados() As Control = f.Controls.Find(nombre, True)
