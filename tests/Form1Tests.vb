@@ -15,13 +15,14 @@ Public Class Form1Tests
 
     ''' <summary>One row in each of the seven tables, each field telling its table and column.</summary>
     Private Shared Sub UnaFilaEnCadaTabla()
-        Sql("INSERT INTO Webs (Nombre_Cuenta, Nombre_Web, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('banco', 'www.banco.es', 'EMPLEO', 'w-id', 'w-pw', 'w-resp', 'w-desc')")
-        Sql("INSERT INTO CHAT (Nombre_Chat, web, ID_Usuario, Contraseña, Alias, Descripción) VALUES ('charla', 'irc.es', 'c-id', 'c-pw', 'c-alias', 'c-desc')")
-        Sql("INSERT INTO listas (Nombre_elista, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('lista', 'OCIO', 'l-id', 'l-pw', 'l-resp', 'l-desc')")
-        Sql("INSERT INTO correoe (Nombre_Cuenta, email, Uso, ID_Usuario, Contraseña, Respuesta, Descripción) VALUES ('correo', 'yo@correo.es', 'PERSONAL', 'e-id', 'e-pw', 'e-resp', 'e-desc')")
-        Sql("INSERT INTO FTP (Nombre_Cuenta, Nombre_host, Tema, ID_Usuario, Contraseña, Descripción) VALUES ('sitio', 'ftp.sitio.es', 'OCIO', 'f-id', 'f-pw', 'f-desc')")
-        Sql("INSERT INTO Noticias (Nombre_cuenta, servidor_NNTP, Tema, ID_Usuario, Contraseña, Descripción) VALUES ('grupo', 'news.es', 'OCIO', 'n-id', 'n-pw', 'n-desc')")
-        Sql("INSERT INTO Programas (Nombre_programa, ID_Usuario, Contraseña_registro, Contraseña_opciones, Contraseña_entrada, Descripción) VALUES ('editor', 'p-id', 'p-reg', 'p-opc', 'p-ent', 'p-desc')")
+        Dim hoy As String = CStr(Now)
+        Sql("INSERT INTO Webs (Nombre_Cuenta, Nombre_Web, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción, Fecha) VALUES ('banco', 'www.banco.es', 'EMPLEO', 'w-id', 'w-pw', 'w-resp', 'w-desc', ?)", hoy)
+        Sql("INSERT INTO CHAT (Nombre_Chat, web, ID_Usuario, Contraseña, Alias, Descripción, Fecha) VALUES ('charla', 'irc.es', 'c-id', 'c-pw', 'c-alias', 'c-desc', ?)", hoy)
+        Sql("INSERT INTO listas (Nombre_elista, Tipo, ID_Usuario, Contraseña, Respuesta, Descripción, Fecha) VALUES ('lista', 'OCIO', 'l-id', 'l-pw', 'l-resp', 'l-desc', ?)", hoy)
+        Sql("INSERT INTO correoe (Nombre_Cuenta, email, Uso, ID_Usuario, Contraseña, Respuesta, Descripción, Fecha) VALUES ('correo', 'yo@correo.es', 'PERSONAL', 'e-id', 'e-pw', 'e-resp', 'e-desc', ?)", hoy)
+        Sql("INSERT INTO FTP (Nombre_Cuenta, Nombre_host, Tema, ID_Usuario, Contraseña, Descripción, Fecha, Modos) VALUES ('sitio', 'ftp.sitio.es', 'OCIO', 'f-id', 'f-pw', 'f-desc', ?, 'Auto')", hoy)
+        Sql("INSERT INTO Noticias (Nombre_cuenta, servidor_NNTP, Tema, ID_Usuario, Contraseña, Descripción, Fecha) VALUES ('grupo', 'news.es', 'OCIO', 'n-id', 'n-pw', 'n-desc', ?)", hoy)
+        Sql("INSERT INTO Programas (Nombre_programa, ID_Usuario, Contraseña_registro, Contraseña_opciones, Contraseña_entrada, Descripción, Fecha_Registro) VALUES ('editor', 'p-id', 'p-reg', 'p-opc', 'p-ent', 'p-desc', ?)", hoy)
     End Sub
 
     <Fact>
@@ -66,6 +67,27 @@ Public Class Form1Tests
                               If anterior IsNot Nothing Then Assert.Equal(Color.Blue, anterior.ForeColor)
                               anterior = boton.Item1
                           Next
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DobleClicMuestraLaFilaEnSuDialogo()
+        NuevaBase()
+        UnaFilaEnCadaTabla()
+        EnVentana(Sub()
+                      Dim f As Form1 = Principal()
+                      For Each ficha In {(0, f.DataGrid1, "Form2"), (1, f.DataGrid2, "Form4"), (2, f.DataGrid5, "Form3"), (3, f.DataGrid3, "Form5"),
+                                         (4, f.DataGrid7, "Form7"), (5, f.DataGrid6, "Form8"), (6, f.DataGrid4, "Form6")}
+                          Dim abierto As String = Nothing
+                          Dim g = New Guion().Paso(Sub(d)
+                                                       abierto = d.GetType().Name & If(Control(d, "Button3").Visible, " editable", " de solo lectura")
+                                                       Pulsar(d, "Button4")
+                                                   End Sub).Iniciar()
+                          f.TabControl1.SelectedIndex = ficha.Item1
+                          Raton(ficha.Item2, "OnDoubleClick", EventArgs.Empty)
+                          g.Verificar()
+                          Assert.Equal(ficha.Item3 & " de solo lectura", abierto)
                       Next
                   End Sub)
     End Sub
