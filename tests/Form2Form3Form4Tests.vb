@@ -1,18 +1,25 @@
-''' <summary>The Webs (Form2), listas (Form3) and CHAT (Form4) dialogs, called as Form1's menuRegistro calls them.</summary>
+''' <summary>The Webs (Form2), listas (Form3) and CHAT (Form4) dialogs, opened from the main window's Registro menu.</summary>
 Public Class Form2Form3Form4Tests
 
-    ' As menuRegistro (Form1.7.vb) does: New FormN, then its FormN(key, modo) bound at run time; the
-    ' steps drive the modal dialog. Returns the texts of the message boxes the steps closed.
-    Private Shared Function Abrir(ByVal crear As Func(Of Object), ByVal reg As String, ByVal modo As String, ByVal pasos As Action(Of Guion)) As List(Of String)
+    ' The tabs of Form1 that open these dialogs.
+    Private Const Webs As Integer = 0, Chat As Integer = 1, Listas As Integer = 2
+
+    ' As the user does: the main window shown, the tab selected, then Registro's Agregar, Modificar,
+    ' Propiedades or Borrar on the grid's first row (menuRegistro, Form1.7.vb); the steps drive the
+    ' modal dialog, then despues looks at the main window. Returns the texts of the message boxes
+    ' the steps closed.
+    Private Shared Function Abrir(ByVal pestaña As Integer, ByVal modo As String, ByVal pasos As Action(Of Guion),
+                                  Optional ByVal despues As Action(Of AgendaSecreta.Form1) = Nothing) As List(Of String)
         Dim mensajes As List(Of String) = Nothing
         EnVentana(Sub()
-                      Dim dlg As Object = crear()
+                      Dim f As AgendaSecreta.Form1 = Principal()
                       Dim g As New Guion()
                       pasos(g)
                       g.Iniciar()
-                      CallByName(dlg, dlg.GetType().Name, CallType.Method, reg, modo)
+                      Registro(f, pestaña, modo)
                       g.Verificar()
                       mensajes = g.Mensajes
+                      If despues IsNot Nothing Then despues(f)
                   End Sub)
         Return mensajes
     End Function
@@ -36,7 +43,7 @@ Public Class Form2Form3Form4Tests
     <Fact>
     Public Sub WebsAltaGuardaLaCuenta()
         NuevaBase()
-        Abrir(Function() New AgendaSecreta.Form2, "0", "a",
+        Abrir(Webs, "a",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Rellenar(f, "banco", "www.banco.es", "PORTAL WEB")
                                        Escribir(f, "TextBox1", "yo")
@@ -44,7 +51,8 @@ Public Class Form2Form3Form4Tests
                                        Escribir(f, "TextBox3", "Luna")
                                        Escribir(f, "TextBox6", "mi banco")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"banco"}, Nombres(v, v.DataGrid1)))
         Dim r = Fila("Webs")
         Assert.Equal({"banco", "www.banco.es", "PORTAL WEB", "yo", "clave", "Luna", "mi banco"},
                      {r("Nombre_Cuenta"), r("Nombre_Web"), r("Tipo"), r("ID_Usuario"), r("Contraseña"), r("Respuesta"), r("Descripción")})
@@ -55,14 +63,15 @@ Public Class Form2Form3Form4Tests
     Public Sub WebsModificarAbreLaCuentaYGuardaElCambio()
         NuevaBase()
         Sql("INSERT INTO Webs VALUES ('banco', 'www.banco.es', 'OCIO', ?, 'yo', 'clave', 'Luna', 'd', 'c', 'n')", CStr(#2/1/2020#))
-        Abrir(Function() New AgendaSecreta.Form2, "banco", "m",
+        Abrir(Webs, "m",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Assert.True(CType(Control(f, "TextBox4"), TextBox).ReadOnly)
                                        Assert.Equal("clave", Control(f, "TextBox2").Text)
                                        Assert.Equal("OCIO", Control(f, "ComboBox1").Text)
                                        Escribir(f, "TextBox5", "www.banco.com")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"banco", "www.banco.com"}, {v.DataGrid1(0, 0), v.DataGrid1(0, 1)}))
         Dim r = Fila("Webs")
         Assert.Equal({"www.banco.com", "OCIO", "yo", "clave", "Luna", "d", "c", "n"},
                      {r("Nombre_Web"), r("Tipo"), r("ID_Usuario"), r("Contraseña"), r("Respuesta"), r("Descripción"), r("Comentarios"), r("Notas")})
@@ -73,7 +82,7 @@ Public Class Form2Form3Form4Tests
     Public Sub WebsPropiedadesMuestraLaRespuestaSoloConSuBoton()
         NuevaBase()
         Sql("INSERT INTO Webs VALUES ('banco', 'www.banco.es', 'OCIO', '01/02/2020', 'yo', 'clave', 'Luna', 'd', 'c', 'n')")
-        Abrir(Function() New AgendaSecreta.Form2, "banco", "p",
+        Abrir(Webs, "p",
               Sub(g) g.Paso(Sub(f)
                                 Assert.False(Control(f, "Button3").Visible)
                                 Assert.True(CType(Control(f, "TextBox5"), TextBox).ReadOnly)
@@ -90,8 +99,9 @@ Public Class Form2Form3Form4Tests
     Public Sub WebsBorrarPreguntaYBorra()
         NuevaBase()
         Sql("INSERT INTO Webs (Nombre_Cuenta) VALUES ('banco'), ('tienda')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form2, "banco", "b",
-                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)))
+        Dim mensajes = Abrir(Webs, "b",
+                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)),
+                             Sub(v) Assert.Equal({"tienda"}, Nombres(v, v.DataGrid1)))
         Assert.Equal({"¿Desea eliminar este registro?"}, mensajes)
         Assert.Equal("tienda", Fila("Webs")("Nombre_Cuenta"))
     End Sub
@@ -100,7 +110,7 @@ Public Class Form2Form3Form4Tests
     Public Sub WebsAltaRechazaCampoVacioYNombreRepetido()
         NuevaBase()
         Sql("INSERT INTO Webs (Nombre_Cuenta, Nombre_Web) VALUES ('banco', 'www.banco.es')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form2, "0", "a",
+        Dim mensajes = Abrir(Webs, "a",
                              Sub(g) Cerrar(g.Paso(Sub(f)
                                                       Rellenar(f, "Banco", "www.otro.es", Nothing)
                                                       Pulsar(f, "Button3")
@@ -119,7 +129,7 @@ Public Class Form2Form3Form4Tests
     <Fact>
     Public Sub ListasAltaGuardaLaLista()
         NuevaBase()
-        Abrir(Function() New AgendaSecreta.Form3, "0", "a",
+        Abrir(Listas, "a",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Rellenar(f, "coros", "www.coros.org", "CULTURAL")
                                        Escribir(f, "TextBox1", "yo")
@@ -127,7 +137,8 @@ Public Class Form2Form3Form4Tests
                                        Escribir(f, "TextBox3", "Luna")
                                        Escribir(f, "TextBox8", "semanal")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"coros"}, Nombres(v, v.DataGrid5)))
         Dim r = Fila("listas")
         Assert.Equal({"coros", "www.coros.org", "CULTURAL", "yo", "clave", "Luna", "semanal"},
                      {r("Nombre_elista"), r("Dirección_web"), r("Tipo"), r("ID_Usuario"), r("Contraseña"), r("Respuesta"), r("Notas")})
@@ -138,14 +149,15 @@ Public Class Form2Form3Form4Tests
     Public Sub ListasModificarAbreLaListaYGuardaElCambio()
         NuevaBase()
         Sql("INSERT INTO listas VALUES ('coros', 'www.coros.org', 'AMIGOS', ?, 'yo', 'clave', 'Luna', 'd', 'c', 'n')", CStr(#2/1/2020#))
-        Abrir(Function() New AgendaSecreta.Form3, "coros", "m",
+        Abrir(Listas, "m",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Assert.True(CType(Control(f, "TextBox4"), TextBox).ReadOnly)
                                        Assert.Equal("Luna", Control(f, "TextBox3").Text)
                                        Assert.Equal("AMIGOS", Control(f, "ComboBox1").Text)
                                        Escribir(f, "TextBox2", "nueva")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"coros"}, Nombres(v, v.DataGrid5)))
         Dim r = Fila("listas")
         Assert.Equal({"www.coros.org", "AMIGOS", "yo", "nueva", "Luna", "d", "c", "n"},
                      {r("Dirección_web"), r("Tipo"), r("ID_Usuario"), r("Contraseña"), r("Respuesta"), r("Descripción"), r("Comentarios"), r("Notas")})
@@ -156,7 +168,7 @@ Public Class Form2Form3Form4Tests
     Public Sub ListasPropiedadesMuestraLaContraseñaSoloConSuBoton()
         NuevaBase()
         Sql("INSERT INTO listas VALUES ('coros', 'www.coros.org', 'AMIGOS', '01/02/2020', 'yo', 'clave', 'Luna', 'd', 'c', 'n')")
-        Abrir(Function() New AgendaSecreta.Form3, "coros", "p",
+        Abrir(Listas, "p",
               Sub(g) g.Paso(Sub(f)
                                 Assert.False(Control(f, "Button3").Visible)
                                 Assert.True(CType(Control(f, "TextBox4"), TextBox).ReadOnly)
@@ -173,8 +185,9 @@ Public Class Form2Form3Form4Tests
     Public Sub ListasBorrarPreguntaYBorra()
         NuevaBase()
         Sql("INSERT INTO listas (Nombre_elista) VALUES ('coros'), ('cine')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form3, "coros", "b",
-                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)))
+        Dim mensajes = Abrir(Listas, "b",
+                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)),
+                             Sub(v) Assert.Equal({"cine"}, Nombres(v, v.DataGrid5)))
         Assert.Equal({"¿Desea eliminar este registro?"}, mensajes)
         Assert.Equal("cine", Fila("listas")("Nombre_elista"))
     End Sub
@@ -183,7 +196,7 @@ Public Class Form2Form3Form4Tests
     Public Sub ListasAltaRechazaCampoVacioYNombreRepetido()
         NuevaBase()
         Sql("INSERT INTO listas (Nombre_elista, Dirección_web) VALUES ('coros', 'www.coros.org')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form3, "0", "a",
+        Dim mensajes = Abrir(Listas, "a",
                              Sub(g) Cerrar(g.Paso(Sub(f)
                                                       Rellenar(f, "coros", "", "OCIO")
                                                       Pulsar(f, "Button3")
@@ -202,7 +215,7 @@ Public Class Form2Form3Form4Tests
     <Fact>
     Public Sub ChatAltaGuardaLaCuenta()
         NuevaBase()
-        Abrir(Function() New AgendaSecreta.Form4, "0", "a",
+        Abrir(Chat, "a",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Escribir(f, "TextBox4", "charla")
                                        Escribir(f, "TextBox5", "irc.charla.net")
@@ -211,7 +224,8 @@ Public Class Form2Form3Form4Tests
                                        Escribir(f, "TextBox3", "gato")
                                        Escribir(f, "TextBox7", "de noche")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"charla"}, Nombres(v, v.DataGrid2)))
         Dim r = Fila("CHAT")
         Assert.Equal({"charla", "irc.charla.net", "yo", "clave", "gato", "de noche"},
                      {r("Nombre_Chat"), r("web"), r("ID_Usuario"), r("Contraseña"), r("Alias"), r("Comentarios")})
@@ -222,13 +236,14 @@ Public Class Form2Form3Form4Tests
     Public Sub ChatModificarAbreLaCuentaYGuardaElCambio()
         NuevaBase()
         Sql("INSERT INTO CHAT VALUES ('charla', 'irc.charla.net', ?, 'yo', 'clave', 'gato', 'd', 'c', 'n')", CStr(#2/1/2020#))
-        Abrir(Function() New AgendaSecreta.Form4, "charla", "m",
+        Abrir(Chat, "m",
               Sub(g) Cerrar(g.Paso(Sub(f)
                                        Assert.True(CType(Control(f, "TextBox4"), TextBox).ReadOnly)
                                        Assert.Equal("clave", Control(f, "TextBox2").Text)
                                        Escribir(f, "TextBox3", "perro")
                                        Pulsar(f, "Button3")
-                                   End Sub)))
+                                   End Sub)),
+              Sub(v) Assert.Equal({"charla"}, Nombres(v, v.DataGrid2)))
         Dim r = Fila("CHAT")
         Assert.Equal({"irc.charla.net", "yo", "clave", "perro", "d", "c", "n"},
                      {r("web"), r("ID_Usuario"), r("Contraseña"), r("Alias"), r("Descripción"), r("Comentarios"), r("Notas")})
@@ -239,7 +254,7 @@ Public Class Form2Form3Form4Tests
     Public Sub ChatPropiedadesMuestraLaContraseñaSoloConSuBoton()
         NuevaBase()
         Sql("INSERT INTO CHAT VALUES ('charla', 'irc.charla.net', '01/02/2020', 'yo', 'clave', 'gato', 'd', 'c', 'n')")
-        Abrir(Function() New AgendaSecreta.Form4, "charla", "p",
+        Abrir(Chat, "p",
               Sub(g) g.Paso(Sub(f)
                                 Assert.False(Control(f, "Button3").Visible)
                                 Assert.True(CType(Control(f, "TextBox3"), TextBox).ReadOnly)
@@ -255,8 +270,9 @@ Public Class Form2Form3Form4Tests
     Public Sub ChatBorrarPreguntaYBorra()
         NuevaBase()
         Sql("INSERT INTO CHAT (Nombre_Chat) VALUES ('charla'), ('foro')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form4, "charla", "b",
-                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)))
+        Dim mensajes = Abrir(Chat, "b",
+                             Sub(g) Cerrar(g.Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes)),
+                             Sub(v) Assert.Equal({"foro"}, Nombres(v, v.DataGrid2)))
         Assert.Equal({"¿Desea eliminar este registro?"}, mensajes)
         Assert.Equal("foro", Fila("CHAT")("Nombre_Chat"))
     End Sub
@@ -265,7 +281,7 @@ Public Class Form2Form3Form4Tests
     Public Sub ChatAltaRechazaCampoVacioYNombreRepetido()
         NuevaBase()
         Sql("INSERT INTO CHAT (Nombre_Chat, web) VALUES ('charla', 'irc.charla.net')")
-        Dim mensajes = Abrir(Function() New AgendaSecreta.Form4, "0", "a",
+        Dim mensajes = Abrir(Chat, "a",
                              Sub(g) Cerrar(g.Paso(Sub(f)
                                                       Escribir(f, "TextBox5", "irc.otro.net")
                                                       Pulsar(f, "Button3")
