@@ -196,7 +196,7 @@ Public Class Form1Tests
                 For intento As Integer = 1 To 40
                     Threading.Thread.Sleep(500)
                     If Not File.Exists(abierta) Then
-                        Process.Start("xdotool", "search --name ""Agenda Secreta"" mousemove --window %1 40 10 click 1 key F1").WaitForExit()
+                        Process.Start("xdotool", "search --name ""Agenda Secreta"" mousemove --window %1 480 30 click 1 key F1").WaitForExit()
                     End If
                     If File.Exists(abierta) AndAlso File.ReadAllText(abierta).Trim() <> "" Then Exit For
                 Next
