@@ -1,5 +1,5 @@
-' Programas (Form6) and Noticias (Form8): each job through the dialog's own method, late-bound as
-' Form1.7.vb calls it, with the modal dialog driven as a user would.
+' Programas (Form6, tab 6) and Noticias (Form8, tab 5): each job opened from the main window's
+' Registro menu on the tab's first row, as Form1.7.vb does, with the modal dialog driven as a user would.
 Public Class Form6Form8Tests
 
     Private Shared ReadOnly Fecha As String = Convert.ToString(New DateTime(2020, 2, 1, 10, 30, 0))
@@ -22,7 +22,7 @@ Public Class Form6Form8Tests
     Public Sub ProgramaSeAgrega()
         NuevaBase()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form6
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Escribir(f, "TextBox4", "editor")
                                                   Escribir(f, "TextBox1", "yo")
@@ -32,11 +32,12 @@ Public Class Form6Form8Tests
                                                   Escribir(f, "TextBox6", "desc")
                                                   Pulsar(f, "Button3")
                                               End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form6("", "a")
+                      Registro(v, 6, "a")
                       g.Verificar()
                       Dim r = Filas("SELECT * FROM Programas")(0)
                       Assert.Equal({"editor", "yo", "e1", "r1", "o1", "desc"},
                                    {r("Nombre_programa"), r("ID_Usuario"), r("Contraseña_entrada"), r("Contraseña_registro"), r("Contraseña_opciones"), r("Descripción")})
+                      Assert.Equal({"editor"}, Nombres(v, v.DataGrid4))
                   End Sub)
     End Sub
 
@@ -45,17 +46,18 @@ Public Class Form6Form8Tests
         NuevaBase()
         Programa()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form6
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.Equal("editor", Control(f, "TextBox4").Text)
                                                   Assert.Equal("r1", Control(f, "TextBox2").Text)
                                                   Escribir(f, "TextBox1", "otro")
                                                   Pulsar(f, "Button3")
                                               End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form6("editor", "m")
+                      Registro(v, 6, "m")
                       g.Verificar()
                       Dim r = Filas("SELECT * FROM Programas")(0)
                       Assert.Equal({"otro", "r1", "not", Fecha}, {r("ID_Usuario"), r("Contraseña_registro"), r("Notas"), r("Fecha_Registro")})
+                      Assert.Equal({"editor"}, Nombres(v, v.DataGrid4))
                   End Sub)
     End Sub
 
@@ -64,7 +66,7 @@ Public Class Form6Form8Tests
         NuevaBase()
         Programa()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form6
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.False(Control(f, "Button3").Visible)
                                                   Assert.True(CType(Control(f, "TextBox1"), TextBox).ReadOnly)
@@ -74,7 +76,7 @@ Public Class Form6Form8Tests
                                                   Assert.Equal("r1", Control(f, "TextBox2").Text)
                                                   Pulsar(f, "Button4")
                                               End Sub).Iniciar()
-                      dlg.Form6("editor", "p")
+                      Registro(v, 6, "p")
                       g.Verificar()
                   End Sub)
     End Sub
@@ -84,12 +86,13 @@ Public Class Form6Form8Tests
         NuevaBase()
         Programa()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form6
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form6("editor", "b")
+                      Registro(v, 6, "b")
                       g.Verificar()
                       Assert.Equal(0, Filas("SELECT * FROM Programas").Count)
+                      Assert.Empty(Nombres(v, v.DataGrid4))
                   End Sub)
     End Sub
 
@@ -98,7 +101,7 @@ Public Class Form6Form8Tests
         NuevaBase()
         Programa()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form6
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Escribir(f, "TextBox1", "nuevo")
                                                   Pulsar(f, "Button3")
@@ -108,7 +111,7 @@ Public Class Form6Form8Tests
                                                    Pulsar(f, "Button3")
                                                End Sub).Mensaje() _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form6("", "a")
+                      Registro(v, 6, "a")
                       g.Verificar()
                       Assert.Equal({"Falta escribir el nombre del programa.",
                                     "El nombre del programa ya está registrado. Consulta la tabla Programas."}, g.Mensajes)
@@ -124,7 +127,7 @@ Public Class Form6Form8Tests
     Public Sub NoticiaSeAgrega()
         NuevaBase()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form8
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Escribir(f, "TextBox18", "grupo")
                                                   Escribir(f, "ComboBox2", "POLÍTICA")
@@ -136,12 +139,13 @@ Public Class Form6Form8Tests
                                                   CType(Control(f, "CheckBox1"), CheckBox).Checked = True
                                                   Pulsar(f, "Button3")
                                               End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form8("", "a")
+                      Registro(v, 5, "a")
                       g.Verificar()
                       ' Form1 lists it under the Tema it filters on (Form1.6.vb:612).
                       Dim r = Filas("SELECT * FROM Noticias WHERE (Tema = 'POLÍTICA')")(0)
                       Assert.Equal({"grupo", "Ana", "news.x.es", "119", "c1", True, False},
                                    {r("Nombre_cuenta"), r("Nombre_usuario"), r("servidor_NNTP"), r("puerto"), r("Contraseña"), r("conexión_segura"), r("ACS")})
+                      Assert.Equal({"grupo"}, Nombres(v, v.DataGrid6))
                   End Sub)
     End Sub
 
@@ -150,18 +154,19 @@ Public Class Form6Form8Tests
         NuevaBase()
         Noticia()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form8
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.Equal("OCIO", Control(f, "ComboBox2").Text)
                                                   Assert.Equal("c1", Control(f, "TextBox2").Text)
                                                   Escribir(f, "TextBox13", "563")
                                                   Pulsar(f, "Button3")
                                               End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form8("grupo", "m")
+                      Registro(v, 5, "m")
                       g.Verificar()
                       Dim r = Filas("SELECT * FROM Noticias")(0)
                       Assert.Equal({"563", "OCIO", "c1", "id1", True, Fecha},
                                    {r("puerto"), r("Tema"), r("Contraseña"), r("ID_Usuario"), r("conexión_segura"), r("Fecha")})
+                      Assert.Equal({"grupo"}, Nombres(v, v.DataGrid6))
                   End Sub)
     End Sub
 
@@ -170,7 +175,7 @@ Public Class Form6Form8Tests
         NuevaBase()
         Noticia()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form8
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.False(Control(f, "Button3").Visible)
                                                   Assert.Equal("OCIO", Control(f, "Label9").Text)
@@ -182,7 +187,7 @@ Public Class Form6Form8Tests
                                                   Assert.Equal("c1", Control(f, "TextBox2").Text)
                                                   Pulsar(f, "Button4")
                                               End Sub).Iniciar()
-                      dlg.Form8("grupo", "p")
+                      Registro(v, 5, "p")
                       g.Verificar()
                   End Sub)
     End Sub
@@ -192,12 +197,13 @@ Public Class Form6Form8Tests
         NuevaBase()
         Noticia()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form8
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form8("grupo", "b")
+                      Registro(v, 5, "b")
                       g.Verificar()
                       Assert.Equal(0, Filas("SELECT * FROM Noticias").Count)
+                      Assert.Empty(Nombres(v, v.DataGrid6))
                   End Sub)
     End Sub
 
@@ -206,7 +212,7 @@ Public Class Form6Form8Tests
         NuevaBase()
         Noticia()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form8
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Escribir(f, "TextBox18", "otro")
                                                   Escribir(f, "TextBox4", "Eva")
@@ -225,7 +231,7 @@ Public Class Form6Form8Tests
                                                    Pulsar(f, "Button3")
                                                End Sub).Mensaje() _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form8("", "a")
+                      Registro(v, 5, "a")
                       g.Verificar()
                       Assert.Equal({"Algún campo con solapa roja está vacío.",
                                     "El número de puerto debe valer entre 0 y 65535.",

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The FTP dialog, called as Form1.7.vb calls it: Form7(key, modo), late-bound.</summary>
+''' <summary>The FTP dialog (tab 4), opened from the main window's Registro menu on the tab's first row, as Form1.7.vb does.</summary>
 Public Class Form7Tests
 
     Private Const Columnas As String = "INSERT INTO FTP (Nombre_Cuenta, Nombre_host, ID_Usuario, Contraseña, anonimo, Tipo_servidor, Tema, Fecha, prompt, Modos, Transferencia_pasiva, Utiliza_cortafuegos, Tipo_Firewall, Utiliza_PROXY, Servidor_PROXY, SSL, encriptar_canal_de_datos) VALUES (?, 'ftp.sitio.es', ?, ?, ?, 'Linux', 'JUEGOS', ?, 1, 'Binary', ?, 1, ?, ?, 'proxy.es', ?, ?)"
@@ -29,7 +29,7 @@ Public Class Form7Tests
     Public Sub AgregaUnSitioAnonimoConCortafuegosYProxy()
         NuevaBase()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form7
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                    Escribir(f, "TextBox3", "espejo")
                                                    Escribir(f, "TextBox4", "ftp.espejo.es")
@@ -48,7 +48,7 @@ Public Class Form7Tests
                                                    Escribir(f, "TextBox29", "8080")
                                                    Pulsar(f, "Button3")
                                                End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form7("0", "a")
+                      Registro(v, 4, "a")
                       g.Verificar()
                       Dim r As DataRow = Filas("SELECT * FROM FTP")(0)
                       Assert.Equal({"espejo", "ftp.espejo.es", "anonymous", "guest", "yo@correo.es", "UNIX", "OCIO", "Auto"},
@@ -56,6 +56,7 @@ Public Class Form7Tests
                       Assert.Equal({True, True, True}, {r("anonimo"), r("Utiliza_cortafuegos"), r("Utiliza_PROXY")})
                       Assert.Equal({"muro.es", "2121", "2", "proxy.es", "8080"},
                                    {r("Nombre_Host_Firewall"), r("Puerto_Firewall"), r("Tipo_Firewall"), r("Servidor_PROXY"), r("Puerto_PROXY")})
+                      Assert.Equal({"espejo"}, Nombres(v, v.DataGrid7))
                   End Sub)
     End Sub
 
@@ -64,7 +65,7 @@ Public Class Form7Tests
         NuevaBase()
         Sql(Columnas, "sitio", "yo", "clave", 0, CStr(New Date(2020, 3, 4)), 1, "5", 1, 2, 0)
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form7
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                    Assert.True(CType(Control(f, "TextBox3"), TextBox).ReadOnly)
                                                    Assert.Equal({"sitio", "ftp.sitio.es", "yo", "clave"}, {Control(f, "TextBox3").Text, Control(f, "TextBox4").Text, Control(f, "TextBox1").Text, Control(f, "TextBox2").Text})
@@ -78,13 +79,14 @@ Public Class Form7Tests
                                                    Escribir(f, "TextBox6", "10.0.0.1")
                                                    Pulsar(f, "Button3")
                                                End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form7("sitio", "m")
+                      Registro(v, 4, "m")
                       g.Verificar()
                       Dim r As DataRow = Filas("SELECT * FROM FTP")(0)
                       Assert.Equal({"10.0.0.1", "yo", "clave", "Binary", "5", "Linux", "JUEGOS"},
                                    {r("IP_host"), r("ID_Usuario"), r("Contraseña"), r("Modos"), r("Tipo_Firewall"), r("Tipo_servidor"), r("Tema")})
                       Assert.Equal({True, True, True, True, False, False}, {r("prompt"), r("Transferencia_pasiva"), r("Utiliza_cortafuegos"), r("Utiliza_PROXY"), r("encriptar_canal_de_datos"), r("anonimo")})
                       Assert.Equal(2L, r("SSL"))
+                      Assert.Equal({"sitio"}, Nombres(v, v.DataGrid7))
                   End Sub)
     End Sub
 
@@ -93,7 +95,7 @@ Public Class Form7Tests
         NuevaBase()
         Sql(Columnas, "sitio", "anonymous", "guest", 1, CStr(New Date(2020, 3, 4)), 0, "0", 0, 0, 1)
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form7
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                    Assert.False(Visto(f, "Button3"))
                                                    Assert.Equal("Cerrar", Control(f, "Button4").Text)
@@ -115,7 +117,7 @@ Public Class Form7Tests
                                                    Next
                                                    Pulsar(f, "Button4")
                                                End Sub).Iniciar()
-                      dlg.Form7("sitio", "p")
+                      Registro(v, 4, "p")
                       g.Verificar()
                   End Sub)
     End Sub
@@ -125,15 +127,16 @@ Public Class Form7Tests
         NuevaBase()
         Sql(Columnas, "sitio", "yo", "clave", 0, CStr(New Date(2020, 3, 4)), 0, "0", 0, 0, 1)
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form7
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button7")).Mensaje(DialogResult.Yes).Paso(Sub(f)
                                                                                                              Assert.False(Visto(f, "Button7"))
                                                                                                              Pulsar(f, "Button4")
                                                                                                          End Sub).Iniciar()
-                      dlg.Form7("sitio", "b")
+                      Registro(v, 4, "b")
                       g.Verificar()
                       Assert.Equal({"¿Desea eliminar este registro?"}, g.Mensajes)
                       Assert.Equal(0, Filas("SELECT * FROM FTP").Count)
+                      Assert.Empty(Nombres(v, v.DataGrid7))
                   End Sub)
     End Sub
 
@@ -142,7 +145,7 @@ Public Class Form7Tests
         NuevaBase()
         Sql(Columnas, "viejo", "yo", "clave", 0, CStr(New Date(2020, 3, 4)), 0, "0", 0, 0, 1)
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form7
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g As New Guion()
                       g.Paso(Sub(f)
                                  Escribir(f, "TextBox3", "nuevo")
@@ -169,7 +172,7 @@ Public Class Form7Tests
                                  Escribir(f, "TextBox3", "nuevo")
                                  Pulsar(f, "Button3")
                              End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form7("0", "a")
+                      Registro(v, 4, "a")
                       g.Verificar()
                       Assert.Equal({"Debes introducir el nombre del servidor FTP o su dirección IP",
                                     "Si el acceso es anónimo se requiere una dirección de Correo electrónico.",
@@ -177,6 +180,7 @@ Public Class Form7Tests
                                     "El nombre de esta cuenta de FTP ya está registrado. Consulta la tabla FTP."}, g.Mensajes)
                       ' A port that is not a number is stored as 21.
                       Assert.Equal("21", Filas("SELECT Puerto FROM FTP WHERE Nombre_Cuenta = 'nuevo'")(0)(0))
+                      Assert.Equal({"viejo", "nuevo"}, Nombres(v, v.DataGrid7))
                   End Sub)
     End Sub
 
