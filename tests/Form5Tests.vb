@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The mail account dialog (Form5), called as Form1 calls it: Form5(key, modo).</summary>
+''' <summary>The mail account dialog (Form5), opened from the main window's Registro menu on the Correo-e tab.</summary>
 Public Class Form5Tests
 
     ''' <summary>Clicks a check box or radio button as a user would: it toggles and raises Click.</summary>
@@ -44,7 +44,7 @@ Public Class Form5Tests
     Public Sub CuentaSeAgregaConSuRemitentePorDefecto()
         NuevaBase()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.Equal("Formulario de altas", f.Text)
                                                   Rellenar(f, "trabajo")
@@ -69,8 +69,9 @@ Public Class Form5Tests
                                                   Assert.Equal("Cerrar", Control(f, "Button4").Text)
                                                   Pulsar(f, "Button4")
                                               End Sub).Iniciar()
-                      dlg.Form5("", "a")
+                      Registro(v, 3, "a")
                       g.Verificar()
+                      Assert.Equal({"trabajo"}, Nombres(v, v.DataGrid3))
                       Dim c = Filas("SELECT * FROM correoe")
                       Assert.Equal(1, c.Count)
                       Assert.Equal({"trabajo", "yo@correo.es", "POP3", "smtp.correo.es", "25", "pop.correo.es", "110", "yo", "secreta", "yo2", "otra", "¿Color?", "azul", "la del trabajo", "TRABAJO"},
@@ -93,7 +94,7 @@ Public Class Form5Tests
     Public Sub CuentaSeAbreCargadaYSeModifica()
         Cuenta()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.True(CType(Control(f, "TextBox18"), TextBox).ReadOnly)
                                                   Assert.Equal({"casa", "yo@casa.es", "imap.casa.es", "993", "smtp.casa.es", "587", "yo", "secreta", "yo2", "otra", "¿Color?", "azul", "Yo", "Casa", "Saludos"},
@@ -112,8 +113,9 @@ Public Class Form5Tests
                                                   Assert.Equal("Cerrar", Control(f, "Button4").Text)
                                                   Pulsar(f, "Button4")
                                               End Sub).Iniciar()
-                      dlg.Form5("casa", "m")
+                      Registro(v, 3, "m")
                       g.Verificar()
+                      Assert.Equal({"casa"}, Nombres(v, v.DataGrid3))
                       Dim c = Filas("SELECT * FROM correoe")
                       Assert.Equal({"EMPLEO", "143", "IMAP", "yo2", "secreta"}, {c(0)("Uso"), c(0)("E_puerto"), c(0)("Tipo_S_entrante"), c(0)("Nombre_"), c(0)("Contraseña")})
                       Assert.Equal({3L, False, True}, {c(0)("S_conexión_segura"), c(0)("misma"), c(0)("S_ACS")})
@@ -127,7 +129,7 @@ Public Class Form5Tests
         Cuenta()
         Sql("INSERT INTO Remites (Id_correoe, Nombre_Usuario, email, Descripción) VALUES (1, 'Ana', 'ana@casa.es', 'la de Ana')")
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.Equal("Propiedades", f.Text)
                                                   Assert.False(Control(f, "Button3").Visible)
@@ -158,7 +160,7 @@ Public Class Form5Tests
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form5("casa", "p")
+                      Registro(v, 3, "p")
                       g.Verificar()
                   End Sub)
     End Sub
@@ -167,15 +169,16 @@ Public Class Form5Tests
     Public Sub CuentaSeBorra()
         Cuenta()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button11")).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f)
                                                    Assert.False(Control(f, "Button11").Visible)
                                                    Assert.Equal("Cerrar", Control(f, "Button4").Text)
                                                    Pulsar(f, "Button4")
                                                End Sub).Iniciar()
-                      dlg.Form5("casa", "b")
+                      Registro(v, 3, "b")
                       g.Verificar()
+                      Assert.Empty(Nombres(v, v.DataGrid3))
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
                       Assert.Equal(0, Filas("SELECT * FROM correoe").Count)
                       Assert.Equal(0, Filas("SELECT * FROM Remites").Count)
@@ -186,7 +189,7 @@ Public Class Form5Tests
         Cuenta()
         Sql("INSERT INTO Alias (alias, Id_correoe, en_uso, Fecha, Descripción) VALUES ('viejo@casa.es', 1, 1, ?, 'para listas')", CStr(New Date(2021, 2, 3)))
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
                                                   Assert.True(Ver(f, "Button7").Visible)
                                                   Assert.Equal("para listas", Control(f, "TextBox22").Text)
@@ -218,7 +221,7 @@ Public Class Form5Tests
                                                    Assert.True(Control(f, "Button7").Visible)
                                                    Pulsar(f, "Button4")
                                                End Sub).Iniciar()
-                      dlg.Form5("casa", "m")
+                      Registro(v, 3, "m")
                       g.Verificar()
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
                       Dim a = Filas("SELECT * FROM Alias")
@@ -231,7 +234,7 @@ Public Class Form5Tests
     Public Sub RemitentesSeAgreganModificanMuestranYBorranDesdeLaCuenta()
         Cuenta()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button18")) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Nueva identidad de Remitente", f.Text)
@@ -259,7 +262,7 @@ Public Class Form5Tests
                                                End Sub) _
                                          .Paso(Sub(f) Pulsar(f, "Button16")).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form5("casa", "m")
+                      Registro(v, 3, "m")
                       g.Verificar()
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
                       Dim r = Filas("SELECT * FROM Remites")
@@ -271,7 +274,7 @@ Public Class Form5Tests
     Public Sub TarjetaDeVisitaDeLaCuenta()
         Cuenta()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button10")) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Tarjeta de visita", f.Text)
@@ -281,7 +284,7 @@ Public Class Form5Tests
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form5("casa", "m")
+                      Registro(v, 3, "m")
                       g.Verificar()
                       Dim r = Filas("SELECT * FROM Remites")
                       Assert.Equal({"Yo", "yo@casa.es"}, {r(0)("T_nombre"), r(0)("T_correo")})
@@ -291,7 +294,7 @@ Public Class Form5Tests
     Public Sub CuentaConErroresNoSeGuarda()
         Cuenta()
         EnVentana(Sub()
-                      Dim dlg As Object = New AgendaSecreta.Form5
+                      Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f) Pulsar(f, "Button3")).Mensaje() _
                                          .Paso(Sub(f)
                                                    Rellenar(f, "casa")
@@ -326,7 +329,7 @@ Public Class Form5Tests
                                                    Pulsar(f, "Button3")
                                                End Sub).Mensaje().Mensaje() _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
-                      dlg.Form5("", "a")
+                      Registro(v, 3, "a")
                       g.Verificar()
                       Assert.Equal({"Algún campo con solapa roja está vacío.",
                                     "El valor introducido en el puerto del servidor Entrante está fuera del rango 0...65535.",
