@@ -19,7 +19,7 @@ Public Class Form5Tests
         Return c
     End Function
 
-    Private Shared Sub PulsarEn(ByVal f As Form, ByVal nombre As String)
+    Friend Shared Sub PulsarEn(ByVal f As Form, ByVal nombre As String)
         Ver(f, nombre)
         Pulsar(f, nombre)
     End Sub
@@ -197,12 +197,19 @@ Public Class Form5Tests
                                               End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("viejo@casa.es", Control(f, "TextBox1").Text)
+                                                   Assert.Equal("para listas", Control(f, "TextBox2").Text)
+                                                   Assert.True(CType(Control(f, "RadioButton2"), RadioButton).Checked)
+                                                   Assert.True(Control(f, "Label3").Visible)
+                                                   Marcar(f, "RadioButton1")
                                                    Escribir(f, "TextBox2", "para foros")
+                                                   Escribir(f, "TextBox4", "ya no")
                                                    Pulsar(f, "Button2")
                                                    Pulsar(f, "Button3")
                                                End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("para foros", Control(f, "TextBox22").Text)
+                                                   Dim m = Filas("SELECT * FROM Alias")(0)
+                                                   Assert.Equal({False, "ya no"}, {CBool(m("en_uso")), m("Notas")})
                                                    Pulsar(f, "Button8")
                                                End Sub).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f)
@@ -214,6 +221,7 @@ Public Class Form5Tests
                                                    Escribir(f, "TextBox1", "otro@casa.es")
                                                    Escribir(f, "TextBox2", "nuevo")
                                                    Pulsar(f, "Button2")
+                                                   Assert.Equal("Cerrar", Control(f, "Button3").Text)
                                                    Pulsar(f, "Button3")
                                                End Sub) _
                                          .Paso(Sub(f)
@@ -226,7 +234,7 @@ Public Class Form5Tests
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
                       Dim a = Filas("SELECT * FROM Alias")
                       Assert.Equal(1, a.Count)
-                      Assert.Equal({"otro@casa.es", 1L}, {a(0)("alias"), a(0)("Id_correoe")})
+                      Assert.Equal({"otro@casa.es", 1L, True}, {a(0)("alias"), a(0)("Id_correoe"), CBool(a(0)("en_uso"))})
                   End Sub)
     End Sub
 
@@ -238,26 +246,47 @@ Public Class Form5Tests
                       Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button18")) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Nueva identidad de Remitente", f.Text)
+                                                   Assert.False(Control(f, "Button10").Enabled)
+                                                   Assert.False(Control(f, "TextBox21").Enabled)
                                                    Escribir(f, "TextBox4", "Ana")
                                                    Escribir(f, "TextBox5", "ana@casa.es")
                                                    Escribir(f, "TextBox9", "la de Ana")
+                                                   Marcar(f, "CheckBox4")
+                                                   Assert.True(Control(f, "TextBox21").Enabled)
+                                                   Escribir(f, "TextBox21", "Un saludo")
                                                    Pulsar(f, "Button1")
+                                                   Assert.Equal("Cerrar", Control(f, "Button2").Text)
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("la de Ana", Control(f, "TextBox28").Text)
+                                                   Dim n = Filas("SELECT * FROM Remites WHERE Nombre_Usuario = 'Ana'")(0)
+                                                   Assert.Equal({1L, "ana@casa.es", "Un saludo", "Desconocido", True, False},
+                                                                {n("Id_correoe"), n("email"), n("Firma"), n("T_Formato"), CBool(n("FirmaSN")), CBool(n("Principal"))})
                                                    Pulsar(f, "Button17")
                                                End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("ana@casa.es", Control(f, "TextBox5").Text)
+                                                   Assert.True(CType(Control(f, "CheckBox4"), CheckBox).Checked)
+                                                   Assert.True(Control(f, "TextBox21").Enabled)
                                                    Escribir(f, "TextBox4", "Ana María")
+                                                   Escribir(f, "TextBox20", "Oficina")
                                                    Pulsar(f, "Button1")
                                                    Pulsar(f, "Button2")
                                                End Sub) _
-                                         .Paso(Sub(f) Pulsar(f, "Button12")) _
+                                         .Paso(Sub(f)
+                                                   Dim n = Filas("SELECT * FROM Remites WHERE Principal = 0")(0)
+                                                   Assert.Equal({"Ana María", "Oficina", "Un saludo"}, {n("Nombre_Usuario"), n("Organización"), n("Firma")})
+                                                   Pulsar(f, "Button12")
+                                               End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Propiedades", f.Text)
                                                    Assert.Equal("Ana María", Control(f, "TextBox4").Text)
+                                                   Assert.True(CType(Control(f, "TextBox5"), TextBox).ReadOnly)
+                                                   Assert.True(CType(Control(f, "TextBox21"), TextBox).ReadOnly)
+                                                   Assert.False(Control(f, "Button1").Visible)
+                                                   Assert.True(Control(f, "Label15").Visible)
+                                                   Assert.False(Control(f, "Label24").Visible)
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f) Pulsar(f, "Button16")).Mensaje(DialogResult.Yes) _
@@ -265,6 +294,7 @@ Public Class Form5Tests
                       Registro(v, 3, "m")
                       g.Verificar()
                       Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Assert.Empty(g.Sobrantes)
                       Dim r = Filas("SELECT * FROM Remites")
                       Assert.Equal(1, r.Count)
                       Assert.True(CBool(r(0)("Principal")))
@@ -279,15 +309,57 @@ Public Class Form5Tests
                                          .Paso(Sub(f)
                                                    Assert.Equal("Tarjeta de visita", f.Text)
                                                    Escribir(f, "TextBox1", "Yo")
+                                                   Escribir(f, "TextBox2", "Pérez")
                                                    Escribir(f, "TextBox4", "yo@casa.es")
+                                                   Escribir(f, "TextBox5", "912345678")
+                                                   Marcar(f, "CheckBox2")
+                                                   Elegir(f, "ComboBox6", "ESPAÑA")
+                                                   Assert.Equal("34", Control(f, "Label27").Text)
+                                                   Escribir(f, "TextBox8", "600111222")
+                                                   Escribir(f, "TextBox9", "600333444")
+                                                   Escribir(f, "TextBox13", "Calle Mayor 1")
+                                                   Escribir(f, "TextBox14", "Madrid")
                                                    Pulsar(f, "Button1")
+                                                   Assert.Equal("Salir", Control(f, "Button2").Text)
+                                                   Pulsar(f, "Button2")
+                                               End Sub) _
+                                         .Paso(Sub(f) PulsarEn(f, "Button10")) _
+                                         .Paso(Sub(f)
+                                                   Assert.Equal("Yo", Control(f, "TextBox1").Text)
+                                                   Assert.Equal({"912345678", "600111222", "600333444"}, {Control(f, "TextBox5").Text, Control(f, "TextBox8").Text, Control(f, "TextBox9").Text})
+                                                   Assert.Equal("ESPAÑA", CType(Control(f, "ComboBox6"), ComboBox).SelectedItem)
+                                                   Assert.Equal("Desconocido", CType(Control(f, "ComboBox1"), ComboBox).SelectedItem)
+                                                   Assert.Equal("Calle Mayor 1", Control(f, "TextBox13").Text)
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
                       Registro(v, 3, "m")
                       g.Verificar()
-                      Dim r = Filas("SELECT * FROM Remites")
-                      Assert.Equal({"Yo", "yo@casa.es"}, {r(0)("T_nombre"), r(0)("T_correo")})
+                      Dim r = Filas("SELECT * FROM Remites")(0)
+                      Assert.Equal({"Yo", "Pérez", "yo@casa.es", "912345678", "600111222", "600333444", "ESPAÑA", "", "Calle Mayor 1", "Madrid", "Desconocido"},
+                                   {r("T_nombre"), r("T_apellidos"), r("T_correo"), r("T_telf_trabajo"), r("T_busca"), r("T_movil"), r("T_pref_trabajo"),
+                                    r("T_pref_hogar"), r("T_dirección"), r("T_población"), r("T_Formato")})
+
+                      g = New Guion().Paso(Sub(f) PulsarEn(f, "Button10")) _
+                                     .Paso(Sub(f)
+                                               Assert.False(Control(f, "Button1").Enabled)
+                                               Assert.True(CType(Control(f, "TextBox1"), TextBox).ReadOnly)
+                                               Assert.Equal("Desconocido", Control(f, "Label1").Text)
+                                               CType(Control(f, "TabControl1"), TabControl).SelectedIndex = 1
+                                           End Sub) _
+                                     .Paso(Sub(f)
+                                               Assert.Equal({"ESPAÑA", "34"}, {Control(f, "Label9").Text, Control(f, "Label27").Text})
+                                               Assert.True(Control(f, "Label9").Visible)
+                                               Assert.True(Control(f, "Label27").Visible)
+                                               For Each oculto As String In {"ComboBox6", "CheckBox2", "Label18", "Label24", "Label25", "Label26", "Label28"}
+                                                   Assert.False(Control(f, oculto).Visible, oculto)
+                                               Next
+                                               Pulsar(f, "Button2")
+                                           End Sub) _
+                                     .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                      Registro(v, 3, "p")
+                      g.Verificar()
+                      Assert.Empty(g.Sobrantes)
                   End Sub)
     End Sub
     <Fact>
