@@ -175,6 +175,7 @@ Public Class Form1Tests
                       f.MenuItem13.PerformClick()
                       g.Verificar()
                       Assert.Equal(Application.ExecutablePath, ruta)
+                      Assert.Empty(g.Sobrantes)
                   End Sub)
     End Sub
 
