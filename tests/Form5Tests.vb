@@ -3,11 +3,6 @@ Imports System.Reflection
 ''' <summary>The mail account dialog (Form5), opened from the main window's Registro menu on the Correo-e tab.</summary>
 Public Class Form5Tests
 
-    ''' <summary>Clicks a check box or radio button as a user would: it toggles and raises Click.</summary>
-    Private Shared Sub Marcar(ByVal f As Form, ByVal nombre As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, nombre), {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Brings up the page of the main tab control that holds the control, as a user would.</summary>
     Private Shared Function Ver(ByVal f As Form, ByVal nombre As String) As Control
         Dim c As Control = Control(f, nombre)

@@ -1,14 +1,7 @@
-Imports System.Reflection
-
 ''' <summary>The FTP dialog (tab 4), opened from the main window's Registro menu on the tab's first row, as Form1.7.vb does.</summary>
 Public Class Form7Tests
 
     Private Const Columnas As String = "INSERT INTO FTP (Nombre_Cuenta, Nombre_host, ID_Usuario, Contraseña, anonimo, Tipo_servidor, Tema, Fecha, prompt, Modos, Transferencia_pasiva, Utiliza_cortafuegos, Tipo_Firewall, Utiliza_PROXY, Servidor_PROXY, SSL, encriptar_canal_de_datos) VALUES (?, 'ftp.sitio.es', ?, ?, ?, 'Linux', 'JUEGOS', ?, 1, 'Binary', ?, 1, ?, ?, 'proxy.es', ?, ?)"
-
-    ''' <summary>Clicks a check box as a user would: it toggles and raises Click.</summary>
-    Private Shared Sub Marcar(ByVal f As Form, ByVal nombre As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, nombre), {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Brings a tab page of the dialog to the front.</summary>
     Private Shared Sub Ficha(ByVal f As Form, ByVal pagina As String)

@@ -117,6 +117,11 @@ Friend Module Prueba
         CType(Control(f, nombre), Button).PerformClick()
     End Sub
 
+    ''' <summary>Clicks a check box or radio button as a user would: it toggles and raises Click.</summary>
+    Friend Sub Marcar(ByVal f As Form, ByVal nombre As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control(f, nombre), {EventArgs.Empty})
+    End Sub
+
     ''' <summary>The text of a message box, or the caption of any other form.</summary>
     Friend Function Texto(ByVal f As Form) As String
         Dim campo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
