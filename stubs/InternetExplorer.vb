@@ -6,18 +6,11 @@ Imports System.Runtime.InteropServices
 
 <ProgId("InternetExplorer.Application")>
 Public Class InternetExplorer
-    ''' <summary>The last one made, so that what it was told can be seen.</summary>
-    Friend Shared Ultimo As InternetExplorer
-
     Public Property StatusBar As Boolean
     Public Property AddressBar As Boolean
     Public Property ToolBar As Boolean
-    Friend Pagina As String
+    Private Pagina As String
     Private mostrado As Boolean
-
-    Public Sub New()
-        Ultimo = Me
-    End Sub
 
     Public Sub Navigate(ByVal url As String)
         Pagina = url
