@@ -21,10 +21,14 @@ Partial Public Class Form1
         ' Show must come first: a form hidden to the tray stays invisible whatever its
         ' WindowState, and Activate only gives focus to a visible, non-minimized window, so this
         ' call order is required.
+        ' Under Mono, Show raises Resize while the window still reads Minimized, so Form1_Resize
+        ' would hide it again: it is off until the restore has been asked for.
+        RemoveHandler MyBase.Resize, AddressOf Form1_Resize
         Me.Show()
         ' Setting Normal undoes a minimize; Show alone would leave a minimized window on the
         ' taskbar instead of on screen.
         Me.WindowState = FormWindowState.Normal
+        AddHandler MyBase.Resize, AddressOf Form1_Resize
         ' Called last so focus goes to the window after it is visible and restored; earlier it
         ' would have no visible effect.
         Me.Activate()

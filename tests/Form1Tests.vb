@@ -212,7 +212,7 @@ Public Class Form1Tests
 
     ''' <summary>Minimizing needs a window manager: one runs for this test alone.</summary>
     <Fact>
-    Public Sub LaBandejaOcultaInformaYCierra()
+    Public Sub LaBandejaOcultaRestauraInformaYCierra()
         NuevaBase()
         Dim gestor As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False, .RedirectStandardError = True})
         Threading.Thread.Sleep(1500)
@@ -223,6 +223,10 @@ Public Class Form1Tests
                           f.WindowState = FormWindowState.Minimized
                           Esperar(Function() Not f.Visible)
                           Assert.False(f.Visible)
+                          menu.MenuItems(0).PerformClick()
+                          Esperar(Function() f.Visible AndAlso f.WindowState = FormWindowState.Normal)
+                          Assert.True(f.Visible)
+                          Assert.Equal(FormWindowState.Normal, f.WindowState)
                           Dim g = New Guion().Mensaje().Iniciar()
                           menu.MenuItems(2).PerformClick()
                           g.Verificar()
