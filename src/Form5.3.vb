@@ -365,7 +365,6 @@ Partial Public Class Form5
         DNV = New DataSet
         adap_alias.Fill(DNV, "Alias")
         Me.DataGrid11.SetDataBinding(DNV.DefaultViewManager, "Alias")
-        Me.DataGrid11.DataMember = "Alias"
         DNV.Tables.Clear()
         DNV.Clear()
         conexión_alias.Close()
@@ -382,7 +381,6 @@ Partial Public Class Form5
         DNV = New DataSet
         adap_remites.Fill(DNV, "Remites")
         Me.DataGrid2.SetDataBinding(DNV.DefaultViewManager, "Remites")
-        Me.DataGrid2.DataMember = "Remites"
         DNV.Tables.Clear()
         DNV.Clear()
         conexión_correoe.Close()
