@@ -104,24 +104,24 @@ Partial Public Class Form1
         objAdaptador6.Fill(objData6, "FTP")
         objAdaptador7.Fill(objData7, "Noticias")
 
-        Me.DataGrid1.SetDataBinding(objData1.DefaultViewManager, "Webs")
+        enlaza(Me.DataGrid1, objData1.DefaultViewManager, "Webs")
 
         ' The Fill name is "CHAT". The DataSet matches a table name case-insensitively when only
         ' one table fits, so "Chat" still binds.
-        Me.DataGrid2.SetDataBinding(objData2.DefaultViewManager, "Chat")
+        enlaza(Me.DataGrid2, objData2.DefaultViewManager, "Chat")
 
-        Me.DataGrid3.SetDataBinding(objData3.DefaultViewManager, "correoe")
+        enlaza(Me.DataGrid3, objData3.DefaultViewManager, "correoe")
 
-        Me.DataGrid4.SetDataBinding(objData4.DefaultViewManager, "Programas")
+        enlaza(Me.DataGrid4, objData4.DefaultViewManager, "Programas")
 
         ' Filled as "listas", and bound through the same case-insensitive lookup.
-        Me.DataGrid5.SetDataBinding(objData5.DefaultViewManager, "Listas")
+        enlaza(Me.DataGrid5, objData5.DefaultViewManager, "Listas")
 
         ' FTP is shown in DataGrid7 and Noticias in DataGrid6. The grid numbers do not follow the
         ' table order.
-        Me.DataGrid7.SetDataBinding(objData6.DefaultViewManager, "FTP")
+        enlaza(Me.DataGrid7, objData6.DefaultViewManager, "FTP")
 
-        Me.DataGrid6.SetDataBinding(objData7.DefaultViewManager, "Noticias")
+        enlaza(Me.DataGrid6, objData7.DefaultViewManager, "Noticias")
 
         objData1.Tables.Clear()
         objData1.Clear()
@@ -162,7 +162,7 @@ Partial Public Class Form1
         objAdaptador1.Fill(objData1, "Webs")
 
         ' DataMember must name the table given to Fill, otherwise the grid has nothing to show.
-        Me.DataGrid1.SetDataBinding(objData1.DefaultViewManager, "Webs")
+        enlaza(Me.DataGrid1, objData1.DefaultViewManager, "Webs")
 
         objData1.Tables.Clear()
         objData1.Clear()
@@ -179,7 +179,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData2, "CHAT")
 
-        Me.DataGrid2.SetDataBinding(objData2.DefaultViewManager, "CHAT")
+        enlaza(Me.DataGrid2, objData2.DefaultViewManager, "CHAT")
 
         objData2.Tables.Clear()
         objData2.Clear()
@@ -195,7 +195,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData3, "correoe")
 
-        Me.DataGrid3.SetDataBinding(objData3.DefaultViewManager, "correoe")
+        enlaza(Me.DataGrid3, objData3.DefaultViewManager, "correoe")
 
         objData3.Tables.Clear()
         objData3.Clear()
@@ -211,7 +211,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData4, "Programas")
 
-        Me.DataGrid4.SetDataBinding(objData4.DefaultViewManager, "Programas")
+        enlaza(Me.DataGrid4, objData4.DefaultViewManager, "Programas")
 
         objData4.Tables.Clear()
         objData4.Clear()
@@ -226,7 +226,7 @@ Partial Public Class Form1
 
         objAdaptador1.Fill(objData5, "listas")
 
-        Me.DataGrid5.SetDataBinding(objData5.DefaultViewManager, "listas")
+        enlaza(Me.DataGrid5, objData5.DefaultViewManager, "listas")
 
         objData5.Tables.Clear()
         objData5.Clear()
@@ -242,7 +242,7 @@ Partial Public Class Form1
         objAdaptador1.Fill(objData6, "FTP")
 
         ' FTP goes to DataGrid7, matching the binding in CargarDatos.
-        Me.DataGrid7.SetDataBinding(objData6.DefaultViewManager, "FTP")
+        enlaza(Me.DataGrid7, objData6.DefaultViewManager, "FTP")
 
         objData6.Tables.Clear()
         objData6.Clear()
@@ -258,12 +258,40 @@ Partial Public Class Form1
         objAdaptador1.Fill(objData7, "Noticias")
 
         ' Noticias goes to DataGrid6, matching the binding in CargarDatos.
-        Me.DataGrid6.SetDataBinding(objData7.DefaultViewManager, "Noticias")
+        enlaza(Me.DataGrid6, objData7.DefaultViewManager, "Noticias")
 
         objData7.Tables.Clear()
         objData7.Clear()
 
     End Sub
+
+    ''' <summary>
+    ''' Binds a grid to a table as SetDataBinding does, with two steps that Mono's DataGrid needs:
+    ''' it keeps the rows that Select marked across a rebind and later clears them by number, so
+    ''' they are unmarked while those rows still stand; and an empty grid that takes the focus
+    ''' edits its row 0 unless its list takes no new rows, which these read-only lists don't.
+    ''' </summary>
+    Private Sub enlaza(ByVal grid As DataGrid, ByVal origen As Object, ByVal tabla As String)
+        If Not grid.DataSource Is Nothing Then
+            For fila As Integer = 0 To BindingContext(grid.DataSource, grid.DataMember).Count - 1
+                If grid.IsSelected(fila) Then grid.UnSelect(fila)
+            Next
+        End If
+        CType(CType(BindingContext(origen, tabla), CurrencyManager).List, DataView).AllowNew = False
+        grid.SetDataBinding(origen, tabla)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGrid with no rows fails on most keys, moving to or editing a row that is not
+    ''' there: in an empty grid, a key that the menus and tabs leave alone does nothing.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If MyBase.ProcessCmdKey(msg, keyData) Then Return True
+        Dim grid As Control = ActiveControl
+        ' A grid edits its current cell in a text box of its own, which then holds the focus.
+        If TypeOf grid Is DataGridTextBox Then grid = grid.Parent
+        Return TypeOf grid Is DataGrid AndAlso ReturnVisibleRows(grid) = 0
+    End Function
 
     Public Sub New()
         MyBase.New()

@@ -449,7 +449,7 @@ Partial Public Class Form1
                 ' The table name given to Fill is the name DataMember selects. Both must change
                 ' together.
                 dat1.Fill(ds1, "Webs")
-                DataGrid1.SetDataBinding(ds1.DefaultViewManager, "Webs")
+                enlaza(DataGrid1, ds1.DefaultViewManager, "Webs")
                 ds1.Tables.Clear()
                 ds1.Clear()
 #End Region
@@ -491,7 +491,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds3 = New DataSet()
                 dat3.Fill(ds3, "correoe")
-                DataGrid3.SetDataBinding(ds3.DefaultViewManager, "correoe")
+                enlaza(DataGrid3, ds3.DefaultViewManager, "correoe")
                 ds3.Tables.Clear()
                 ds3.Clear()
 #End Region
@@ -558,20 +558,23 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds4 = New DataSet()
                 dat4.Fill(ds4, "listas")
-                DataGrid5.SetDataBinding(ds4.DefaultViewManager, "Listas")
+                enlaza(DataGrid5, ds4.DefaultViewManager, "Listas")
                 ds4.Tables.Clear()
                 ds4.Clear()
 #End Region
 
 #Region "NOTICIAS"
             Case "noticias"
+                'deshabilita botones de NOTICIAS
+                Button2.Enabled = False
+                Button1.Enabled = False
+
                 'vacia textos NOTICIAS
                 TextBox19.Text = ""
                 TextBox20.Text = ""
                 TextBox21.Text = ""
 
-                ' News is filtered by Tema. This branch clears the detail boxes but leaves the
-                ' tab's buttons as they are.
+                ' News is filtered by Tema.
                 Select Case indice
                     Case 0
                         dat5 = New OleDbDataAdapter("Select * From Noticias", cone)
@@ -616,7 +619,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds5 = New DataSet()
                 dat5.Fill(ds5, "Noticias")
-                DataGrid6.SetDataBinding(ds5.DefaultViewManager, "Noticias")
+                enlaza(DataGrid6, ds5.DefaultViewManager, "Noticias")
                 ds5.Tables.Clear()
                 ds5.Clear()
 #End Region
@@ -668,7 +671,7 @@ Partial Public Class Form1
                 'pinta el datagrid con el adaptador cargado
                 ds7 = New DataSet()
                 dat7.Fill(ds7, "FTP")
-                DataGrid7.SetDataBinding(ds7.DefaultViewManager, "FTP")
+                enlaza(DataGrid7, ds7.DefaultViewManager, "FTP")
                 ds7.Tables.Clear()
                 ds7.Clear()
 #End Region

@@ -9,8 +9,21 @@ Public Class Form1Tests
         GetType(Control).GetMethod(evento, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
     End Sub
 
-    Private Shared Sub Clic(ByVal grid As DataGrid)
-        Raton(grid, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 100, 40, 0))
+    ''' <summary>A click at that point of the grid, as Mono gets it: the grid takes the focus, then the button goes down and up.</summary>
+    Private Shared Sub Clic(ByVal grid As DataGrid, Optional ByVal x As Integer = 100, Optional ByVal y As Integer = 40)
+        Dim boton As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        grid.Select()
+        Raton(grid, "OnMouseDown", boton)
+        Raton(grid, "OnMouseUp", boton)
+    End Sub
+
+    ''' <summary>A key pressed where the focus is, handed on as Mono's message loop does: first to be preprocessed, then to the control.</summary>
+    Private Shared Sub Tecla(ByVal f As Form, ByVal tecla As Keys)
+        Dim activo As Control = f.ActiveControl
+        Dim mensaje As Message = Message.Create(activo.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)
+        If activo.PreProcessControlMessage(mensaje) <> PreProcessControlState.MessageProcessed Then
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(activo, {mensaje})
+        End If
     End Sub
 
     ''' <summary>One row in each of the seven tables, each field telling its table and column.</summary>
@@ -95,6 +108,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub UnClicEnUnaTablaVaciaLoAvisa()
         NuevaBase()
+        Sql("INSERT INTO Noticias (Nombre_cuenta, Tema) VALUES ('grupo', 'OCIO')")
         EnVentana(Sub()
                       Dim f As Form1 = Principal()
                       Dim g = New Guion().Mensaje().Iniciar()
@@ -102,20 +116,37 @@ Public Class Form1Tests
                       g.Verificar()
                       Assert.Equal({"No existen Cuentas Web registradas."}, g.Mensajes)
                       Assert.False(f.Button4.Enabled)
+                      ' A category with no rows empties the grid, and its copy buttons go off.
+                      f.TabControl1.SelectedIndex = 5
+                      Clic(f.DataGrid6)
+                      Assert.True(f.Button2.Enabled)
+                      f.ComboBox3.SelectedIndex = f.ComboBox3.Items.IndexOf("AFICIÓN")
+                      Assert.False(f.Button2.Enabled)
+                      Assert.False(f.Button1.Enabled)
+                      g = New Guion().Mensaje().Iniciar()
+                      Clic(f.DataGrid6)
+                      g.Verificar()
+                      Assert.Equal({"No existen Cuentas de Noticias registradas."}, g.Mensajes)
                   End Sub)
     End Sub
 
     <Fact>
-    Public Sub ModificarTrasBorrarAbreLaFilaQueQueda()
+    Public Sub TrasBorrarLaUltimaFilaLaQueQuedaSeMarcaYSeModifica()
         NuevaBase()
-        Sql("INSERT INTO Webs (Nombre_Cuenta, Fecha) VALUES ('banco', ?), ('tienda', ?)", CStr(Now), CStr(Now))
+        Sql("INSERT INTO Webs (Nombre_Cuenta, ID_Usuario, Fecha) VALUES ('banco', 'id-banco', ?), ('tienda', 'id-tienda', ?)", CStr(Now), CStr(Now))
         EnVentana(Sub()
                       Dim f As Form1 = Principal()
-                      f.DataGrid1.CurrentRowIndex = 1
-                      Clic(f.DataGrid1)
+                      Dim ultima As Rectangle = f.DataGrid1.GetCellBounds(1, 0)
+                      Clic(f.DataGrid1, ultima.X + 5, ultima.Y + 5)
+                      Assert.True(f.DataGrid1.IsSelected(1))
                       Dim g = New Guion().Paso(Sub(d) Pulsar(d, "Button7")).Mensaje(DialogResult.Yes).Paso(Sub(d) Pulsar(d, "Button4")).Iniciar()
                       Registro(f, 0, "b")
                       g.Verificar()
+                      Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
+                      Clic(f.DataGrid1)
+                      Assert.True(f.DataGrid1.IsSelected(0))
+                      f.Button4.PerformClick()
+                      Assert.Equal("id-banco", Clipboard.GetText())
                       Dim abierta As String = Nothing
                       g = New Guion().Paso(Sub(d)
                                                abierta = Control(d, "TextBox4").Text
@@ -124,7 +155,17 @@ Public Class Form1Tests
                       Registro(f, 0, "m")
                       g.Verificar()
                       Assert.Equal("banco", abierta)
-                      Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
+                      ' With the last row gone too, keys in the grid do nothing and a click tells it is empty.
+                      g = New Guion().Paso(Sub(d) Pulsar(d, "Button7")).Mensaje(DialogResult.Yes).Paso(Sub(d) Pulsar(d, "Button4")).Iniciar()
+                      Registro(f, 0, "b")
+                      g.Verificar()
+                      For Each k As Keys In {Keys.Escape, Keys.Right, Keys.Down, Keys.Tab, Keys.End, Keys.A}
+                          Tecla(f, k)
+                      Next
+                      g = New Guion().Mensaje().Iniciar()
+                      Clic(f.DataGrid1)
+                      g.Verificar()
+                      Assert.Equal({"No existen Cuentas Web registradas."}, g.Mensajes)
                   End Sub)
     End Sub
 
