@@ -1227,7 +1227,7 @@ Partial Public Class Form5
         '
         'TabPage5
         '
-        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label44, Me.DataGrid11, Me.PictureBox11, Me.Button6, Me.Button7, Me.Button8, Me.TabControl3})
+        Me.TabPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label44, Me.PictureBox11, Me.DataGrid11, Me.Button6, Me.Button7, Me.Button8, Me.TabControl3})
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Size = New System.Drawing.Size(496, 384)
@@ -1388,7 +1388,7 @@ Partial Public Class Form5
         '
         'TabPage12
         '
-        Me.TabPage12.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label45, Me.DataGrid2, Me.PictureBox12, Me.Button18, Me.Button17, Me.Button16, Me.Button12, Me.TabControl4})
+        Me.TabPage12.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label45, Me.PictureBox12, Me.DataGrid2, Me.Button18, Me.Button17, Me.Button16, Me.Button12, Me.TabControl4})
         Me.TabPage12.Location = New System.Drawing.Point(4, 22)
         Me.TabPage12.Name = "TabPage12"
         Me.TabPage12.Size = New System.Drawing.Size(496, 384)
@@ -1683,7 +1683,7 @@ Partial Public Class Form5
         Me.Name = "Form5"
         Me.HelpProvider1.SetShowHelp(Me, True)
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Cuenta de Correo-e"
         Me.TabControl2.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)

@@ -367,7 +367,7 @@ Partial Class Form6
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form6"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Programas"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)

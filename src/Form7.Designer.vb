@@ -2080,7 +2080,7 @@ Partial Class Form7
 		Me.MinimizeBox = False
 		Me.Name = "Form7"
 		Me.ShowInTaskbar = False
-		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
 		Me.Text = "Cuenta de FTP"
 		Me.Panel1.ResumeLayout(False)
 		Me.TabControl1.ResumeLayout(False)

@@ -658,7 +658,7 @@ Partial Class Form8
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form8"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Noticias"
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
