@@ -131,7 +131,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TrasBorrarLaUltimaFilaLaQueQuedaSeMarcaYSeModifica()
+    Public Sub TrasBorrarCadaFilaLaTablaSigueRespondiendo()
         NuevaBase()
         Sql("INSERT INTO Webs (Nombre_Cuenta, ID_Usuario, Fecha) VALUES ('banco', 'id-banco', ?), ('tienda', 'id-tienda', ?)", CStr(Now), CStr(Now))
         EnVentana(Sub()
