@@ -271,26 +271,31 @@ Partial Public Class Form1
     ''' they are unmarked while those rows still stand; and an empty grid that takes the focus
     ''' edits its row 0 unless its list takes no new rows, which these read-only lists don't.
     ''' </summary>
-    Private Sub enlaza(ByVal grid As DataGrid, ByVal origen As Object, ByVal tabla As String)
+    Friend Shared Sub enlaza(ByVal grid As DataGrid, ByVal origen As Object, ByVal tabla As String)
         If Not grid.DataSource Is Nothing Then
-            For fila As Integer = 0 To BindingContext(grid.DataSource, grid.DataMember).Count - 1
+            For fila As Integer = 0 To grid.BindingContext(grid.DataSource, grid.DataMember).Count - 1
                 If grid.IsSelected(fila) Then grid.UnSelect(fila)
             Next
         End If
-        CType(CType(BindingContext(origen, tabla), CurrencyManager).List, DataView).AllowNew = False
+        CType(CType(grid.BindingContext(origen, tabla), CurrencyManager).List, DataView).AllowNew = False
         grid.SetDataBinding(origen, tabla)
     End Sub
 
-    ''' <summary>
-    ''' Mono's DataGrid with no rows fails on most keys, moving to or editing a row that is not
-    ''' there: in an empty grid, a key that the menus and tabs leave alone does nothing.
-    ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        If MyBase.ProcessCmdKey(msg, keyData) Then Return True
-        Dim grid As Control = ActiveControl
+        Return MyBase.ProcessCmdKey(msg, keyData) OrElse tecla_en_lista(ActiveControl, keyData)
+    End Function
+
+    ''' <summary>
+    ''' Whether a key that the menus and tabs leave alone is kept from the grid that has the focus.
+    ''' Mono's DataGrid with no rows fails on most keys, moving to or editing a row that is not
+    ''' there, so an empty grid gets none; and Delete, which Mono's grid does not refuse when it is
+    ''' read-only, takes the marked rows out of its view.
+    ''' </summary>
+    Friend Shared Function tecla_en_lista(ByVal activo As Control, ByVal keyData As Keys) As Boolean
         ' A grid edits its current cell in a text box of its own, which then holds the focus.
-        If TypeOf grid Is DataGridTextBox Then grid = grid.Parent
-        Return TypeOf grid Is DataGrid AndAlso ReturnVisibleRows(grid) = 0
+        If TypeOf activo Is DataGridTextBox Then activo = activo.Parent
+        Dim grid As DataGrid = TryCast(activo, DataGrid)
+        Return Not grid Is Nothing AndAlso (grid.VisibleRowCount = 0 OrElse grid.ReadOnly AndAlso keyData = Keys.Delete)
     End Function
 
     Public Sub New()

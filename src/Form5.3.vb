@@ -364,7 +364,9 @@ Partial Public Class Form5
         Dim DNV As DataSet
         DNV = New DataSet
         adap_alias.Fill(DNV, "Alias")
-        Me.DataGrid11.SetDataBinding(DNV.DefaultViewManager, "Alias")
+        Form1.enlaza(Me.DataGrid11, DNV.DefaultViewManager, "Alias")
+        ' An empty list takes no focus: on leaving it, Mono's check box column reads its row 0, which is not there.
+        Me.DataGrid11.Enabled = DNV.Tables("Alias").Rows.Count > 0
         DNV.Tables.Clear()
         DNV.Clear()
         conexión_alias.Close()
@@ -380,7 +382,7 @@ Partial Public Class Form5
         Dim DNV As DataSet
         DNV = New DataSet
         adap_remites.Fill(DNV, "Remites")
-        Me.DataGrid2.SetDataBinding(DNV.DefaultViewManager, "Remites")
+        Form1.enlaza(Me.DataGrid2, DNV.DefaultViewManager, "Remites")
         DNV.Tables.Clear()
         DNV.Clear()
         conexión_correoe.Close()

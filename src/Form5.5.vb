@@ -132,6 +132,11 @@ Partial Public Class Form5
         Me.Close()
     End Sub
 
+    'Las listas de alias y de remitentes reciben las teclas como las de la ventana principal.
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Return MyBase.ProcessCmdKey(msg, keyData) OrElse Form1.tecla_en_lista(ActiveControl, keyData)
+    End Function
+
     'Al mostrar la página de los alias o la de los remitentes, su fila actual queda seleccionada.
     Private Sub TabControl2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl2.SelectedIndexChanged
         Dim evento_raton As System.Windows.Forms.MouseEventArgs

@@ -4,28 +4,6 @@ Imports AgendaSecreta
 
 Public Class Form1Tests
 
-    ''' <summary>A mouse button let go on the grid, or a double click, as the user makes them.</summary>
-    Private Shared Sub Raton(ByVal grid As DataGrid, ByVal evento As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(evento, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
-    End Sub
-
-    ''' <summary>A click at that point of the grid, as Mono gets it: the grid takes the focus, then the button goes down and up.</summary>
-    Private Shared Sub Clic(ByVal grid As DataGrid, Optional ByVal x As Integer = 100, Optional ByVal y As Integer = 40)
-        Dim boton As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
-        grid.Select()
-        Raton(grid, "OnMouseDown", boton)
-        Raton(grid, "OnMouseUp", boton)
-    End Sub
-
-    ''' <summary>A key pressed where the focus is, handed on as Mono's message loop does: first to be preprocessed, then to the control.</summary>
-    Private Shared Sub Tecla(ByVal f As Form, ByVal tecla As Keys)
-        Dim activo As Control = f.ActiveControl
-        Dim mensaje As Message = Message.Create(activo.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)
-        If activo.PreProcessControlMessage(mensaje) <> PreProcessControlState.MessageProcessed Then
-            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(activo, {mensaje})
-        End If
-    End Sub
-
     ''' <summary>One row in each of the seven tables, each field telling its table and column.</summary>
     Private Shared Sub UnaFilaEnCadaTabla()
         Dim hoy As String = CStr(Now)
@@ -145,6 +123,8 @@ Public Class Form1Tests
                       Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
                       Clic(f.DataGrid1)
                       Assert.True(f.DataGrid1.IsSelected(0))
+                      Tecla(f, Keys.Delete)
+                      Assert.Equal({"banco"}, Nombres(f, f.DataGrid1))
                       f.Button4.PerformClick()
                       Assert.Equal("id-banco", Clipboard.GetText())
                       Dim abierta As String = Nothing

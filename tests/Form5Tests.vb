@@ -182,7 +182,7 @@ Public Class Form5Tests
     <Fact>
     Public Sub AliasSeModificanBorranYAgreganDesdeLaCuenta()
         Cuenta()
-        Sql("INSERT INTO Alias (alias, Id_correoe, en_uso, Fecha, Descripción) VALUES ('viejo@casa.es', 1, 1, ?, 'para listas')", CStr(New Date(2021, 2, 3)))
+        Sql("INSERT INTO Alias (alias, Id_correoe, en_uso, Fecha, Descripción) VALUES ('viejo@casa.es', 1, 1, ?, 'para listas'), ('segundo@casa.es', 1, 1, ?, 'para webs')", CStr(New Date(2021, 2, 3)), CStr(New Date(2021, 2, 3)))
         EnVentana(Sub()
                       Dim v As AgendaSecreta.Form1 = Principal()
                       Dim g = New Guion().Paso(Sub(f)
@@ -205,6 +205,18 @@ Public Class Form5Tests
                                                    Assert.Equal("para foros", Control(f, "TextBox22").Text)
                                                    Dim m = Filas("SELECT * FROM Alias")(0)
                                                    Assert.Equal({False, "ya no"}, {CBool(m("en_uso")), m("Notas")})
+                                                   ' The second alias, clicked and deleted; then a click on the one left.
+                                                   Dim lista As DataGrid = Control(f, "DataGrid11")
+                                                   Clic(lista, 100, lista.GetCellBounds(1, 1).Y + 5)
+                                                   Assert.Equal("para webs", Control(f, "TextBox22").Text)
+                                                   Tecla(f, Keys.Delete)
+                                                   Assert.Equal(2, lista.BindingContext(lista.DataSource, lista.DataMember).Count)
+                                                   Pulsar(f, "Button8")
+                                               End Sub).Mensaje(DialogResult.Yes).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Dim lista As DataGrid = Control(f, "DataGrid11")
+                                                   Clic(lista, 100, lista.GetCellBounds(0, 1).Y + 5)
+                                                   Assert.Equal("para foros", Control(f, "TextBox22").Text)
                                                    Pulsar(f, "Button8")
                                                End Sub).Mensaje(DialogResult.Yes) _
                                          .Paso(Sub(f)
@@ -226,7 +238,7 @@ Public Class Form5Tests
                                                End Sub).Iniciar()
                       Registro(v, 3, "m")
                       g.Verificar()
-                      Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Assert.Equal({"¿Desea eliminar este Registro?", "No existen alias", "¿Desea eliminar este Registro?"}, g.Mensajes)
                       Dim a = Filas("SELECT * FROM Alias")
                       Assert.Equal(1, a.Count)
                       Assert.Equal({"otro@casa.es", 1L, True}, {a(0)("alias"), a(0)("Id_correoe"), CBool(a(0)("en_uso"))})
@@ -236,9 +248,18 @@ Public Class Form5Tests
     <Fact>
     Public Sub RemitentesSeAgreganModificanMuestranYBorranDesdeLaCuenta()
         Cuenta()
+        Sql("INSERT INTO Remites (Id_correoe, Principal, Nombre_Usuario, email, Descripción) VALUES (1, 0, 'Luis', 'luis@casa.es', 'el de Luis')")
         EnVentana(Sub()
                       Dim v As AgendaSecreta.Form1 = Principal()
-                      Dim g = New Guion().Paso(Sub(f) PulsarEn(f, "Button18")) _
+                      Dim g = New Guion().Paso(Sub(f)
+                                                   ' The account has no alias: keys on its page, which the user tabs through, pass its empty list by.
+                                                   Ver(f, "DataGrid11")
+                                                   For Each k As Keys In {Keys.Tab, Keys.Tab, Keys.Escape, Keys.Down, Keys.Up, Keys.Tab}
+                                                       Tecla(f, k)
+                                                   Next
+                                                   Assert.True(Control(f, "PictureBox11").Visible)
+                                                   PulsarEn(f, "Button18")
+                                               End Sub) _
                                          .Paso(Sub(f)
                                                    Assert.Equal("Nueva identidad de Remitente", f.Text)
                                                    Assert.False(Control(f, "Button10").Enabled)
@@ -254,6 +275,8 @@ Public Class Form5Tests
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f)
+                                                   Dim lista As DataGrid = Control(f, "DataGrid2")
+                                                   Clic(lista, 100, lista.GetCellBounds(1, 1).Y + 5)
                                                    Assert.Equal("la de Ana", Control(f, "TextBox28").Text)
                                                    Dim n = Filas("SELECT * FROM Remites WHERE Nombre_Usuario = 'Ana'")(0)
                                                    Assert.Equal({1L, "ana@casa.es", "Un saludo", "Desconocido", True, False},
@@ -270,7 +293,7 @@ Public Class Form5Tests
                                                    Pulsar(f, "Button2")
                                                End Sub) _
                                          .Paso(Sub(f)
-                                                   Dim n = Filas("SELECT * FROM Remites WHERE Principal = 0")(0)
+                                                   Dim n = Filas("SELECT * FROM Remites WHERE Principal = 0")(1)
                                                    Assert.Equal({"Ana María", "Oficina", "Un saludo"}, {n("Nombre_Usuario"), n("Organización"), n("Firma")})
                                                    Pulsar(f, "Button12")
                                                End Sub) _
@@ -284,15 +307,18 @@ Public Class Form5Tests
                                                    Assert.False(Control(f, "Label24").Visible)
                                                    Pulsar(f, "Button2")
                                                End Sub) _
-                                         .Paso(Sub(f) Pulsar(f, "Button16")).Mensaje(DialogResult.Yes) _
-                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                                         .Paso(Sub(f) Pulsar(f, "Button16")).Mensaje(DialogResult.Yes).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Dim lista As DataGrid = Control(f, "DataGrid2")
+                                                   Clic(lista, 100, lista.GetCellBounds(0, 1).Y + 5)
+                                                   Assert.Equal("el de Luis", Control(f, "TextBox28").Text)
+                                                   Pulsar(f, "Button4")
+                                               End Sub).Iniciar()
                       Registro(v, 3, "m")
                       g.Verificar()
-                      Assert.Equal({"¿Desea eliminar este Registro?"}, g.Mensajes)
+                      Assert.Equal({"¿Desea eliminar este Registro?", "No existen Remitentes."}, g.Mensajes)
                       Assert.Empty(g.Sobrantes)
-                      Dim r = Filas("SELECT * FROM Remites")
-                      Assert.Equal(1, r.Count)
-                      Assert.True(CBool(r(0)("Principal")))
+                      Assert.Equal({"Yo", "Luis"}, From r As DataRow In Filas("SELECT * FROM Remites") Select r("Nombre_Usuario"))
                   End Sub)
     End Sub
     <Fact>

@@ -100,6 +100,28 @@ Friend Module Prueba
         Return lista
     End Function
 
+    ''' <summary>A mouse button let go on the grid, or a double click, as the user makes them.</summary>
+    Friend Sub Raton(ByVal grid As DataGrid, ByVal evento As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(evento, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
+    End Sub
+
+    ''' <summary>A click at that point of the grid, as Mono gets it: the grid takes the focus, then the button goes down and up.</summary>
+    Friend Sub Clic(ByVal grid As DataGrid, Optional ByVal x As Integer = 100, Optional ByVal y As Integer = 40)
+        Dim boton As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        grid.Select()
+        Raton(grid, "OnMouseDown", boton)
+        Raton(grid, "OnMouseUp", boton)
+    End Sub
+
+    ''' <summary>A key pressed where the focus is, handed on as Mono's message loop does: first to be preprocessed, then to the control.</summary>
+    Friend Sub Tecla(ByVal f As Form, ByVal tecla As Keys)
+        Dim activo As Control = f.ActiveControl
+        Dim mensaje As Message = Message.Create(activo.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)
+        If activo.PreProcessControlMessage(mensaje) <> PreProcessControlState.MessageProcessed Then
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(activo, {mensaje})
+        End If
+    End Sub
+
     ''' <summary>The control of that name anywhere on the form.</summary>
     Friend Function Control(ByVal f As Form, ByVal nombre As String) As Control
         Dim hallados() As Control = f.Controls.Find(nombre, True)
