@@ -1265,7 +1265,7 @@ Partial Public Class Form1
         Me.DataGridBoolColumn1.MappingName = "Anonimo"
         Me.DataGridBoolColumn1.NullValue = "No"
         Me.DataGridBoolColumn1.ReadOnly = True
-        Me.DataGridBoolColumn1.TrueValue = "Sí"
+        Me.DataGridBoolColumn1.TrueValue = True
         Me.DataGridBoolColumn1.Width = 50
         '
         'DataGridTextBoxColumn24

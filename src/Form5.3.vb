@@ -170,11 +170,13 @@ Partial Public Class Form5
                                     Try
                                         ' Fill only carries the INSERT, which returns no rows. Any
                                         ' failure is reported as a duplicate account name, and the
-                                        ' failed statement is left on the clipboard.
+                                        ' failed statement is left on the clipboard. Nothing more is
+                                        ' saved, and the account can be saved again under another name.
                                         adap_correoe.Fill(DNV, "correoe")
                                     Catch
                                         Clipboard.SetDataObject(consulta_correoe)
                                         MsgBox("_El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e.", MsgBoxStyle.Critical)
+                                        Exit Sub
                                     End Try
                                     DNV.Tables.Clear()
                                     DNV.Clear()

@@ -420,8 +420,12 @@ Public Class Form5Tests
                                          .Paso(Sub(f)
                                                    Marcar(f, "RadioButton5")
                                                    Pulsar(f, "Button3")
-                                               End Sub).Mensaje().Mensaje() _
-                                         .Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
+                                               End Sub).Mensaje() _
+                                         .Paso(Sub(f)
+                                                   Escribir(f, "TextBox18", "oficina")
+                                                   Pulsar(f, "Button3")
+                                                   Pulsar(f, "Button4")
+                                               End Sub).Iniciar()
                       Registro(v, 3, "a")
                       g.Verificar()
                       Assert.Equal({"Algún campo con solapa roja está vacío.",
@@ -431,10 +435,9 @@ Public Class Form5Tests
                                     "El campo puerto del servidor Saliente está vacío o no es un número.",
                                     "Los campos nombre y contraseña del servidor saliente están vacíos.",
                                     "Los campos nombre y contraseña del servidor saliente están vacíos.",
-                                    "_El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e.",
-                                    "El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e."}, g.Mensajes)
-                      Assert.Equal(1, Filas("SELECT * FROM correoe").Count)
-                      Assert.Equal(1, Filas("SELECT * FROM Remites").Count)
+                                    "_El nombre de esta cuenta de Correo ya está registrado. Consulta la tabla Correo-e."}, g.Mensajes)
+                      ' After the name already taken, another name saves the account and its sender.
+                      Assert.Equal({1L, 2L}, From r As DataRow In Filas("SELECT * FROM Remites") Select r("Id_correoe"))
                   End Sub)
     End Sub
 End Class
