@@ -7,7 +7,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Web accounts grid: records the current row in f1 and enables copy buttons 4, 5 and 6 for it.
+    ''' Web accounts grid: records the current row in fila_webs and enables copy buttons 4, 5 and 6
+    ''' for it.
     ''' </summary>
     Private Sub DataGrid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGrid1.MouseUp
         ' With no rows there is nothing to select. Exiting here skips Select and leaves the
@@ -21,7 +22,7 @@ Partial Public Class Form1
         ' read.
         DataGrid1.Select(DataGrid1.CurrentRowIndex)
 
-        f1 = DataGrid1.CurrentRowIndex
+        fila_webs = DataGrid1.CurrentRowIndex
 
         ' CurrentRowIndex is -1 when the grid has no current row, and then the copy buttons are
         ' disabled instead.
@@ -54,7 +55,7 @@ Partial Public Class Form1
 
         DataGrid2.Select(DataGrid2.CurrentRowIndex)
 
-        f2 = DataGrid2.CurrentRowIndex
+        fila_chats = DataGrid2.CurrentRowIndex
 
         If DataGrid2.CurrentRowIndex > -1 Then
             Button9.Enabled = True
@@ -78,7 +79,7 @@ Partial Public Class Form1
 
         DataGrid3.Select(DataGrid3.CurrentRowIndex)
 
-        f3 = DataGrid3.CurrentRowIndex
+        fila_correo = DataGrid3.CurrentRowIndex
 
         If DataGrid3.CurrentRowIndex > -1 Then
             Button12.Enabled = True
@@ -101,7 +102,7 @@ Partial Public Class Form1
 
         DataGrid4.Select(DataGrid4.CurrentRowIndex)
 
-        f4 = DataGrid4.CurrentRowIndex
+        fila_programas = DataGrid4.CurrentRowIndex
 
         If DataGrid4.CurrentRowIndex > -1 Then
             Button18.Enabled = True
@@ -124,7 +125,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        f5 = DataGrid5.CurrentRowIndex
+        fila_listas = DataGrid5.CurrentRowIndex
         DataGrid5.Select(DataGrid5.CurrentRowIndex)
 
         If DataGrid5.CurrentRowIndex > -1 Then
@@ -147,7 +148,7 @@ Partial Public Class Form1
 
         DataGrid7.Select(DataGrid7.CurrentRowIndex)
 
-        f7 = DataGrid7.CurrentRowIndex
+        fila_ftp = DataGrid7.CurrentRowIndex
         If DataGrid7.CurrentRowIndex > -1 Then
             Button20.Enabled = True
             Button21.Enabled = True
@@ -168,14 +169,14 @@ Partial Public Class Form1
 
         DataGrid6.Select(DataGrid6.CurrentRowIndex)
 
-        f6 = DataGrid6.CurrentRowIndex
+        fila_noticias = DataGrid6.CurrentRowIndex
 
         If DataGrid6.CurrentRowIndex > -1 Then
             Button2.Enabled = True
             Button1.Enabled = True
-            ' The news grid is DataGrid6 and its row goes to f6, but its list number is 8, which
-            ' matches CopiaDatos(8, ...) in Button1 and Button2. Keep 6 and 8 apart when adding
-            ' code for this list.
+            ' The news grid is DataGrid6 and its row goes to fila_noticias, but its list number is
+            ' 8, which matches CopiaDatos(8, ...) in Button1 and Button2. Keep 6 and 8 apart when
+            ' adding code for this list.
             DesComNot(8)
         Else
             Button2.Enabled = False

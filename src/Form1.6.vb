@@ -14,8 +14,8 @@ Partial Public Class Form1
         ' folder.
         Dim cone As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
         Dim cmd As OleDbCommand
-        Dim valor As String
-        Dim valor2 As String
+        Dim columna As String
+        Dim nombre_elegido As String
         Dim tablacampo As String
         Dim reader As OleDbDataReader
 
@@ -29,20 +29,20 @@ Partial Public Class Form1
                 ' Column 0 of the grid's current row holds the account name. That name is the key
                 ' used to find the row to copy from, so the grids must keep the name as their
                 ' first column.
-                valor2 = DataGrid1.Item(DataGrid1.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid1.Item(DataGrid1.CurrentRowIndex, 0)
                 tablacampo = "Nombre_Cuenta"
                 ' boton numbering is shared across tables: 1 is user, 2 is password and 3 is
                 ' answer. Values a table lacks fall to Case Else, and no command is built.
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,ID_Usuario FROM Webs", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,Contraseña FROM Webs", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     Case 3 'Referente a boton Respuesta
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,Respuesta FROM Webs", cone)
-                        valor = "Respuesta"
+                        columna = "Respuesta"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -51,20 +51,20 @@ Partial Public Class Form1
 
 #Region "CHAT"
             Case 2
-                valor2 = DataGrid2.Item(DataGrid2.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid2.Item(DataGrid2.CurrentRowIndex, 0)
                 tablacampo = "Nombre_Chat"
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_Chat,ID_Usuario FROM CHAT", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_Chat,Contraseña FROM CHAT", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     ' The chat table has no answer column. Alias uses its own code, 4, so that
                     ' code 3 keeps meaning answer everywhere it exists.
                     Case 4
                         cmd = New OleDbCommand("SELECT Nombre_Chat,Alias FROM CHAT", cone)
-                        valor = "Alias"
+                        columna = "Alias"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -73,18 +73,18 @@ Partial Public Class Form1
 
 #Region "CORREO"
             Case 3
-                valor2 = DataGrid3.Item(DataGrid3.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid3.Item(DataGrid3.CurrentRowIndex, 0)
                 tablacampo = "Nombre_Cuenta"
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,ID_Usuario FROM correoe", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,Contraseña FROM correoe", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     Case 3 'Referente a boton Respuesta
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,Respuesta FROM correoe", cone)
-                        valor = "Respuesta"
+                        columna = "Respuesta"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -93,7 +93,7 @@ Partial Public Class Form1
 
 #Region "PROGRAMAS"
             Case 4
-                valor2 = DataGrid4.Item(DataGrid4.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid4.Item(DataGrid4.CurrentRowIndex, 0)
                 ' The query spells the column Nombre_programa, while the key says Nombre_Programa.
                 ' The lookup by name still finds it because the data reader falls back to a
                 ' case-insensitive match.
@@ -103,16 +103,16 @@ Partial Public Class Form1
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_programa,ID_Usuario FROM Programas", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 5 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_programa,Contraseña_registro FROM Programas", cone)
-                        valor = "Contraseña_registro"
+                        columna = "Contraseña_registro"
                     Case 6
                         cmd = New OleDbCommand("SELECT Nombre_programa,Contraseña_opciones FROM Programas", cone)
-                        valor = "Contraseña_opciones"
+                        columna = "Contraseña_opciones"
                     Case 7
                         cmd = New OleDbCommand("SELECT Nombre_programa, Contraseña_entrada FROM Programas", cone)
-                        valor = "Contraseña_entrada"
+                        columna = "Contraseña_entrada"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -121,18 +121,18 @@ Partial Public Class Form1
 
 #Region "LISTAS"
             Case 5
-                valor2 = DataGrid5.Item(DataGrid5.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid5.Item(DataGrid5.CurrentRowIndex, 0)
                 tablacampo = "Nombre_elista"
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_elista,ID_Usuario FROM listas", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_elista,Contraseña FROM listas", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     Case 3 'Referente a boton Respuesta
                         cmd = New OleDbCommand("SELECT Nombre_elista,Respuesta FROM listas", cone)
-                        valor = "Respuesta"
+                        columna = "Respuesta"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -142,15 +142,15 @@ Partial Public Class Form1
 
 #Region "FTP"
             Case 7
-                valor2 = DataGrid7.Item(DataGrid7.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid7.Item(DataGrid7.CurrentRowIndex, 0)
                 tablacampo = "Nombre_Cuenta"
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,ID_Usuario FROM FTP", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_Cuenta,Contraseña FROM FTP", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -161,15 +161,15 @@ Partial Public Class Form1
             Case 8
                 ' tabla 8 (News) reads DataGrid6, while tabla 7 (FTP) reads DataGrid7. The tab
                 ' codes and the grid numbers do not line up one to one.
-                valor2 = DataGrid6.Item(DataGrid6.CurrentRowIndex, 0)
+                nombre_elegido = DataGrid6.Item(DataGrid6.CurrentRowIndex, 0)
                 tablacampo = "Nombre_cuenta"
                 Select Case boton
                     Case 1 'Referente a boton Usuario
                         cmd = New OleDbCommand("SELECT Nombre_cuenta, ID_Usuario FROM Noticias", cone)
-                        valor = "ID_Usuario"
+                        columna = "ID_Usuario"
                     Case 2 'Referente a boton contraseña
                         cmd = New OleDbCommand("SELECT Nombre_cuenta, Contraseña FROM Noticias", cone)
-                        valor = "Contraseña"
+                        columna = "Contraseña"
                     Case Else
                         reader.Close()
                         cone.Close()
@@ -191,11 +191,11 @@ Partial Public Class Form1
             ' Every row is checked. If several rows share the name, each match overwrites the
             ' clipboard, so the last one read wins. With no match, the clipboard keeps what it
             ' had.
-            If (reader.Item(tablacampo) = valor2) Then
+            If (reader.Item(tablacampo) = nombre_elegido) Then
                 ' Convert.ToString turns a DBNull column into an empty string, so an empty field
                 ' puts "" on the clipboard. Passing False means the copied text is not kept after
                 ' the application exits.
-                Clipboard.SetDataObject(Convert.ToString(reader.Item(valor)), False)
+                Clipboard.SetDataObject(Convert.ToString(reader.Item(columna)), False)
 
             End If
         Loop
@@ -317,7 +317,7 @@ Partial Public Class Form1
                 Loop
 #End Region
 
-#Region "FPT"
+#Region "FTP"
             Case 7
                 valor = DataGrid7.Item(DataGrid7.CurrentRowIndex, 0)
                 cmd = New OleDbCommand("SELECT Nombre_Cuenta,Comentarios,Descripción,Notas FROM FTP", con)
@@ -383,10 +383,9 @@ Partial Public Class Form1
         Dim ds5 As DataSet
         Dim dat7 As OleDbDataAdapter
         Dim ds7 As DataSet
-        Dim dato As String = tabla
 
         ' Programs and chat have no branch here, so their grids are not reloaded by this method.
-        Select Case dato
+        Select Case tabla
 #Region "WEB"
             Case "webs"
                 'deshabilita botones de WEB
@@ -685,20 +684,17 @@ Partial Public Class Form1
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
 
 
-        Dim dato As String = "a"
-        menuRegistro(dato)
+        menuRegistro("a")
 
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        Dim dato As String = "m"
-        menuRegistro(dato)
+        menuRegistro("m")
 
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim dato As String = "p"
-        menuRegistro(dato)
+        menuRegistro("p")
     End Sub
 
     Private Sub menuitem12_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click

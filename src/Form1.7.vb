@@ -19,24 +19,24 @@ Partial Public Class Form1
 
     Private Sub menuitem14_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
 
-        Dim intMyLastSlashPos As Integer
+        Dim pos_ejecutable As Integer
         ' Declared as Object so the Internet Explorer COM properties are resolved late at run
         ' time; CreateObject fails if that COM class is not registered on the machine.
         Dim objIE As Object
-        Dim webdirectory As String
+        Dim ruta_manual As String
 
 
-        webdirectory = Application.ExecutablePath
+        ruta_manual = Application.ExecutablePath
 
         ' The executable must keep the exact name AgendaSecreta.exe, matched case-sensitively;
         ' otherwise LastIndexOf returns -1 and the Remove call below throws instead of building
         ' the manual path.
-        intMyLastSlashPos = webdirectory.LastIndexOf("AgendaSecreta.exe")
+        pos_ejecutable = ruta_manual.LastIndexOf("AgendaSecreta.exe")
         ' 17 is the length of "AgendaSecreta.exe", so only the file name is cut off and the folder
         ' with its trailing slash stays. For example "C:\Agenda\AgendaSecreta.exe" becomes
         ' "C:\Agenda\", and then "C:\Agenda\index.html".
-        webdirectory = webdirectory.Remove(intMyLastSlashPos, 17)
-        webdirectory = webdirectory + "index.html"
+        ruta_manual = ruta_manual.Remove(pos_ejecutable, 17)
+        ruta_manual = ruta_manual + "index.html"
 
         ' Creamos el Objeto InternetExplorer
         objIE = CreateObject("InternetExplorer.Application")
@@ -49,7 +49,7 @@ Partial Public Class Form1
             .StatusBar = False
             .AddressBar = False
             .ToolBar = True
-            .Navigate(webdirectory)
+            .Navigate(ruta_manual)
             ' Visible is set after Navigate, so the window opens already showing the manual with
             ' its status and address bars hidden.
             .Visible = True
@@ -71,15 +71,15 @@ Partial Public Class Form1
         Dim indice As String
         indice = Convert.ToString(TabControl1.SelectedIndex)
         ' The tab index picks the grid, the edit form, the reload routine and the saved row field:
-        ' 0 DataGrid1/Form2/f1, 1 DataGrid2/Form4/f2, 2 DataGrid5/Form3/f5, 3 DataGrid3/Form5/f3,
-        ' 4 DataGrid7/Form7/f7, 5 DataGrid6/Form8/f6, 6 DataGrid4/Form6/f4. A new tab needs its
-        ' own Case, or Case Else silently does nothing.
+        ' 0 DataGrid1/Form2/fila_webs, 1 DataGrid2/Form4/fila_chats, 2 DataGrid5/Form3/fila_listas,
+        ' 3 DataGrid3/Form5/fila_correo, 4 DataGrid7/Form7/fila_ftp, 5 DataGrid6/Form8/fila_noticias,
+        ' 6 DataGrid4/Form6/fila_programas. A new tab needs its own Case, or Case Else silently does
+        ' nothing.
         Select Case indice
             Case 0
-                ' This local f2 hides the field f2 only inside this Case; the saved row for this
-                ' grid is the field f1. The form is held as Object, so the call to its Form2(key,
-                ' modo) method is bound at run time and needs Option Strict Off.
-                Dim f2 As Object = New Form2
+                ' The form is held as Object, so the call to its Form2(key, modo) method is bound
+                ' at run time and needs Option Strict Off.
+                Dim frm2 As Object = New Form2
                 If modo <> "a" Then
                     ' Column 0 of the current row is taken as the record key. Every mode except
                     ' "a" needs a current row; the buttons and menu items are disabled when the
@@ -88,7 +88,7 @@ Partial Public Class Form1
                 Else
                     key = 0
                 End If
-                f2.Form2(key, modo)
+                frm2.Form2(key, modo)
                 ' Mode "p" only views the entry, so the grid is not reloaded. Modes "a", "m" and
                 ' "b" change the database, so the grid is refilled from it.
                 If modo <> "p" Then
@@ -97,18 +97,19 @@ Partial Public Class Form1
                     ' the grid has been refilled.
                     objConexion.Close()
                     If modo = "m" Then
-                        ' The reload rebinds the grid, so the row saved in f1 is selected again.
+                        ' The reload rebinds the grid, so the row saved in fila_webs is selected
+                        ' again.
                         ' The MouseUp handler is then called directly to recompute the menu state;
                         ' it gets a string as sender and Nothing as event arguments, so it must
                         ' not rely on either.
-                        DataGrid1.CurrentRowIndex() = f1
-                        DataGrid1.Select(f1)
+                        DataGrid1.CurrentRowIndex() = fila_webs
+                        DataGrid1.Select(fila_webs)
                         DataGrid1_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
                         ' After a delete the reload makes the first row current again, and the field
                         ' follows it; the visible row count decides below whether anything is left
                         ' to change, view or delete.
-                        f1 = DataGrid1.CurrentRowIndex
+                        fila_webs = DataGrid1.CurrentRowIndex
                         ' With no rows left, this grid's buttons and the three context menu items
                         ' are turned off. The else branch turns only the buttons back on; the menu
                         ' items follow the tab's Paint handler.
@@ -144,11 +145,11 @@ Partial Public Class Form1
                     carga_listas(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid5.CurrentRowIndex() = f5
-                        DataGrid5.Select(f5)
+                        DataGrid5.CurrentRowIndex() = fila_listas
+                        DataGrid5.Select(fila_listas)
                         DataGrid5_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f5 = DataGrid5.CurrentRowIndex
+                        fila_listas = DataGrid5.CurrentRowIndex
                         If DataGrid5.VisibleRowCount < 1 Then
                             Me.Button15.ForeColor = System.Drawing.Color.Blue
                             Me.Button15.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -170,24 +171,22 @@ Partial Public Class Form1
                     End If
                 End If
             Case 1
-                ' This local f5 hides the field f5 only inside this Case; this grid's saved row is
-                ' the field f2.
-                Dim f5 As Object = New Form4
+                Dim frm4 As Object = New Form4
                 If modo <> "a" Then
                     key = Convert.ToString(DataGrid2.Item(DataGrid2.CurrentRowIndex, 0))
                 Else
                     key = 0
                 End If
-                f5.Form4(key, modo)
+                frm4.Form4(key, modo)
                 If modo <> "p" Then
                     carga_chats(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid2.CurrentRowIndex() = f2
-                        DataGrid2.Select(f2)
+                        DataGrid2.CurrentRowIndex() = fila_chats
+                        DataGrid2.Select(fila_chats)
                         DataGrid2_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f2 = DataGrid2.CurrentRowIndex
+                        fila_chats = DataGrid2.CurrentRowIndex
                         If DataGrid2.VisibleRowCount < 1 Then
                             Me.Button9.ForeColor = System.Drawing.Color.Blue
                             Me.Button9.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -209,24 +208,22 @@ Partial Public Class Form1
                     End If
                 End If
             Case 3
-                ' This local f6 hides the field f6 only inside this Case; this grid's saved row is
-                ' the field f3.
-                Dim f6 As Object = New Form5
+                Dim frm5 As Object = New Form5
                 If modo <> "a" Then
                     key = Convert.ToString(DataGrid3.Item(DataGrid3.CurrentRowIndex, 0))
                 Else
                     key = 0
                 End If
-                f6.Form5(key, modo)
+                frm5.Form5(key, modo)
                 If modo <> "p" Then
                     carga_correo(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid3.CurrentRowIndex() = f3
-                        DataGrid3.Select(f3)
+                        DataGrid3.CurrentRowIndex() = fila_correo
+                        DataGrid3.Select(fila_correo)
                         DataGrid3_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f3 = DataGrid3.CurrentRowIndex
+                        fila_correo = DataGrid3.CurrentRowIndex
                         If DataGrid3.VisibleRowCount < 1 Then
                             Me.Button12.ForeColor = System.Drawing.Color.Blue
                             Me.Button12.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -253,19 +250,17 @@ Partial Public Class Form1
                 Else
                     key = 0
                 End If
-                ' This local f7 hides the field f7 only inside this Case; this grid's saved row is
-                ' the field f4.
-                Dim f7 As Object = New Form6
-                f7.Form6(key, modo)
+                Dim frm6 As Object = New Form6
+                frm6.Form6(key, modo)
                 If modo <> "p" Then
                     carga_programas(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid4.CurrentRowIndex() = f4
-                        DataGrid4.Select(f4)
+                        DataGrid4.CurrentRowIndex() = fila_programas
+                        DataGrid4.Select(fila_programas)
                         DataGrid4_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f4 = DataGrid4.CurrentRowIndex
+                        fila_programas = DataGrid4.CurrentRowIndex
                         If DataGrid4.VisibleRowCount < 1 Then
                             Me.Button3.ForeColor = System.Drawing.Color.Blue
                             Me.Button3.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -302,11 +297,11 @@ Partial Public Class Form1
                     carga_ftp(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid7.CurrentRowIndex() = f7
-                        DataGrid7.Select(f7)
+                        DataGrid7.CurrentRowIndex() = fila_ftp
+                        DataGrid7.Select(fila_ftp)
                         DataGrid7_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f7 = DataGrid7.CurrentRowIndex
+                        fila_ftp = DataGrid7.CurrentRowIndex
                         If DataGrid7.VisibleRowCount < 1 Then
                             Me.Button20.ForeColor = System.Drawing.Color.Blue
                             Me.Button20.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -324,22 +319,22 @@ Partial Public Class Form1
                     End If
                 End If
             Case 5
-                Dim f9 As Object = New Form8
+                Dim frm8 As Object = New Form8
                 If modo <> "a" Then
                     key = Convert.ToString(DataGrid6.Item(DataGrid6.CurrentRowIndex, 0))
                 Else
                     key = 0
                 End If
-                f9.Form8(key, modo)
+                frm8.Form8(key, modo)
                 If modo <> "p" Then
                     carga_noticias(objConexion)
                     objConexion.Close()
                     If modo = "m" Then
-                        DataGrid6.CurrentRowIndex() = f6
-                        DataGrid6.Select(f6)
+                        DataGrid6.CurrentRowIndex() = fila_noticias
+                        DataGrid6.Select(fila_noticias)
                         DataGrid6_MouseUp("System.Windows.Forms.DataGrid", Nothing)
                     ElseIf modo = "b" Then
-                        f6 = DataGrid6.CurrentRowIndex
+                        fila_noticias = DataGrid6.CurrentRowIndex
                         If DataGrid6.VisibleRowCount < 1 Then
                             Me.Button2.ForeColor = System.Drawing.Color.Blue
                             Me.Button2.Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -366,9 +361,9 @@ Partial Public Class Form1
 
     'rutina que fija las opciones de pegar, mandar e imprimir mediante 
     'los menús flotante 
-    Private Sub pinta_item(ByVal a As Boolean)
+    Private Sub pinta_item(ByVal activar As Boolean)
         ' MenuItem3, MenuItem4 and MenuItem11 are always switched on or off together.
-        Select Case a
+        Select Case activar
             Case True
                 Me.MenuItem3.Enabled = True
                 Me.MenuItem4.Enabled = True
@@ -491,9 +486,7 @@ Partial Public Class Form1
     ''' MenuItem11 deletes the current entry of the selected tab.
     ''' </summary>
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim modo As String
-        modo = "b"
-        menuRegistro(modo)
+        menuRegistro("b")
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
@@ -506,44 +499,30 @@ Partial Public Class Form1
     ''' it was.
     ''' </summary>
     Private Sub DataGrid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid1.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid2.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid3.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid4.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid5.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid6_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid6.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 
     Private Sub DataGrid7_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid7.DoubleClick
-        Dim modo As String
-        modo = "p"
-        menuRegistro(modo)
+        menuRegistro("p")
     End Sub
 End Class

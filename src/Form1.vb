@@ -178,13 +178,13 @@ Partial Public Class Form1
     ''' Short holds -32768 to 32767. With Visual Basic's default integer checks, a result outside
     ''' that range raises OverflowException instead of wrapping.
     ''' </summary>
-    Private f1 As Short
-    Private f2 As Short
-    Private f3 As Short
-    Private f4 As Short
-    Private f5 As Short
-    Private f6 As Short
-    Private f7 As Short
+    Private fila_webs As Short
+    Private fila_chats As Short
+    Private fila_correo As Short
+    Private fila_programas As Short
+    Private fila_listas As Short
+    Private fila_noticias As Short
+    Private fila_ftp As Short
     ''' <summary>
     ''' This stays Nothing until something assigns it, so any member access before then throws
     ''' NullReferenceException.
