@@ -4,7 +4,7 @@ Public Class Form11
         InitializeComponent()
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the full path of the running executable, file name included.
         Label5.Text = Application.ExecutablePath
     End Sub

@@ -689,41 +689,36 @@ Public Class Form9
 
             If pasa = True Then
                 ' Update a la base de datos
-                Dim q, z, w, x, r, t, y, a, s, d, f, g, h, j, c As String
+                Dim apellidos, web, busca, cargo, departamento, direccion, notas, correo, fax, nombre_mostrar, formato, movil, nombre, cp, pais As String
                 Dim cnx As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
                 Dim da As OleDbDataAdapter
 
                 Dim ds As New DataSet
 
-                ' The one-letter names carry no meaning. Only their order in the Add calls below
-                ' ties each one to a column: h nombre, q apellidos, d mostrar, f Formato, a
-                ' correo, c2 trabajo, c6 hogar, s FAX, g movil, w busca, x cargo, r departamento,
-                ' c3 organización, t dirección, c4 población, c5 provincia, j CP, c país, z Web, y
-                ' Notas.
-                h = Convert.ToString(TextBox1.Text)
-                q = Convert.ToString(TextBox2.Text)
-                d = Convert.ToString(TextBox3.Text)
+                nombre = TextBox1.Text
+                apellidos = TextBox2.Text
+                nombre_mostrar = TextBox3.Text
 
-                f = Convert.ToString(ComboBox1.SelectedItem)
-                a = Convert.ToString(TextBox4.Text)
+                formato = Convert.ToString(ComboBox1.SelectedItem)
+                correo = TextBox4.Text
 
-                Dim c2, c3, c4, c5, c6 As String
-                c2 = Convert.ToString(TextBox5.Text)
-                c6 = Convert.ToString(TextBox6.Text)
-                s = Convert.ToString(TextBox7.Text)
-                g = Convert.ToString(TextBox9.Text)
-                w = Convert.ToString(TextBox8.Text)
-                x = Convert.ToString(TextBox10.Text)
-                r = Convert.ToString(TextBox11.Text)
-                c3 = Convert.ToString(TextBox12.Text)
-                t = Convert.ToString(TextBox13.Text)
+                Dim telf_trabajo, organizacion, poblacion, provincia, telf_hogar As String
+                telf_trabajo = TextBox5.Text
+                telf_hogar = TextBox6.Text
+                fax = TextBox7.Text
+                movil = TextBox9.Text
+                busca = TextBox8.Text
+                cargo = TextBox10.Text
+                departamento = TextBox11.Text
+                organizacion = TextBox12.Text
+                direccion = TextBox13.Text
 
-                c4 = Convert.ToString(TextBox14.Text)
-                c5 = Convert.ToString(TextBox15.Text)
-                j = Convert.ToString(TextBox16.Text)
-                c = Convert.ToString(TextBox17.Text)
-                z = Convert.ToString(TextBox18.Text)
-                y = Convert.ToString(TextBox19.Text)
+                poblacion = TextBox14.Text
+                provincia = TextBox15.Text
+                cp = TextBox16.Text
+                pais = TextBox17.Text
+                web = TextBox18.Text
+                notas = TextBox19.Text
 
                 If modo_2 = "a" Then
                 Else
@@ -746,26 +741,26 @@ Public Class Form9
                 ' itself and take no parameter. That is why 26 assignments need only 21
                 ' parameters.
                 da = New OleDbDataAdapter(directo, cnx)
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", h))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", q))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", d))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", f))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", a))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c2))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c6))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", s))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", g))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", w))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", x))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", r))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c3))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", t))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c4))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c5))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", j))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", c))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", z))
-                da.SelectCommand.Parameters.Add(New OleDbParameter("?", y))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", nombre))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", apellidos))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", nombre_mostrar))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", formato))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", correo))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", telf_trabajo))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", telf_hogar))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", fax))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", movil))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", busca))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", cargo))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", departamento))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", organizacion))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", direccion))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", poblacion))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", provincia))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", cp))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", pais))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", web))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("?", notas))
                 ' Fills the final '?', which is Id_correoe when boton is "10" and Id_remite when
                 ' it is "9". Val reads only the leading number: "42" gives 42, "42x" gives 42, and
                 ' "" gives 0.
@@ -1122,35 +1117,35 @@ Public Class Form9
         ' Uses the combo's position as a row of nuevo, so the work combo must keep the order of
         ' inicia_paises. With no selection, SelectedIndex is -1, which lies outside the bounds of
         ' nuevo.
-        Label27.Text = Convert.ToString(nuevo(ComboBox6.SelectedIndex, 1))
+        Label27.Text = nuevo(ComboBox6.SelectedIndex, 1)
         Label27.Visible = True
     End Sub
 
     Private Sub ComboBox2_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedValueChanged
         numero_combobox = 2
         ' Same index rule as ComboBox6; Label28 shows the home phone's prefix digits.
-        Label28.Text = Convert.ToString(nuevo(ComboBox2.SelectedIndex, 1))
+        Label28.Text = nuevo(ComboBox2.SelectedIndex, 1)
         Label28.Visible = True
     End Sub
 
     Private Sub ComboBox3_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedValueChanged
         numero_combobox = 3
         ' Same index rule; Label29 shows the FAX prefix digits.
-        Label29.Text = Convert.ToString(nuevo(ComboBox3.SelectedIndex, 1))
+        Label29.Text = nuevo(ComboBox3.SelectedIndex, 1)
         Label29.Visible = True
     End Sub
 
     Private Sub ComboBox4_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedValueChanged
         numero_combobox = 4
         ' Same index rule; Label30 shows the pager prefix digits.
-        Label30.Text = Convert.ToString(nuevo(ComboBox4.SelectedIndex, 1))
+        Label30.Text = nuevo(ComboBox4.SelectedIndex, 1)
         Label30.Visible = True
     End Sub
 
     Private Sub ComboBox5_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedValueChanged
         numero_combobox = 5
         ' Same index rule; Label31 shows the mobile prefix digits.
-        Label31.Text = Convert.ToString(nuevo(ComboBox5.SelectedIndex, 1))
+        Label31.Text = nuevo(ComboBox5.SelectedIndex, 1)
         Label31.Visible = True
     End Sub
     Private Sub ComboBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.Click
