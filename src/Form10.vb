@@ -139,14 +139,14 @@ Public Class Form10
     Private Sub button1_click(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Dim answer As String
-        answer = MsgBox("¿Desea eliminar este registro?", 4403)
+        answer = MsgBox("¿Desea eliminar este registro?", vbYesNoCancel + vbExclamation + vbDefaultButton2 + vbSystemModal)
 
         Dim myCommand As OleDb.OleDbCommand
         Dim myConnection As OleDb.OleDbConnection
         Dim myReader As OleDb.OleDbDataReader = Nothing
 
         'eliminar
-        If answer = "6" Then
+        If answer = vbYes Then
             myConnection = New OleDb.OleDbConnection _
             ("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
             myConnection.Open()
@@ -158,7 +158,7 @@ Public Class Form10
                 Button3.Text = "Cerrar"
                 Button2.Visible = False
             Catch
-                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", 16)
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
             End Try
 
             If Not myReader Is Nothing Then
@@ -179,12 +179,12 @@ Public Class Form10
         Dim ds As New DataSet
 
         If TextBox1.Text = "" Then
-            MsgBox("No has escrito ningún Alias.", 16)
+            MsgBox("No has escrito ningún Alias.", MsgBoxStyle.Critical)
 
         Else
 
             If TextBox1.Text = "" Then
-                MsgBox("Algún campos con solapa roja está vacío.", 16)
+                MsgBox("Algún campos con solapa roja está vacío.", MsgBoxStyle.Critical)
             Else
                 Dim r, fc, fd, ir, frt As String
                 r = Convert.ToString(TextBox1.Text)
@@ -234,9 +234,9 @@ Public Class Form10
                     ' In add mode, every failure is reported as an alias name that is already
                     ' registered.
                     If modo_2 = "a" Then
-                        MsgBox("El nombre de este Alias ya está registrado. Consulta la tabla Alias.", 16)
+                        MsgBox("El nombre de este Alias ya está registrado. Consulta la tabla Alias.", MsgBoxStyle.Critical)
                     Else
-                        MsgBox("No se puede actualizar este Alias. Comprueba que la tabla Alias no está siendo utilizada por otro programa, por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", 16)
+                        MsgBox("No se puede actualizar este Alias. Comprueba que la tabla Alias no está siendo utilizada por otro programa, por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
                     End If
 
                 Finally

@@ -152,7 +152,7 @@ Public Class Form12
         Dim DTS As New Data.DataSet
         ' The address is the only required field. Without it nothing is saved.
         If TextBox5.Text = "" Then
-            MsgBox("No has escrito ningún Dirección de Correo.", 16)
+            MsgBox("No has escrito ningún Dirección de Correo.", MsgBoxStyle.Critical)
         Else
             nombre = Convert.ToString(TextBox4.Text)
             correo_e = Convert.ToString(TextBox5.Text)
@@ -205,7 +205,7 @@ Public Class Form12
                 Me.Button1.Enabled = False
                 Me.Button2.Text = "Cerrar"
             Catch
-                MsgBox("No se puede dar de alta este registro. Comprueba que la Tabla 'Remite' no esté siendo usada por otro programa, por ejemplo ACCESS y que NO has escrito en algún campo el carácter comilla simple: (').", 16)
+                MsgBox("No se puede dar de alta este registro. Comprueba que la Tabla 'Remite' no esté siendo usada por otro programa, por ejemplo ACCESS y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
 
             Finally
 

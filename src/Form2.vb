@@ -150,7 +150,7 @@ Public Class Form2
         Dim stringSQL As String
 
         If TextBox4.Text = "" Or TextBox5.Text = "" Or ComboBox1.SelectedIndex < 0 Then
-            MsgBox("Algún campo con solapa roja está vacío.", 16)
+            MsgBox("Algún campo con solapa roja está vacío.", MsgBoxStyle.Critical)
         Else
             ' Los mismos valores en el mismo orden para las dos órdenes; el nombre de la cuenta, al final.
             If modo_2 = "a" Then
@@ -173,9 +173,9 @@ Public Class Form2
                 Button4.Text = "Cerrar"
             Catch
                 If modo_2 = "a" Then
-                    MsgBox("El nombre de esta cuenta Web ya está registrado. Consulta la tabla Webs.", 16)
+                    MsgBox("El nombre de esta cuenta Web ya está registrado. Consulta la tabla Webs.", MsgBoxStyle.Critical)
                 Else
-                    MsgBox("No se ha podido actualizar este registro. Comprueba que la tabla Webs no está siendo usada por otro programa, por ejemplo ACCESS.", 16)
+                    MsgBox("No se ha podido actualizar este registro. Comprueba que la tabla Webs no está siendo usada por otro programa, por ejemplo ACCESS.", MsgBoxStyle.Critical)
                 End If
             End Try
         End If
@@ -195,7 +195,7 @@ Public Class Form2
                 Button7.Visible = False
                 Button4.Text = "Cerrar"
             Catch
-                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", 16)
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
             End Try
             conec.Close()
         End If

@@ -133,7 +133,7 @@ Public Class Form4
         Dim stringSQL As String
 
         If TextBox4.Text = "" Or TextBox5.Text = "" Then
-            MsgBox("Algún campo con solapa roja está vacío.", 16)
+            MsgBox("Algún campo con solapa roja está vacío.", MsgBoxStyle.Critical)
         Else
             ' Los mismos valores en el mismo orden para las dos órdenes; el nombre del CHAT, al final.
             If modo_2 = "a" Then
@@ -156,9 +156,9 @@ Public Class Form4
                 Button4.Text = "Cerrar"
             Catch
                 If modo_2 = "a" Then
-                    MsgBox("El nombre de esta cuenta de CHAT ya está registrado. Consulta la tabla CHAT.", 16)
+                    MsgBox("El nombre de esta cuenta de CHAT ya está registrado. Consulta la tabla CHAT.", MsgBoxStyle.Critical)
                 Else
-                    MsgBox("No se ha podido actualizar este registro. Comprueba que la tabla CHAT no está siendo usada por otro programa, por ejemplo ACCESS.", 16)
+                    MsgBox("No se ha podido actualizar este registro. Comprueba que la tabla CHAT no está siendo usada por otro programa, por ejemplo ACCESS.", MsgBoxStyle.Critical)
                 End If
             End Try
         End If
@@ -178,7 +178,7 @@ Public Class Form4
                 Button7.Visible = False
                 Button4.Text = "Cerrar"
             Catch
-                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", 16)
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
             End Try
             conec.Close()
         End If

@@ -263,12 +263,11 @@ Partial Public Class Form5
         Else
 			e = "El campo Contraseña para autentificar el servidor saliente está vacío. ¿Desea continuar?"
 		End If
-        Dim MsgBoxResult As MsgBoxResult
-        Dim MsgBoxStyle As MsgBoxStyle = 36 + 240
+        Dim respuesta As MsgBoxResult
+        Dim estilo As MsgBoxStyle = vbYesNo + vbCritical + vbDefaultButton2
         Dim Title As String = "MsgBox Demonstration"
-        MsgBoxResult = MsgBox(e, MsgBoxStyle, Title)
-        ' 6 is MsgBoxResult.Yes.
-        If MsgBoxResult = 6 Then
+        respuesta = MsgBox(e, estilo, Title)
+        If respuesta = vbYes Then
             Exit Sub
         End If
 
@@ -439,8 +438,8 @@ Partial Public Class Form5
 
     Sub borrar(ByVal quien As Char)
         Dim PuedeBorrar As String
-        PuedeBorrar = MsgBox("¿Desea eliminar este Registro?", 1 + 50 + 256 + 4096)
-        If PuedeBorrar = "6" Then
+        PuedeBorrar = MsgBox("¿Desea eliminar este Registro?", vbYesNoCancel + vbExclamation + vbDefaultButton2 + vbSystemModal)
+        If PuedeBorrar = vbYes Then
             Dim nombre_alias As String
             Dim conexión_borrar As OleDbConnection
             Dim comando_borrar As OleDbCommand

@@ -41,7 +41,7 @@ Partial Public Class Form5
     Private Sub DataGrid2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGrid2.MouseUp
         ' A count of zero means the grid shows no rows, so there is nothing to load.
         If DataGrid2.VisibleRowCount = 0 Then
-            MsgBox("No existen más Identificaciones para esta cuenta de Correo.", 16)
+            MsgBox("No existen más Identificaciones para esta cuenta de Correo.", MsgBoxStyle.Critical)
         Else
             DataGrid2.Select(DataGrid2.CurrentRowIndex)
             ' CurrentRowIndex is -1 when the grid has no current row, and then the text boxes are
@@ -86,7 +86,7 @@ Partial Public Class Form5
     End Sub
     Private Sub DataGrid11_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGrid11.MouseUp
         If DataGrid11.VisibleRowCount = 0 Then
-            MsgBox("No existen Alias para esta cuenta de Correo.", 16)
+            MsgBox("No existen Alias para esta cuenta de Correo.", MsgBoxStyle.Critical)
         Else
             DataGrid11.Select(DataGrid11.CurrentRowIndex)
             If DataGrid11.CurrentRowIndex > -1 Then

@@ -406,7 +406,7 @@ Public Class Form6
         Dim conec As OleDbConnection 'conectar con la  base
         Dim temp As OleDbDataReader = Nothing
 
-        If msg = "6" Then
+        If msg = vbYes Then
 
             Dim stemp As String
 

@@ -828,11 +828,11 @@ Public Class Form7
         ' so an empty combo counts as missing.
         If TextBox3.Text = "" Or ComboBox1.SelectedItem = "" Or _
         ComboBox2.SelectedItem = "" Then
-            MsgBox("Los campos con solapa roja son imprescindibles.", 16)
+            MsgBox("Los campos con solapa roja son imprescindibles.", MsgBoxStyle.Critical)
         ElseIf CheckBox3.Checked = Cierto And TextBox5.Text = "" Then
-            MsgBox("Si el acceso es anónimo se requiere una dirección de Correo electrónico.", 16)
+            MsgBox("Si el acceso es anónimo se requiere una dirección de Correo electrónico.", MsgBoxStyle.Critical)
         ElseIf TextBox4.Text = "" And TextBox6.Text = "" Then
-            MsgBox("Debes introducir el nombre del servidor FTP o su dirección IP", 16)
+            MsgBox("Debes introducir el nombre del servidor FTP o su dirección IP", MsgBoxStyle.Critical)
         Else
             ' Empty or non-numeric text, or a number outside Int16 range such as 40000, falls
             ' back to 3 attempts, which then passes the 0 to 40 check below.
@@ -872,12 +872,12 @@ Public Class Form7
                 Try
                     valor = Convert.ToInt32(TextBox23.Text)
                     If valor < 0 Then
-                        MsgBox("El valor introducido en Tamaño de Buffer es incorrecto.", 16)
+                        MsgBox("El valor introducido en Tamaño de Buffer es incorrecto.", MsgBoxStyle.Critical)
                     Else
                         buffer = "'" & Convert.ToString(valor) & "'"
                     End If
                 Catch ex As Exception
-                    MsgBox("El valor introducido en 'Tamaño de Buffer' no es un número.", 16)
+                    MsgBox("El valor introducido en 'Tamaño de Buffer' no es un número.", MsgBoxStyle.Critical)
                     Exit Sub
                 End Try
 
@@ -907,19 +907,19 @@ Public Class Form7
             ' Limits are ports 0 to 65535, attempts 0 to 40, wait 5 to 120 seconds and buffer
             ' 0 to 65536. Only the first failing check is reported, and nothing is written.
             If pto_local > 65535 Or pto_local < 0 Then
-                MsgBox("El número de puerto en la ficha Avanzado debe valer entre 0 y 65535.", 16)
+                MsgBox("El número de puerto en la ficha Avanzado debe valer entre 0 y 65535.", MsgBoxStyle.Critical)
             ElseIf pto_remoto > 65535 Or pto_remoto < 0 Then
-                MsgBox("El puerto en la ficha Cortafuegos debe valer entre 0 y 65535.", 16)
+                MsgBox("El puerto en la ficha Cortafuegos debe valer entre 0 y 65535.", MsgBoxStyle.Critical)
             ElseIf punto_remoto_PROXY > 65535 Or punto_remoto_PROXY < 0 Then
-                MsgBox("El puerto remoto del servidor PROXY en la ficha PROXY debe valer entre 0 y 65535", 16)
+                MsgBox("El puerto remoto del servidor PROXY en la ficha PROXY debe valer entre 0 y 65535", MsgBoxStyle.Critical)
             ElseIf punto_remoto_PROXY2 > 65535 Or punto_remoto_PROXY2 < 0 Then
-                MsgBox("El puerto remoto del servidor SOCKS en la ficha PROXY debe valer entre 0 y 65535", 16)
+                MsgBox("El puerto remoto del servidor SOCKS en la ficha PROXY debe valer entre 0 y 65535", MsgBoxStyle.Critical)
             ElseIf tcorta > 40 Or tcorta < 0 Then
-                MsgBox("El número de intentos de conexión en la ficha Avanzado está fuera de rango.", 16)
+                MsgBox("El número de intentos de conexión en la ficha Avanzado está fuera de rango.", MsgBoxStyle.Critical)
             ElseIf espera_c > 120 Or espera_c < 5 Then
-                MsgBox("El valor de tiempo de espera en la ficha Avanzado está fuera de rango.", 16)
+                MsgBox("El valor de tiempo de espera en la ficha Avanzado está fuera de rango.", MsgBoxStyle.Critical)
             ElseIf buffer2 > 65536 Or buffer2 < 0 Then
-                MsgBox("El valor introducido es Tamaño del Buffer está fuera de rango.", 16)
+                MsgBox("El valor introducido es Tamaño del Buffer está fuera de rango.", MsgBoxStyle.Critical)
             Else
                 ' Every value, numbers and flags included, becomes a quoted literal, and text
                 ' goes through SinComillas first. For example, port 21 becomes '21' and a name
@@ -1085,9 +1085,9 @@ Public Class Form7
                 Catch
                     ' In add mode, every failure is reported as a duplicate account name.
                     If modo_2 = "a" Then
-                        MsgBox("El nombre de esta cuenta de FTP ya está registrado. Consulta la tabla FTP.", 16)
+                        MsgBox("El nombre de esta cuenta de FTP ya está registrado. Consulta la tabla FTP.", MsgBoxStyle.Critical)
                     Else
-                        MsgBox("No se ha podido actualizar este registro. Comprueba si la tabla FTP está siendo usada por otro programa, , por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", 16)
+                        MsgBox("No se ha podido actualizar este registro. Comprueba si la tabla FTP está siendo usada por otro programa, , por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
                     End If
                 Finally
                 End Try
@@ -1128,13 +1128,12 @@ Public Class Form7
     End Sub
 
     ''' <summary>
-    ''' Deletes the loaded account after confirmation. MsgBox returns MsgBoxResult.Yes, value 6,
-    ''' which is compared here as text.
+    ''' Deletes the loaded account after confirmation.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim si As String
-        si = MsgBox("¿Desea eliminar este registro?", 4403)
-        If si = "6" Then
+        si = MsgBox("¿Desea eliminar este registro?", vbYesNoCancel + vbExclamation + vbDefaultButton2 + vbSystemModal)
+        If si = vbYes Then
             Dim Comando As OleDbCommand
             Dim Cone As OleDbConnection
             Dim nombre_BORRAR As String
@@ -1152,7 +1151,7 @@ Public Class Form7
                 Button4.Text = "Cerrar"
                 Button3.Visible = False
             Catch
-                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", 16)
+                MsgBox("No se ha podido borrar este registro. Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
             Finally
 
             End Try

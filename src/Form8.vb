@@ -373,7 +373,7 @@ Partial Public Class Form8
         Dim Myda As OleDbDataAdapter
         Dim Myds As New DataSet
         If Me.TextBox18.Text = "" Or Me.ComboBox2.SelectedItem = "" Or Me.TextBox4.Text = "" Or Me.TextBox5.Text = "" Or Me.TextBox12.Text = "" Or Me.TextBox13.Text = "" Then
-            MsgBox("Algún campo con solapa roja está vacío.", 16)
+            MsgBox("Algún campo con solapa roja está vacío.", MsgBoxStyle.Critical)
 
 
         Else
@@ -382,7 +382,7 @@ Partial Public Class Form8
                 Dim diagostico_puerto As Integer
                 diagostico_puerto = Convert.ToInt32(TextBox13.Text)
                 If diagostico_puerto > 65535 Or diagostico_puerto < 0 Then
-                    MsgBox("El número de puerto debe valer entre 0 y 65535.", 16)
+                    MsgBox("El número de puerto debe valer entre 0 y 65535.", MsgBoxStyle.Critical)
                 Else
 
                     Dim sql_ins_mod As String
@@ -500,20 +500,20 @@ Partial Public Class Form8
                     Catch
 
                         If modo_2 = "a" Then
-                            MsgBox("El nombre de esta cuenta de Noticias ya está registrado. Consulta la tabla Noticias.", 16)
+                            MsgBox("El nombre de esta cuenta de Noticias ya está registrado. Consulta la tabla Noticias.", MsgBoxStyle.Critical)
 
                         Else
                             MsgBox("No se ha podido actualizar este registro. Compruebe que la tabla Noticias " +
                        "no está siendo utilizada por otro programa, por ejemplo " +
                        "ACCESS; y que NO has escrito en algún campo el carácter " +
-                       "comilla simple: (').", 16)
+                       "comilla simple: (').", MsgBoxStyle.Critical)
                         End If
                     Finally
 
                     End Try
                 End If
             Catch
-                MsgBox("El valor introducido en el puerto del servidor NO es un número entero", 16)
+                MsgBox("El valor introducido en el puerto del servidor NO es un número entero", MsgBoxStyle.Critical)
 
             End Try
 
@@ -529,8 +529,8 @@ Partial Public Class Form8
 
         'atura la ejecución del programa
         Dim respues_borr As String
-        respues_borr = MsgBox("¿Desea eliminar este registro?", 4403)
-        If respues_borr = "6" Then
+        respues_borr = MsgBox("¿Desea eliminar este registro?", vbYesNoCancel + vbExclamation + vbDefaultButton2 + vbSystemModal)
+        If respues_borr = vbYes Then
             '¿Quiere borrar S/N?
             'Sí
 
@@ -550,7 +550,7 @@ Partial Public Class Form8
                 Me.Button3.Visible = False
             Catch
                 MsgBox("No se ha podido borrar este registro. " +
-                "Comprueba que la base de datos no está abierta por otro programa.", 16)
+                "Comprueba que la base de datos no está abierta por otro programa.", MsgBoxStyle.Critical)
             End Try
 
             If Not MyDR Is Nothing Then
