@@ -348,16 +348,16 @@ Partial Public Class Form5
         HelpProvider1.SetHelpString(Button8, "Borrar el alias seleccionado o con el triángulo negro.")
 
         ' PictureBox1 to PictureBox9 share this text in every mode, including the read-only ones.
-        Dim ho As String = "Los campos con solapa roja deben ser completados para agregar una nueva cuenta."
-        HelpProvider1.SetHelpString(PictureBox1, ho)
-        HelpProvider1.SetHelpString(PictureBox2, ho)
-        HelpProvider1.SetHelpString(PictureBox3, ho)
-        HelpProvider1.SetHelpString(PictureBox4, ho)
-        HelpProvider1.SetHelpString(PictureBox5, ho)
-        HelpProvider1.SetHelpString(PictureBox6, ho)
-        HelpProvider1.SetHelpString(PictureBox7, ho)
-        HelpProvider1.SetHelpString(PictureBox8, ho)
-        HelpProvider1.SetHelpString(PictureBox9, ho)
+        Dim ayuda_solapa As String = "Los campos con solapa roja deben ser completados para agregar una nueva cuenta."
+        HelpProvider1.SetHelpString(PictureBox1, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox2, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox3, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox4, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox5, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox6, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox7, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox8, ayuda_solapa)
+        HelpProvider1.SetHelpString(PictureBox9, ayuda_solapa)
 
         ' ShowDialog blocks until the form closes, so every control must be configured before this
         ' line.

@@ -8,19 +8,19 @@ Partial Public Class Form5
 	
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 		
-        Dim puerto_valido As Boolean = True
-        Dim Notas, Discos As String
-        Dim NTU, NTU_2 As Integer
-        Dim Nombre_Usuario, Nombre_Usuario_2, Email_2, seguridad_cert_s, seguridad_cert_e As String
-		Dim cifrado, certifica_, firma_Sn, Pregunta_secreta, FirmaSN As String
-        Dim Comentarios, Fecha, Nombre_Certificado, Certificado, Dirección_respuesta As String
-		Dim Organización, clave, Nombre_Usuario_r, Nombre_Cuenta_r As String
-		Dim algoritmo, Remites_s, Remites_e, Respuesta As String
-		Dim Sello_, Sello_s, cert_ent_1_0_, CapaSegura_entrante As String
-		Dim CapaSegura_saliente As Boolean
+        Dim saliente_valido As Boolean = True
+        Dim Notas, S_entrante As String
+        Dim puerto_entrante, puerto_saliente As Integer
+        Dim ID_Usuario, Nombre_, Fecha, S_puerto, E_puerto As String
+		Dim Uso, Pregunta_Secreta, Firma, Contraseña_, FirmaSN As String
+        Dim Comentarios, Nombre_Certificado, Descripción, Certificado, Algoritmo As String
+		Dim Organización, Contraseña, Nombre_Cuenta, email As String
+		Dim Tipo_S_entrante, Nombre_Usuario, Dirección_respuesta, Respuesta As String
+		Dim S_ACS, misma, E_conexión_segura, E_ACS As String
+		Dim marcado As Boolean
 		Dim Si As Boolean = True
-		Dim autenticacion_entrante, autenticacion_saliente, Uso As String
-		Dim Remite As String
+		Dim S_conexión_segura, S_saliente, Tarjeta As String
+		Dim consulta_remites As String
 
 		
         If TextBox18.Text = "" Or ComboBox2.SelectedItem = "" Or TextBox5.Text = "" Or ComboBox1.SelectedItem = "" Or TextBox1.Text = "" Or TextBox2.Text = "" Or TextBox13.Text = "" Or TextBox14.Text = "" Then
@@ -28,129 +28,126 @@ Partial Public Class Form5
             MsgBox("Algún campo con solapa roja está vacío.", MsgBoxStyle.Critical)
 		Else
 			
-			' CStr(Checked) gives "True" or "False", which Option Strict Off converts back to
-			' Boolean to compare with Si.
-			If CStr(CheckBox3.Checked) = Si Then
+			If CheckBox3.Checked = Si Then
 				
-				Sello_ = "'1'"
+				S_ACS = "'1'"
 				' With RadioButton5 the misma column gets '1'. Otherwise the name in TextBox17 and
 				' the password in TextBox26 are both required.
-				If CStr(RadioButton5.Checked) = Si Then
-					Sello_s = "'1'"
-					Nombre_Usuario_2 = "'" & Nombre_Usuario & "'"
-					Pregunta_secreta = "'" & clave & "'"
+				If RadioButton5.Checked = Si Then
+					misma = "'1'"
+					Nombre_ = "'" & ID_Usuario & "'"
+					Contraseña_ = "'" & Contraseña & "'"
 				Else
-					Sello_s = "'0'"
-					Nombre_Usuario_2 = CStr(TextBox17.Text)
-					Pregunta_secreta = CStr(TextBox26.Text)
-					If Nombre_Usuario_2 <> "" Then
-						Nombre_Usuario_2 = "'" & Replace(Nombre_Usuario_2, "'", "''") & "'"
-						If Pregunta_secreta <> "" Then
-							Pregunta_secreta = "'" & Replace(Pregunta_secreta, "'", "''") & "'"
+					misma = "'0'"
+					Nombre_ = TextBox17.Text
+					Contraseña_ = TextBox26.Text
+					If Nombre_ <> "" Then
+						Nombre_ = "'" & Replace(Nombre_, "'", "''") & "'"
+						If Contraseña_ <> "" Then
+							Contraseña_ = "'" & Replace(Contraseña_, "'", "''") & "'"
 						Else
 							
                             ' A missing password stops the save, and the message at the end
                             ' reports the outgoing credentials.
-                            puerto_valido = False
+                            saliente_valido = False
 						End If
 					Else
 						
-                        puerto_valido = False
+                        saliente_valido = False
 					End If
 				End If
 			Else
 				' When CheckBox3 is unchecked, S_ACS is '0', misma is '1', and the name and
 				' password are stored empty.
-				Nombre_Usuario_2 = "''"
-				Sello_ = "'0'"
-				Sello_s = "'1'"
-				Pregunta_secreta = "''"
+				Nombre_ = "''"
+				S_ACS = "'0'"
+				misma = "'1'"
+				Contraseña_ = "''"
 			End If
-			' puerto_valido is False only when the outgoing name or password check failed.
-			If puerto_valido = Si Then
+			If saliente_valido = Si Then
                 Try
                     ' Convert.ToInt32 throws on empty or non-numeric text, and the Catch at the
                     ' end reports it. Surrounding spaces and leading zeros are accepted, and the
                     ' text is stored as typed: "0110" passes as 110 but is saved as '0110'.
-                    NTU = Convert.ToInt32(TextBox13.Text)
-                    If NTU < 0 Or NTU > 65535 Then
+                    puerto_entrante = Convert.ToInt32(TextBox13.Text)
+                    If puerto_entrante < 0 Or puerto_entrante > 65535 Then
                         MsgBox("El valor introducido en el puerto del servidor Entrante está fuera del rango 0...65535.", MsgBoxStyle.Critical)
                     Else
-                        ' The text of the box is stored, not the parsed NTU.
-                        Seguridad_cert_e = "'" & CStr(TextBox13.Text) & "'"
+                        ' The text of the box is stored, not the parsed port.
+                        E_puerto = "'" & TextBox13.Text & "'"
                         Try
-                            NTU_2 = Convert.ToInt32(TextBox14.Text)
-                            If NTU_2 < 0 Or NTU_2 > 65535 Then
+                            puerto_saliente = Convert.ToInt32(TextBox14.Text)
+                            If puerto_saliente < 0 Or puerto_saliente > 65535 Then
                                 MsgBox("El valor introducido en el puerto del servidor Saliente está fuera del rango 0...65535.", MsgBoxStyle.Critical)
                             Else
-                                Seguridad_cert_s = "'" & CStr(TextBox14.Text) & "'"
+                                S_puerto = "'" & TextBox14.Text & "'"
                                 ' Each free-text value has its single quotes doubled and is
                                 ' wrapped in quotes before being spliced into the SQL. For
                                 ' example, O'Brien becomes 'O''Brien'.
-                                Nombre_Usuario_r = "'" & Replace(CStr(TextBox18.Text), "'", "''") & "'"
-                                Nombre_Cuenta_r = "'" & Replace(TextBox5.Text, "'", "''") & "'"
-                                Nombre_Usuario = "'" & Replace(CStr(TextBox1.Text), "'", "''") & "'"
-                                clave = "'" & Replace(TextBox2.Text, "'", "''") & "'"
+                                Nombre_Cuenta = "'" & Replace(TextBox18.Text, "'", "''") & "'"
+                                email = "'" & Replace(TextBox5.Text, "'", "''") & "'"
+                                ID_Usuario = "'" & Replace(TextBox1.Text, "'", "''") & "'"
+                                Contraseña = "'" & Replace(TextBox2.Text, "'", "''") & "'"
                                 ' The picker's date fills the Fecha column as text, in the format
                                 ' of the current culture.
-                                Email_2 = "'" & CStr(DateTimePicker1.Value) & "'"
-                                Cifrado = "'" & Replace(CStr(ComboBox2.Text), "'", "''") & "'"
-                                certifica_ = "'" & Replace(CStr(TextBox25.Text), "'", "''") & "'"
-                                Respuesta = "'" & Replace(CStr(TextBox3.Text), "'", "''") & "'"
-                                Remites_s = "'" & Replace(CStr(TextBox4.Text), "'", "''") & "'"
-                                Remites_e = "'" & Replace(CStr(TextBox19.Text), "'", "''") & "'"
-                                Organización = "'" & Replace(CStr(TextBox20.Text), "'", "''") & "'"
+                                Fecha = "'" & CStr(DateTimePicker1.Value) & "'"
+                                Uso = "'" & Replace(ComboBox2.Text, "'", "''") & "'"
+                                Pregunta_Secreta = "'" & Replace(TextBox25.Text, "'", "''") & "'"
+                                Respuesta = "'" & Replace(TextBox3.Text, "'", "''") & "'"
+                                Nombre_Usuario = "'" & Replace(TextBox4.Text, "'", "''") & "'"
+                                Dirección_respuesta = "'" & Replace(TextBox19.Text, "'", "''") & "'"
+                                Organización = "'" & Replace(TextBox20.Text, "'", "''") & "'"
                                 ' The signature flag is '1' only when CheckBox4 is checked and the
                                 ' signature text is not empty. Otherwise both the flag and the
                                 ' signature are stored empty or '0'.
-                                If CBool(CheckBox4.Checked = Si) And CStr(TextBox21.Text) <> "" Then
+                                If CheckBox4.Checked = Si And TextBox21.Text <> "" Then
                                     FirmaSN = "'1'"
-                                    Firma_Sn = "'" & Replace(CStr(TextBox21.Text), "'", "''") & "'"
+                                    Firma = "'" & Replace(TextBox21.Text, "'", "''") & "'"
                                 Else
                                     FirmaSN = "'0'"
-                                    Firma_Sn = "''"
+                                    Firma = "''"
                                 End If
-                                If CBool(CheckBox5.Checked = Si) Then
-                                    Uso = "'1'"
+                                If CheckBox5.Checked = Si Then
+                                    Tarjeta = "'1'"
                                 Else
-                                    Uso = "'0'"
+                                    Tarjeta = "'0'"
                                 End If
-                                algoritmo = "'" & Replace(CStr(ComboBox1.SelectedItem), "'", "''") & "'"
-                                Discos = "'" & Replace(CStr(TextBox12.Text), "'", "''") & "'"
-                                Nombre_Usuario = "'" & Replace(CStr(TextBox1.Text), "'", "''") & "'"
-                                clave = "'" & Replace(CStr(TextBox2.Text), "'", "''") & "'"
-                                If CStr(CheckBox1.Checked) = Si Then
-                                    cert_ent_1_0_ = "'1'"
+                                Tipo_S_entrante = "'" & Replace(CStr(ComboBox1.SelectedItem), "'", "''") & "'"
+                                S_entrante = "'" & Replace(TextBox12.Text, "'", "''") & "'"
+                                ID_Usuario = "'" & Replace(TextBox1.Text, "'", "''") & "'"
+                                Contraseña = "'" & Replace(TextBox2.Text, "'", "''") & "'"
+                                If CheckBox1.Checked = Si Then
+                                    E_conexión_segura = "'1'"
                                 Else
-                                    cert_ent_1_0_ = "'0'"
+                                    E_conexión_segura = "'0'"
                                 End If
-                                If CStr(CheckBox2.Checked) = Si Then
-                                    CapaSegura_entrante = "'1'"
+                                If CheckBox2.Checked = Si Then
+                                    E_ACS = "'1'"
                                 Else
-                                    CapaSegura_entrante = "'0'"
+                                    E_ACS = "'0'"
                                 End If
-                                autenticacion_saliente = "'" & Replace(CStr(TextBox15.Text), "'", "''") & "'"
-                                If CStr(CheckBox6.Checked) = Si Then
-                                    CapaSegura_saliente = True
+                                S_saliente = "'" & Replace(TextBox15.Text, "'", "''") & "'"
+                                If CheckBox6.Checked = Si Then
+                                    marcado = True
                                     ' Select Case on True picks the first checked radio button: 1,
                                     ' 2 or 3 in that order.
-                                    Select Case CapaSegura_saliente
+                                    Select Case marcado
                                         Case RadioButton1.Checked
-                                            autenticacion_entrante = "'1'"
+                                            S_conexión_segura = "'1'"
                                         Case RadioButton2.Checked
-                                            autenticacion_entrante = "'2'"
+                                            S_conexión_segura = "'2'"
                                         Case RadioButton3.Checked
-                                            autenticacion_entrante = "'3'"
+                                            S_conexión_segura = "'3'"
                                     End Select
                                 Else
-                                    autenticacion_entrante = "'0'"
+                                    S_conexión_segura = "'0'"
                                 End If
-                                Nombre_Certificado = "'" & Replace(CStr(TextBox9.Text), "'", "''") & "'"
-                                Comentarios = "'" & Replace(CStr(TextBox10.Text), "'", "''") & "'"
-                                Notas = "'" & Replace(CStr(TextBox11.Text), "'", "''") & "'"
-                                Fecha = "'" & Replace(CStr(TextBox16.Text), "'", "''") & "'"
-                                Certificado = "'" & Replace(CStr(TextBox27.Text), "'", "''") & "'"
-                                Dirección_respuesta = "'" & Replace(CStr(ComboBox3.SelectedItem), "'", "''") & "'"
+                                Descripción = "'" & Replace(TextBox9.Text, "'", "''") & "'"
+                                Comentarios = "'" & Replace(TextBox10.Text, "'", "''") & "'"
+                                Notas = "'" & Replace(TextBox11.Text, "'", "''") & "'"
+                                Nombre_Certificado = "'" & Replace(TextBox16.Text, "'", "''") & "'"
+                                Certificado = "'" & Replace(TextBox27.Text, "'", "''") & "'"
+                                Algoritmo = "'" & Replace(CStr(ComboBox3.SelectedItem), "'", "''") & "'"
                                 ' The relative path is resolved against the process's current
                                 ' directory.
                                 Dim conexión_correoe As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
@@ -165,7 +162,7 @@ Partial Public Class Form5
                                     ' this list must stay in the same order as the column list.
                                     ' The UPDATE below pairs each variable with the same column,
                                     ' so a change here must be mirrored there.
-                                    consulta_correoe = "INSERT INTO correoe (Nombre_Cuenta, email, Tipo_S_entrante, S_saliente,  S_puerto, S_conexión_segura, misma, Nombre_, Contraseña_, S_ACS, S_entrante, E_puerto, E_conexión_segura, E_ACS, ID_Usuario, Contraseña, Pregunta_Secreta, Respuesta, Comentarios, Descripción, Notas, Fecha, Nombre_Certificado, Certificado, Algoritmo, Uso) VALUES (" & Nombre_Usuario_r & "," & Nombre_Cuenta_r & "," & algoritmo & "," & autenticacion_saliente & "," & Seguridad_cert_s & "," & autenticacion_entrante & "," & Sello_s & "," & Nombre_Usuario_2 & "," & Pregunta_secreta & "," & Sello_ & "," & Discos & "," & Seguridad_cert_e & "," & cert_ent_1_0_ & "," & CapaSegura_entrante & "," & Nombre_Usuario & "," & clave & "," & certifica_ & "," & Respuesta & "," & Comentarios & "," & Nombre_Certificado & "," & Notas & "," & Email_2 & "," & Fecha & "," & Certificado & "," & Dirección_respuesta & "," & Cifrado & ");"
+                                    consulta_correoe = "INSERT INTO correoe (Nombre_Cuenta, email, Tipo_S_entrante, S_saliente,  S_puerto, S_conexión_segura, misma, Nombre_, Contraseña_, S_ACS, S_entrante, E_puerto, E_conexión_segura, E_ACS, ID_Usuario, Contraseña, Pregunta_Secreta, Respuesta, Comentarios, Descripción, Notas, Fecha, Nombre_Certificado, Certificado, Algoritmo, Uso) VALUES (" & Nombre_Cuenta & "," & email & "," & Tipo_S_entrante & "," & S_saliente & "," & S_puerto & "," & S_conexión_segura & "," & misma & "," & Nombre_ & "," & Contraseña_ & "," & S_ACS & "," & S_entrante & "," & E_puerto & "," & E_conexión_segura & "," & E_ACS & "," & ID_Usuario & "," & Contraseña & "," & Pregunta_Secreta & "," & Respuesta & "," & Comentarios & "," & Descripción & "," & Notas & "," & Fecha & "," & Nombre_Certificado & "," & Certificado & "," & Algoritmo & "," & Uso & ");"
                                     adap_correoe = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
                                     Try
                                         ' Fill only carries the INSERT, which returns no rows. Any
@@ -188,8 +185,8 @@ Partial Public Class Form5
                                     DNV = New DataSet
                                     ' The principal sender row gets Principal '1' and T_Formato
                                     ' 'Desconocido'.
-                                    Remite = "INSERT INTO Remites (Id_correoe, Principal, Nombre_Usuario, email, Dirección_respuesta, Organización, FirmaSN, Firma, Tarjeta, T_Formato) VALUES ('" & Id_correo & "'," & "'1'" & "," & Remites_s & "," & Nombre_Cuenta_r & "," & Remites_e & "," & Organización & "," & FirmaSN & "," & Firma_Sn & "," & Uso & "," & "'Desconocido');"
-                                    adap_remites = New OleDbDataAdapter(Remite, conexión_correoe)
+                                    consulta_remites = "INSERT INTO Remites (Id_correoe, Principal, Nombre_Usuario, email, Dirección_respuesta, Organización, FirmaSN, Firma, Tarjeta, T_Formato) VALUES ('" & Id_correo & "'," & "'1'" & "," & Nombre_Usuario & "," & email & "," & Dirección_respuesta & "," & Organización & "," & FirmaSN & "," & Firma & "," & Tarjeta & "," & "'Desconocido');"
+                                    adap_remites = New OleDbDataAdapter(consulta_remites, conexión_correoe)
                                     Try
                                         adap_remites.Fill(DNV, "Remites")
                                     Catch
@@ -207,17 +204,17 @@ Partial Public Class Form5
                                     Dim DNV_remites As New DataSet
                                     ' The row is matched on Nombre_Cuenta equal to the text now in
                                     ' TextBox18.
-                                    consulta_correoe = "UPDATE (correoe) SET Nombre_Cuenta=" & Nombre_Usuario_r & ",email=" & Nombre_Cuenta_r & ", Tipo_S_entrante=" & algoritmo & ", S_saliente=" & autenticacion_saliente & ", S_puerto=" & Seguridad_cert_s & ", S_conexión_segura=" & autenticacion_entrante & ", misma=" & Sello_s & ", Nombre_=" & Nombre_Usuario_2 & ", Contraseña_=" & Pregunta_secreta & ", S_ACS=" & Sello_ & ", S_entrante=" & Discos & ", E_puerto=" & Seguridad_cert_e & ", E_conexión_segura=" & cert_ent_1_0_ & ", E_ACS=" & CapaSegura_entrante & ", ID_Usuario=" & Nombre_Usuario & ", Contraseña=" & clave & ", Pregunta_Secreta=" & certifica_ & ", Respuesta=" & Respuesta & ", Comentarios=" & Comentarios & ", Descripción=" & Nombre_Certificado & ", Notas=" & Notas & ", Fecha=" & Email_2 & ", Nombre_Certificado=" & Fecha & ", Certificado=" & Certificado & ", Algoritmo=" & Dirección_respuesta & ", Uso=" & Cifrado & " WHERE Nombre_Cuenta=" & Nombre_Usuario_r & ";"
+                                    consulta_correoe = "UPDATE (correoe) SET Nombre_Cuenta=" & Nombre_Cuenta & ",email=" & email & ", Tipo_S_entrante=" & Tipo_S_entrante & ", S_saliente=" & S_saliente & ", S_puerto=" & S_puerto & ", S_conexión_segura=" & S_conexión_segura & ", misma=" & misma & ", Nombre_=" & Nombre_ & ", Contraseña_=" & Contraseña_ & ", S_ACS=" & S_ACS & ", S_entrante=" & S_entrante & ", E_puerto=" & E_puerto & ", E_conexión_segura=" & E_conexión_segura & ", E_ACS=" & E_ACS & ", ID_Usuario=" & ID_Usuario & ", Contraseña=" & Contraseña & ", Pregunta_Secreta=" & Pregunta_Secreta & ", Respuesta=" & Respuesta & ", Comentarios=" & Comentarios & ", Descripción=" & Descripción & ", Notas=" & Notas & ", Fecha=" & Fecha & ", Nombre_Certificado=" & Nombre_Certificado & ", Certificado=" & Certificado & ", Algoritmo=" & Algoritmo & ", Uso=" & Uso & " WHERE Nombre_Cuenta=" & Nombre_Cuenta & ";"
                                     ' Only the principal sender of this account (Principal=True)
                                     ' is updated. The other senders are edited through Form12.
-                                    Remite = "UPDATE (Remites) SET Nombre_Usuario=" & Remites_s & ", email=" & Nombre_Cuenta_r & ", Dirección_respuesta=" & Remites_e & ", Organización=" & Organización & ", FirmaSN=" & FirmaSN & ",Firma=" & Firma_Sn & ",Tarjeta=" & Uso & " WHERE Id_correoe=" & Id_correo & " And Principal=True;"
+                                    consulta_remites = "UPDATE (Remites) SET Nombre_Usuario=" & Nombre_Usuario & ", email=" & email & ", Dirección_respuesta=" & Dirección_respuesta & ", Organización=" & Organización & ", FirmaSN=" & FirmaSN & ",Firma=" & Firma & ",Tarjeta=" & Tarjeta & " WHERE Id_correoe=" & Id_correo & " And Principal=True;"
 
                                     ' Both statements share one Try, so if the correoe update
                                     ' throws, the Remites update does not run.
                                     Try
                                         adap_correoe = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
                                         adap_correoe.Fill(DNV, "correoe")
-                                        adap_remites = New OleDbDataAdapter(Remite, conexión_correoe)
+                                        adap_remites = New OleDbDataAdapter(consulta_remites, conexión_correoe)
                                         adap_remites.Fill(DNV_remites, "Remites")
                                     Catch
                                         MsgBox("No se han podido actualizar los datos de este registro. Comprueba que las tablas 'correoe' y 'Remites' no está siendo utilizada por otro programa, por ejemplo ACCESS; y que NO has escrito en algún campo el carácter comilla simple: (').", MsgBoxStyle.Critical)
@@ -257,16 +254,16 @@ Partial Public Class Form5
 	''' password.
 	''' </summary>
 	Sub creaAviso(ByVal a As Char)
-        Dim e As String
+        Dim mensaje As String
 		If a = "a" Then
-			e = "El campo Nombre para autentificar el servidor saliente está vacío. ¿Desea continuar?"
+			mensaje = "El campo Nombre para autentificar el servidor saliente está vacío. ¿Desea continuar?"
         Else
-			e = "El campo Contraseña para autentificar el servidor saliente está vacío. ¿Desea continuar?"
+			mensaje = "El campo Contraseña para autentificar el servidor saliente está vacío. ¿Desea continuar?"
 		End If
         Dim respuesta As MsgBoxResult
         Dim estilo As MsgBoxStyle = vbYesNo + vbCritical + vbDefaultButton2
         Dim Title As String = "MsgBox Demonstration"
-        respuesta = MsgBox(e, estilo, Title)
+        respuesta = MsgBox(mensaje, estilo, Title)
         If respuesta = vbYes Then
             Exit Sub
         End If
@@ -274,13 +271,12 @@ Partial Public Class Form5
 	End Sub
 	
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim ress As Object = New Form10
-        Dim quiero_a As String = "a"
+        Dim frm10 As Object = New Form10
         ' This is never assigned, so the MouseUp handler receives Nothing as its event arguments.
         Dim evento_raton As System.Windows.Forms.MouseEventArgs
         ' This is a late-bound call through Object, so a renamed or removed Form10 member fails
         ' only at run time, with MissingMemberException.
-        ress.Form10(Id_correo, quiero_a)
+        frm10.Form10(Id_correo, "a")
 
         refrescar_alias()
         With DataGrid11
@@ -300,11 +296,10 @@ Partial Public Class Form5
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        Dim ress As Object = New Form10
-        Dim quiero_a As String = "m"
+        Dim frm10 As Object = New Form10
         Dim evento_raton As System.Windows.Forms.MouseEventArgs
         ' Edit mode passes the selected alias id rather than the account id.
-        ress.Form10(id_al, quiero_a)
+        frm10.Form10(id_al, "m")
         refrescar_alias()
         With DataGrid11
             If .VisibleRowCount > 0 Then
@@ -321,13 +316,12 @@ Partial Public Class Form5
         End With
     End Sub
 
-    Private Sub button18_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
-        Dim res As Object = New Form12
-        Dim quiero_a As String = "a"
+        Dim frm12 As Object = New Form12
         Dim evento_raton As System.Windows.Forms.MouseEventArgs
-        res.Form12(Id_correo, quiero_a)
-        refrescar_id()
+        frm12.Form12(Id_correo, "a")
+        refrescar_remites()
         With DataGrid2
             If .VisibleRowCount > 0 Then
                 Button17.Visible = True
@@ -346,11 +340,10 @@ Partial Public Class Form5
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
         Dim evento_raton As System.Windows.Forms.MouseEventArgs
-        Dim res As Object = New Form12
-        Dim quiero_m As String = "m"
+        Dim frm12 As Object = New Form12
         ' Edit mode passes the selected sender id.
-        res.Form12(Id_remite, quiero_m)
-        refrescar_id()
+        frm12.Form12(Id_remite, "m")
+        refrescar_remites()
         DataGrid2.CurrentRowIndex = fila_r
         DataGrid2.Select(fila_r)
         DataGrid2_MouseUp("System.Windows.Forms.DataGrid", evento_raton)
@@ -373,20 +366,20 @@ Partial Public Class Form5
         conexión_alias.Close()
 
     End Sub
-    Sub refrescar_id()
-        Dim conexión_correoe As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
-        Dim consulta_correoe As String
+    Sub refrescar_remites()
+        Dim conexión_remites As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim consulta_remites As String
         ' Only the secondary senders are listed, because the principal one is edited on this form.
-        consulta_correoe = "SELECT * FROM Remites WHERE (Id_correoe=" & Id_correo & " And Principal=False)"
+        consulta_remites = "SELECT * FROM Remites WHERE (Id_correoe=" & Id_correo & " And Principal=False)"
         Dim adap_remites As OleDbDataAdapter
-        adap_remites = New OleDbDataAdapter(consulta_correoe, conexión_correoe)
+        adap_remites = New OleDbDataAdapter(consulta_remites, conexión_remites)
         Dim DNV As DataSet
         DNV = New DataSet
         adap_remites.Fill(DNV, "Remites")
         Form1.enlaza(Me.DataGrid2, DNV.DefaultViewManager, "Remites")
         DNV.Tables.Clear()
         DNV.Clear()
-        conexión_correoe.Close()
+        conexión_remites.Close()
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -412,9 +405,9 @@ Partial Public Class Form5
             End If
         End With
     End Sub
-    Private Sub button16_clic(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         borrar("i")
-        refrescar_id()
+        refrescar_remites()
         Dim evento_raton As System.Windows.Forms.MouseEventArgs
 
         With DataGrid2

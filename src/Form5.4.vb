@@ -58,16 +58,16 @@ Partial Public Class Form5
                 End If
                 Dim myConnection3 As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
                 myConnection3.Open()
-                Dim titu As String
+                Dim remite_elegido As String
                 ' Column 6 of the selected row holds the value compared with Id_remite below.
-                titu = DataGrid2.Item(DataGrid2.CurrentRowIndex, 6)
+                remite_elegido = DataGrid2.Item(DataGrid2.CurrentRowIndex, 6)
                 fila_r = DataGrid2.CurrentRowIndex
                 Dim myCommand3 As New OleDbCommand("SELECT Id_remite, Descripción,Comentarios, Notas FROM Remites", myConnection3)
                 Dim myReader3 As OleDbDataReader = myCommand3.ExecuteReader()
                 ' Only the first matching row is loaded. If no row matches, the text boxes and
                 ' Id_remite keep their previous values.
                 Do While myReader3.Read() And found = False
-                    If myReader3("Id_remite") = titu Then
+                    If myReader3("Id_remite") = remite_elegido Then
                         found = True
                         Id_remite = Convert.ToString(myReader3("Id_remite"))
                         TextBox28.Text = Convert.ToString(myReader3("Descripción"))
@@ -98,16 +98,16 @@ Partial Public Class Form5
                 Button8.Enabled = True
                 Dim myConnection3 As New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
                 myConnection3.Open()
-                Dim titu As String
+                Dim alias_elegido As String
                 ' Column 1 holds the alias text, so rows are matched on alias rather than
                 ' Id_alias.
-                titu = DataGrid11.Item(DataGrid11.CurrentRowIndex, 1)
+                alias_elegido = DataGrid11.Item(DataGrid11.CurrentRowIndex, 1)
                 fila = DataGrid11.CurrentRowIndex
                 Dim myCommand3 As New OleDbCommand("SELECT Id_alias, alias, Descripción,Comentarios, Notas FROM Alias", myConnection3)
                 Dim myReader3 As OleDbDataReader = myCommand3.ExecuteReader()
                 Do While myReader3.Read() And found = False
                     ' id_al is taken from the first row whose alias equals the selected text.
-                    If myReader3("alias") = titu Then
+                    If myReader3("alias") = alias_elegido Then
                         found = True
                         id_al = Convert.ToString(myReader3("Id_alias"))
                         TextBox22.Text = Convert.ToString(myReader3("Descripción"))
@@ -156,11 +156,10 @@ Partial Public Class Form5
     End Sub
     Private Sub ver_Remite()
         Dim frm As Object
-        Dim modo As String = "p"
         frm = New Form12
         ' The call on frm is late-bound. The window always opens in mode "p", whatever modo_2
         ' holds.
-        frm.Form12(Id_remite, modo)
+        frm.Form12(Id_remite, "p")
         DataGrid2.Select(fila_r)
     End Sub
 

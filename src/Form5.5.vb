@@ -125,7 +125,7 @@ Partial Public Class Form5
 
         'La fila actual de cada lista se selecciona al mostrar su página (TabControl2).
         refrescar_alias()
-        refrescar_id()
+        refrescar_remites()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
