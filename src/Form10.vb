@@ -66,48 +66,48 @@ Public Class Form10
     Public Sub cargar_datos(ByVal id_alias As String)
 
         Dim verdad As Boolean = True 'radiobuttons
-        Dim _usado As String
+        Dim texto_alias As String
         Dim iq As String
         Dim Iw As String
         Dim ie As String
         Dim ir As String
 
-        Dim it_hallado As Boolean = False
+        Dim hallado As Boolean = False
 
         '*****************************************************************************
         '                          DECLARODOS CONEXIONES
         '*****************************************************************************
-        Dim ir_cn As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim conexión As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
         ' The relative data source resolves against the current working directory.
-        ir_cn.Open()
+        conexión.Open()
 
-        Dim p000pp As String
-        p000pp = id_alias
+        Dim id_buscado As String
+        id_buscado = id_alias
 
         '*****************************************************************************
         '                         B A S E     A c c e s s
         '*****************************************************************************
 
-        Dim myCommand As New OleDb.OleDbCommand("SELECT * FROM Alias", ir_cn)
+        Dim myCommand As New OleDb.OleDbCommand("SELECT * FROM Alias", conexión)
         Dim dr As OleDb.OleDbDataReader = myCommand.ExecuteReader()
 
 
         ' The whole table is read, and the first row whose id matches ends the loop. With no
         ' match, the controls keep their defaults.
-        While dr.Read And it_hallado = False
+        While dr.Read And hallado = False
 
-            If dr("Id_alias") = p000pp Then 'hemos localizado el regisro del alias
+            If dr("Id_alias") = id_buscado Then 'hemos localizado el regisro del alias
 
-                it_hallado = True
+                hallado = True
 
                 id_alias = Convert.ToString(dr("Id_alias"))
 
-                Dim dew As String
-                dew = Convert.ToString(dr("en_uso"))
+                Dim en_uso As String
+                en_uso = Convert.ToString(dr("en_uso"))
 
                 ' RadioButton2 means still in use and RadioButton1 means removed; saving maps them
                 ' back the same way.
-                If CBool(dew) = verdad Then
+                If CBool(en_uso) = verdad Then
                     RadioButton2.Checked = True
                     RadioButton1.Checked = False
                 Else
@@ -115,9 +115,9 @@ Public Class Form10
                     RadioButton1.Checked = True
                 End If
 
-                _usado = Convert.ToString(dr("alias"))
+                texto_alias = Convert.ToString(dr("alias"))
 
-                TextBox1.Text = _usado
+                TextBox1.Text = texto_alias
                 TextBox2.Text = Convert.ToString(dr("Descripción"))
                 TextBox3.Text = Convert.ToString(dr("Comentarios"))
                 TextBox4.Text = Convert.ToString(dr("Notas"))
@@ -128,7 +128,7 @@ Public Class Form10
         End While
 
         dr.Close()
-        ir_cn.Close()
+        conexión.Close()
 
     End Sub
 
@@ -174,8 +174,8 @@ Public Class Form10
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Dim verdad As Boolean = True
-        Dim w As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
-        Dim pwq As OleDb.OleDbDataAdapter
+        Dim conexión As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
+        Dim adaptador As OleDb.OleDbDataAdapter
         Dim ds As New DataSet
 
         If TextBox1.Text = "" Then
@@ -186,11 +186,11 @@ Public Class Form10
             If TextBox1.Text = "" Then
                 MsgBox("Algún campos con solapa roja está vacío.", MsgBoxStyle.Critical)
             Else
-                Dim r, fc, fd, ir, frt As String
-                r = Convert.ToString(TextBox1.Text)
-                fc = Convert.ToString(TextBox2.Text)
-                fd = Convert.ToString(TextBox3.Text)
-                frt = Convert.ToString(TextBox4.Text)
+                Dim nombre_alias, descripción, comentarios, en_uso, notas As String
+                nombre_alias = TextBox1.Text
+                descripción = TextBox2.Text
+                comentarios = TextBox3.Text
+                notas = TextBox4.Text
 
                 Dim sql As String
 
@@ -200,31 +200,31 @@ Public Class Form10
 
                 Else
                     If RadioButton1.Checked = verdad Then
-                        ir = "'0'"
+                        en_uso = "'0'"
                     Else
-                        ir = "'1'"
+                        en_uso = "'1'"
                     End If
 
                     ' RadioButton1 checked stores '0', otherwise '1', matching how cargar_datos
                     ' sets the buttons.
-                    sql = "UPDATE (Alias) SET en_uso=" & ir & ",alias=?,Fecha=?,Descripción=?,Comentarios=?,Notas=? WHERE Id_alias=" & id_alias & ";"
+                    sql = "UPDATE (Alias) SET en_uso=" & en_uso & ",alias=?,Fecha=?,Descripción=?,Comentarios=?,Notas=? WHERE Id_alias=" & id_alias & ";"
 
                 End If
 
 
                 ' OLE DB binds ? placeholders by position, so these Add calls must stay in the
                 ' order alias, Fecha, Descripción, Comentarios, Notas used by both statements.
-                pwq = New OleDb.OleDbDataAdapter(sql, w)
-                pwq.SelectCommand.Parameters.Add("@alias", OleDb.OleDbType.VarWChar).Value = r
-                pwq.SelectCommand.Parameters.Add("@Fecha", OleDb.OleDbType.Date).Value = DateTimePicker1.Value
-                pwq.SelectCommand.Parameters.Add("@Descripcion", OleDb.OleDbType.VarWChar).Value = fc
-                pwq.SelectCommand.Parameters.Add("@Comentarios", OleDb.OleDbType.VarWChar).Value = fd
-                pwq.SelectCommand.Parameters.Add("@Notas", OleDb.OleDbType.VarWChar).Value = frt
+                adaptador = New OleDb.OleDbDataAdapter(sql, conexión)
+                adaptador.SelectCommand.Parameters.Add("@alias", OleDb.OleDbType.VarWChar).Value = nombre_alias
+                adaptador.SelectCommand.Parameters.Add("@Fecha", OleDb.OleDbType.Date).Value = DateTimePicker1.Value
+                adaptador.SelectCommand.Parameters.Add("@Descripcion", OleDb.OleDbType.VarWChar).Value = descripción
+                adaptador.SelectCommand.Parameters.Add("@Comentarios", OleDb.OleDbType.VarWChar).Value = comentarios
+                adaptador.SelectCommand.Parameters.Add("@Notas", OleDb.OleDbType.VarWChar).Value = notas
 
                 Try
                     ' Fill opens the connection, runs the statement and closes it again; no rows
                     ' come back here.
-                    pwq.Fill(ds, "Alias")
+                    adaptador.Fill(ds, "Alias")
                     ' Disabling save after a success keeps a second click from inserting the alias
                     ' twice.
                     Button2.Enabled = False
@@ -248,6 +248,6 @@ Public Class Form10
         ' opened does not throw.
         ds.Tables.Clear()
         ds.Clear()
-        w.Close()
+        conexión.Close()
     End Sub
 End Class

@@ -64,23 +64,23 @@ Public Class Form12
     Sub cargar_datos(ByVal i As String)
         ' permite además cargar los datos que existan sobre la identidad
         'de remitente pasada por parametro ("i")
-        Dim l_simo, paro As Boolean
-        Dim STRSQL, oi As String
-        paro = False
+        Dim marcado, hallado As Boolean
+        Dim cadena_conexion, id_buscado As String
+        hallado = False
         ' The relative path is resolved against the current working directory.
-        STRSQL = "PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb"
-        Dim CONEXION As New OleDb.OleDbConnection(STRSQL)
+        cadena_conexion = "PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb"
+        Dim CONEXION As New OleDb.OleDbConnection(cadena_conexion)
         CONEXION.Open()
         'En este bucle vamos cargando el registro encontrado.
-        oi = i
+        id_buscado = i
         Dim comando As New OleDb.OleDbCommand("SELECT * FROM Remites", CONEXION)
         Dim LectorSql As OleDb.OleDbDataReader
         LectorSql = comando.ExecuteReader()
         ' Reads every row and compares ids as text. It stops after the first match. If nothing
         ' matches, the fields stay as they were.
-        While LectorSql.Read = True And paro = False
-            If Convert.ToString(LectorSql.Item("Id_remite")) = oi Then
-                paro = True
+        While LectorSql.Read = True And hallado = False
+            If Convert.ToString(LectorSql.Item("Id_remite")) = id_buscado Then
+                hallado = True
                 
                 id_correo = Convert.ToString(LectorSql.Item("Id_correoe"))
                 id_remite = Convert.ToString(LectorSql.Item("Id_remite"))
@@ -92,8 +92,8 @@ Public Class Form12
                 ' The Yes/No value comes back as "True" or "False" and is converted to Boolean.
                 ' This relies on the column never being null, because an empty string does not
                 ' convert.
-                l_simo = Convert.ToString(LectorSql.Item("FirmaSN"))
-                If l_simo = False Then
+                marcado = Convert.ToString(LectorSql.Item("FirmaSN"))
+                If marcado = False Then
                     CheckBox4.Checked = False
                 Else
                     CheckBox4.Checked = True
@@ -105,8 +105,8 @@ Public Class Form12
                         Label15.Visible = True
                     End If
                 End If
-                l_simo = Convert.ToString(LectorSql.Item("Tarjeta"))
-                If l_simo = True Then
+                marcado = Convert.ToString(LectorSql.Item("Tarjeta"))
+                If marcado = True Then
                     CheckBox5.Checked = True
                     ' Only mode "p" shows Label24, although any mode other than "a" or "m" reaches
                     ' the read-only branch.
@@ -142,66 +142,64 @@ Public Class Form12
         Me.Close()
     End Sub
 
-    Private Sub button1_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Este boton permite, dandobse de alta, modificar o cancelar...
-        Dim SQL, nombre, correo_e, dir_resp, org, id1, id2, firma, id3, desc, comment, nota As String
-        Dim l_simo As Boolean
-        l_simo = True
+        Dim SQL, nombre, correo_e, dir_resp, org, tarjeta, firma_sn, firma, id3, desc, comment, nota As String
+        Dim verdad As Boolean
+        verdad = True
         Dim CONEXION As New OleDb.OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
-        Dim LectorSql As OleDb.OleDbDataAdapter
+        Dim adaptador As OleDb.OleDbDataAdapter
         Dim DTS As New Data.DataSet
         ' The address is the only required field. Without it nothing is saved.
         If TextBox5.Text = "" Then
             MsgBox("No has escrito ningún Dirección de Correo.", MsgBoxStyle.Critical)
         Else
-            nombre = Convert.ToString(TextBox4.Text)
-            correo_e = Convert.ToString(TextBox5.Text)
-            dir_resp = Convert.ToString(TextBox19.Text)
-            org = Convert.ToString(TextBox20.Text)
-            firma = Convert.ToString(TextBox21.Text)
-            ' The text "True" or "False" is compared with a Boolean, which gives the quoted
-            ' literal '1' or '0'. id1 is the card flag and id2 is the signature flag.
-            If Convert.ToString(CheckBox5.Checked) = l_simo Then
-                id1 = "'1'"
+            nombre = TextBox4.Text
+            correo_e = TextBox5.Text
+            dir_resp = TextBox19.Text
+            org = TextBox20.Text
+            firma = TextBox21.Text
+            If CheckBox5.Checked = verdad Then
+                tarjeta = "'1'"
             Else
-                id1 = "'0'"
+                tarjeta = "'0'"
             End If
-            If Convert.ToString(CheckBox4.Checked) = l_simo Then
-                id2 = "'1'"
+            If CheckBox4.Checked = verdad Then
+                firma_sn = "'1'"
             Else
-                id2 = "'0'"
+                firma_sn = "'0'"
             End If
-            desc = Convert.ToString(TextBox9.Text)
-            comment = Convert.ToString(TextBox10.Text)
-            nota = Convert.ToString(TextBox11.Text)
+            desc = TextBox9.Text
+            comment = TextBox10.Text
+            nota = TextBox11.Text
 
             'COMANDOS:
             If modo_2 = "a" Then
                 ' The ? placeholders are positional, so the AddWithValue calls below must keep
                 ' this order: name, email, reply-to, organisation, signature, description,
                 ' comments, notes.
-                SQL = "INSERT INTO Remites (Id_correoe,Nombre_Usuario,email,Dirección_respuesta,Organización,FirmaSN,Firma,Tarjeta,Descripción,Comentarios,Notas,T_Formato) VALUES (" + id_correo + ",?,?,?,?," + id2 + ",?," + id1 + ",?,?,?," + "'Desconocido');"
+                SQL = "INSERT INTO Remites (Id_correoe,Nombre_Usuario,email,Dirección_respuesta,Organización,FirmaSN,Firma,Tarjeta,Descripción,Comentarios,Notas,T_Formato) VALUES (" + id_correo + ",?,?,?,?," + firma_sn + ",?," + tarjeta + ",?,?,?," + "'Desconocido');"
 
             Else
-                SQL = "UPDATE (Remites) SET Nombre_Usuario=?,email=?,Dirección_respuesta=?,Organización=?,FirmaSN=" + id2 + ",Firma=?,Tarjeta=" + id1 + ",Descripción=?,Comentarios=?,Notas=? WHERE Id_remite=" + id_remite + ";"
+                SQL = "UPDATE (Remites) SET Nombre_Usuario=?,email=?,Dirección_respuesta=?,Organización=?,FirmaSN=" + firma_sn + ",Firma=?,Tarjeta=" + tarjeta + ",Descripción=?,Comentarios=?,Notas=? WHERE Id_remite=" + id_remite + ";"
             End If
 
             'cargando la consulta:
-            LectorSql = New OleDb.OleDbDataAdapter(SQL, CONEXION)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", nombre)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", correo_e)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", dir_resp)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", org)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", firma)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", desc)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", comment)
-            LectorSql.SelectCommand.Parameters.AddWithValue("?", nota)
+            adaptador = New OleDb.OleDbDataAdapter(SQL, CONEXION)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", nombre)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", correo_e)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", dir_resp)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", org)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", firma)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", desc)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", comment)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", nota)
 
             Try
                 ' Fill runs the INSERT or UPDATE as its select command and opens and closes the
                 ' connection itself. On success, saving is disabled so the same record is not sent
                 ' twice. On failure, the form stays editable.
-                LectorSql.Fill(DTS, "Remites")
+                adaptador.Fill(DTS, "Remites")
                 Me.Button1.Enabled = False
                 Me.Button2.Text = "Cerrar"
             Catch
