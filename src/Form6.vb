@@ -115,7 +115,7 @@ Public Class Form6
         Dim temp As OleDbDataReader
         Dim nombre As String
 
-        Dim noencontrado As Boolean = False
+        Dim encontrado As Boolean = False
 
 
         conec = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
@@ -124,9 +124,9 @@ Public Class Form6
         nombre = reg
         comando = New OleDbCommand("SELECT * FROM Programas", conec)
         temp = comando.ExecuteReader
-        While temp.Read And Not noencontrado
+        While temp.Read And Not encontrado
             If (temp("Nombre_programa") = nombre) Then
-                noencontrado = True
+                encontrado = True
                 TextBox1.Text = Convert.ToString(temp("ID_Usuario"))
                 contraseña = Convert.ToString(temp("Contraseña_registro"))
                 c_opciones = Convert.ToString(temp("Contraseña_opciones"))
@@ -306,7 +306,6 @@ Public Class Form6
         Dim stringSQL As String
         Dim valores As String()
 
-        Dim nombre As String
         Dim login As String
         Dim contraseña_r As String
         Dim contraseña_o As String
@@ -327,18 +326,16 @@ Public Class Form6
 
             Dim c_clave As String
 
-            c_clave = Convert.ToString(TextBox4.Text)
-            Dim ID_Programa As String = c_clave
+            c_clave = TextBox4.Text
 
-            nombre = Convert.ToString(TextBox1.Text)
-            login = nombre
-            contraseña_r = Convert.ToString(TextBox2.Text)
-            contraseña_o = Convert.ToString(TextBox3.Text)
-            contraseña_e = Convert.ToString(TextBox5.Text)
+            login = TextBox1.Text
+            contraseña_r = TextBox2.Text
+            contraseña_o = TextBox3.Text
+            contraseña_e = TextBox5.Text
             fecha = Convert.ToString(DateTimePicker1.Value)
-            descripcion = Convert.ToString(TextBox6.Text)
-            comentarios = Convert.ToString(TextBox7.Text)
-            Notas = Convert.ToString(TextBox8.Text)
+            descripcion = TextBox6.Text
+            comentarios = TextBox7.Text
+            Notas = TextBox8.Text
             If modo_2 = "a" Then
                 stringSQL = "INSERT INTO Programas (Nombre_programa,ID_Usuario,Contraseña_entrada,Contraseña_registro,Contraseña_opciones,Fecha_Registro,Descripción,Comentarios,Notas) VALUES (?,?,?,?,?,?,?,?,?);"
                 valores = New String() {c_clave, login, contraseña_e, contraseña_r, contraseña_o, fecha, descripcion, comentarios, Notas}
@@ -356,7 +353,7 @@ Public Class Form6
             "Notas" & "=?," & _
             "Fecha_Registro" & "=?" & " " & _
              "WHERE" & " " & "Nombre_programa" & "=?;"
-                valores = New String() {ID_Programa, login, contraseña_e, contraseña_r, contraseña_o, descripcion, comentarios, Notas, fecha, ID_Programa}
+                valores = New String() {c_clave, login, contraseña_e, contraseña_r, contraseña_o, descripcion, comentarios, Notas, fecha, c_clave}
 
             End If
 
@@ -408,18 +405,18 @@ Public Class Form6
 
         If msg = vbYes Then
 
-            Dim stemp As String
+            Dim sql_borrar As String
 
 
             conec = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
             conec.Open()
 
 
-            stemp = "DELETE * FROM Programas WHERE Nombre_programa=?;"
+            sql_borrar = "DELETE * FROM Programas WHERE Nombre_programa=?;"
 
 
             Try
-                comando = New OleDbCommand(stemp, conec)
+                comando = New OleDbCommand(sql_borrar, conec)
                 comando.Parameters.AddWithValue("?", If(Nombre_programa, ""))
                 temp = comando.ExecuteReader
                 Button7.Visible = False

@@ -340,20 +340,20 @@ Public Class Form7
         Dim Comando2 As OleDbCommand
         Dim Cone2 As OleDbConnection
         Dim Lector3 As OleDbDataReader
-        Dim intento As String
-        Dim flag3 As Boolean = False
+        Dim nombre As String
+        Dim encontrado As Boolean = False
         ' Relative path, so which AS.mdb opens depends on the process's current directory.
         ' Button3_Click and Button7_Click use the same string.
         Cone2 = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
         Cone2.Open()
-        intento = reg
+        nombre = reg
         Comando2 = New OleDbCommand("SELECT * FROM FTP", Cone2)
         Lector3 = Comando2.ExecuteReader
         ' And does not short-circuit, so after the match Read is called once more before the
         ' loop ends. The matched row has already been copied by then.
-        While Lector3.Read And flag3 = False
-            If Lector3("Nombre_Cuenta") = intento Then
-                flag3 = True
+        While Lector3.Read And encontrado = False
+            If Lector3("Nombre_Cuenta") = nombre Then
+                encontrado = True
                 Me.Nombre_Cuenta = Convert.ToString(Lector3("Nombre_Cuenta"))
                 TextBox3.Text = Nombre_Cuenta
                 TextBox5.Text = Convert.ToString(Lector3("E_mail"))
@@ -691,12 +691,12 @@ Public Class Form7
                 ' with read-only labels.
                 If modo = "p" Or modo = "b" Then
                     DateTimePicker1.Visible = False
-                    Dim hoy As DateTime
-                    hoy = Convert.ToDateTime((Lector3("Fecha")))
+                    Dim fecha As DateTime
+                    fecha = Convert.ToDateTime((Lector3("Fecha")))
                     Label63.Visible = True
                     ' Assigning a DateTime to Text converts it with the current culture's
                     ' format.
-                    Label63.Text = hoy
+                    Label63.Text = fecha
 
                     ComboBox1.Visible = False
                     ComboBox1.Visible = False
@@ -836,11 +836,11 @@ Public Class Form7
         Else
             ' Empty or non-numeric text, or a number outside Int16 range such as 40000, falls
             ' back to 3 attempts, which then passes the 0 to 40 check below.
-            Dim tcorta As Int32
+            Dim intentos_c As Int32
             Try
-                tcorta = Convert.ToInt16(TextBox13.Text)
+                intentos_c = Convert.ToInt16(TextBox13.Text)
             Catch ex As Exception
-                tcorta = 3
+                intentos_c = 3
             End Try
             ' Same fallback rule with 65 seconds, which lies inside the 5 to 120 range checked
             ' below.
@@ -891,17 +891,17 @@ Public Class Form7
             End Try
             ' TextBox27 feeds Puerto_SOCKS through pto_c_socks and defaults to 1080. TextBox29
             ' below feeds Puerto_PROXY through pto_c_proxy and defaults to 21.
-            Dim punto_remoto_PROXY As Int32
+            Dim pto_socks As Int32
             Try
-                punto_remoto_PROXY = Convert.ToInt32(TextBox27.Text)
+                pto_socks = Convert.ToInt32(TextBox27.Text)
             Catch ex As Exception
-                punto_remoto_PROXY = 1080
+                pto_socks = 1080
             End Try
-            Dim punto_remoto_PROXY2 As Int32
+            Dim pto_proxy As Int32
             Try
-                punto_remoto_PROXY2 = Convert.ToInt32(TextBox29.Text)
+                pto_proxy = Convert.ToInt32(TextBox29.Text)
             Catch ex As Exception
-                punto_remoto_PROXY2 = 21
+                pto_proxy = 21
             End Try
 
             ' Limits are ports 0 to 65535, attempts 0 to 40, wait 5 to 120 seconds and buffer
@@ -910,11 +910,11 @@ Public Class Form7
                 MsgBox("El número de puerto en la ficha Avanzado debe valer entre 0 y 65535.", MsgBoxStyle.Critical)
             ElseIf pto_remoto > 65535 Or pto_remoto < 0 Then
                 MsgBox("El puerto en la ficha Cortafuegos debe valer entre 0 y 65535.", MsgBoxStyle.Critical)
-            ElseIf punto_remoto_PROXY > 65535 Or punto_remoto_PROXY < 0 Then
+            ElseIf pto_socks > 65535 Or pto_socks < 0 Then
                 MsgBox("El puerto remoto del servidor PROXY en la ficha PROXY debe valer entre 0 y 65535", MsgBoxStyle.Critical)
-            ElseIf punto_remoto_PROXY2 > 65535 Or punto_remoto_PROXY2 < 0 Then
+            ElseIf pto_proxy > 65535 Or pto_proxy < 0 Then
                 MsgBox("El puerto remoto del servidor SOCKS en la ficha PROXY debe valer entre 0 y 65535", MsgBoxStyle.Critical)
-            ElseIf tcorta > 40 Or tcorta < 0 Then
+            ElseIf intentos_c > 40 Or intentos_c < 0 Then
                 MsgBox("El número de intentos de conexión en la ficha Avanzado está fuera de rango.", MsgBoxStyle.Critical)
             ElseIf espera_c > 120 Or espera_c < 5 Then
                 MsgBox("El valor de tiempo de espera en la ficha Avanzado está fuera de rango.", MsgBoxStyle.Critical)
@@ -926,21 +926,21 @@ Public Class Form7
                 ' it's becomes 'it''s'.
                 puerto_local = "'" & Convert.ToString(pto_local) & "'"
                 puerto_remoto = "'" & Convert.ToString(pto_remoto) & "'"
-                pto_c_socks = "'" & Convert.ToString(punto_remoto_PROXY) & "'"
-                pto_c_proxy = "'" & Convert.ToString(punto_remoto_PROXY2) & "'"
-                intentos = "'" & Convert.ToString(tcorta) & "'"
+                pto_c_socks = "'" & Convert.ToString(pto_socks) & "'"
+                pto_c_proxy = "'" & Convert.ToString(pto_proxy) & "'"
+                intentos = "'" & Convert.ToString(intentos_c) & "'"
                 espera = "'" & Convert.ToString(espera_c) & "'"
-                nombre = "'" & SinComillas(Convert.ToString(TextBox3.Text)) & "'"
+                nombre = "'" & SinComillas(TextBox3.Text) & "'"
                 tipo = "'" & SinComillas(Convert.ToString(ComboBox1.SelectedItem)) & "'"
                 tema = "'" & SinComillas(Convert.ToString(ComboBox2.SelectedItem)) & "'"
                 ' Convert.ToString formats the date with the current culture. carga_datos
                 ' reads it back with Convert.ToDateTime, which also depends on the culture.
                 fecha = "'" & Convert.ToString(DateTimePicker1.Value) & "'"
-                nombre_host = "'" & SinComillas(Convert.ToString(TextBox4.Text)) & "'"
-                ip_host = "'" & SinComillas(Convert.ToString(TextBox6.Text)) & "'"
-                id_remoto = "'" & SinComillas(Convert.ToString(TextBox1.Text)) & "'"
-                pass_remoto = "'" & SinComillas(Convert.ToString(TextBox2.Text)) & "'"
-                email = "'" & SinComillas(Convert.ToString(TextBox5.Text)) & "'"
+                nombre_host = "'" & SinComillas(TextBox4.Text) & "'"
+                ip_host = "'" & SinComillas(TextBox6.Text) & "'"
+                id_remoto = "'" & SinComillas(TextBox1.Text) & "'"
+                pass_remoto = "'" & SinComillas(TextBox2.Text) & "'"
+                email = "'" & SinComillas(TextBox5.Text) & "'"
                 ' Select Case True takes the first Case whose expression is True, so the order
                 ' matters only if more than one option is checked.
                 Select Case True
@@ -954,15 +954,15 @@ Public Class Form7
                         modo = "'L8'"
                 End Select
 
-                car_local = "'" & SinComillas(Convert.ToString(TextBox15.Text)) & "'"
-                car_remota = "'" & SinComillas(Convert.ToString(TextBox14.Text)) & "'"
-                ordenes = "'" & SinComillas(Convert.ToString(TextBox17.Text)) & "'"
-                masc_ori = "'" & SinComillas(Convert.ToString(TextBox10.Text)) & "'"
-                masc_dest = "'" & SinComillas(Convert.ToString(TextBox11.Text)) & "'"
-                compen = "'" & SinComillas(Convert.ToString(TextBox12.Text)) & "'"
-                nombre_host_corta = "'" & SinComillas(Convert.ToString(TextBox21.Text)) & "'"
-                id_corta = "'" & SinComillas(Convert.ToString(TextBox20.Text)) & "'"
-                con_corta = "'" & SinComillas(Convert.ToString(TextBox19.Text)) & "'"
+                car_local = "'" & SinComillas(TextBox15.Text) & "'"
+                car_remota = "'" & SinComillas(TextBox14.Text) & "'"
+                ordenes = "'" & SinComillas(TextBox17.Text) & "'"
+                masc_ori = "'" & SinComillas(TextBox10.Text) & "'"
+                masc_dest = "'" & SinComillas(TextBox11.Text) & "'"
+                compen = "'" & SinComillas(TextBox12.Text) & "'"
+                nombre_host_corta = "'" & SinComillas(TextBox21.Text) & "'"
+                id_corta = "'" & SinComillas(TextBox20.Text) & "'"
+                con_corta = "'" & SinComillas(TextBox19.Text) & "'"
 
                 Dim cierto2 As Boolean = True
                 ' Same first-True rule. The digit stored here is what carga_datos matches in
@@ -986,10 +986,10 @@ Public Class Form7
                         tipo_corta = "'7'"
                 End Select
 
-                nombre_c_proxy = "'" & SinComillas(Convert.ToString(TextBox28.Text)) & "'"
-                id_socks = "'" & SinComillas(Convert.ToString(TextBox25.Text)) & "'"
-                con_socks = "'" & SinComillas(Convert.ToString(TextBox26.Text)) & "'"
-                nombre_c_socks = "'" & SinComillas(Convert.ToString(TextBox24.Text)) & "'"
+                nombre_c_proxy = "'" & SinComillas(TextBox28.Text) & "'"
+                id_socks = "'" & SinComillas(TextBox25.Text) & "'"
+                con_socks = "'" & SinComillas(TextBox26.Text) & "'"
+                nombre_c_socks = "'" & SinComillas(TextBox24.Text) & "'"
                 Dim cierto3 As Boolean = True
                 Select Case cierto3
                     Case RadioButton13.Checked
@@ -1001,58 +1001,58 @@ Public Class Form7
                     Case RadioButton16.Checked
                         usa_ssl = "'3'"
                 End Select
-                descripcion = "'" & SinComillas(Convert.ToString(TextBox7.Text)) & "'"
-                comentarios = "'" & SinComillas(Convert.ToString(TextBox8.Text)) & "'"
-                notas = "'" & SinComillas(Convert.ToString(TextBox9.Text)) & "'"
+                descripcion = "'" & SinComillas(TextBox7.Text) & "'"
+                comentarios = "'" & SinComillas(TextBox8.Text) & "'"
+                notas = "'" & SinComillas(TextBox9.Text) & "'"
                 ' Each check box is stored as '1' or '0'.
-                If Convert.ToString(CheckBox3.Checked) = Cierto Then
+                If CheckBox3.Checked = Cierto Then
                     anonimo = "'1'"
                 Else
                     anonimo = "'0'"
                 End If
-                If Convert.ToString(CheckBox1.Checked) = Cierto Then
+                If CheckBox1.Checked = Cierto Then
                     minusculas = "'1'"
                 Else
                     minusculas = "'0'"
                 End If
-                If Convert.ToString(CheckBox2.Checked) = Cierto Then
+                If CheckBox2.Checked = Cierto Then
                     prompt = "'1'"
                 Else
                     prompt = "'0'"
                 End If
-                If Convert.ToString(CheckBox4.Checked) = Cierto Then
+                If CheckBox4.Checked = Cierto Then
                     dialogo = "'1'"
                 Else
                     dialogo = "'0'"
                 End If
-                If Convert.ToString(CheckBox5.Checked) = Cierto Then
+                If CheckBox5.Checked = Cierto Then
                     verif_borrar = "'1'"
                 Else
                     verif_borrar = "'0'"
                 End If
-                If Convert.ToString(CheckBox6.Checked) = Cierto Then
+                If CheckBox6.Checked = Cierto Then
                     pasiva = "'1'"
                 Else
                     pasiva = "'0'"
                 End If
-                If Convert.ToString(CheckBox7.Checked) = Cierto Then
+                If CheckBox7.Checked = Cierto Then
                     usa_corta = "'1'"
                 Else
                     usa_corta = "'0'"
                 End If
-                If Convert.ToString(CheckBox8.Checked) = Cierto Then
+                If CheckBox8.Checked = Cierto Then
                     usa_proxy = "'1'"
                 Else
                     usa_proxy = "'0'"
                 End If
                 ' Matches carga_datos: CheckBox9 means "do not encrypt", so checked stores '0'
                 ' in encriptar_canal_de_datos.
-                If Convert.ToString(CheckBox9.Checked) = Cierto Then
+                If CheckBox9.Checked = Cierto Then
                     encriptar = "'0'"
                 Else
                     encriptar = "'1'"
                 End If
-                If Convert.ToString(CheckBox10.Checked) = Cierto Then
+                If CheckBox10.Checked = Cierto Then
                     usa_socks = "'1'"
                 Else
                     usa_socks = "'0'"

@@ -221,7 +221,7 @@ Partial Public Class Form8
 
         Dim cont As Boolean
 
-        Dim res As OleDbCommand
+        Dim comando As OleDbCommand
         Dim MyConnection As OleDbConnection
         Dim MyDR As OleDbDataReader
         Dim nombre As String
@@ -235,8 +235,8 @@ Partial Public Class Form8
         MyConnection.Open()
 
         nombre = reg
-        res = New OleDbCommand("SELECT * FROM Noticias", MyConnection)
-        MyDR = res.ExecuteReader
+        comando = New OleDbCommand("SELECT * FROM Noticias", MyConnection)
+        MyDR = comando.ExecuteReader
 
         While MyDR.Read And encontrado = False
             If MyDR("Nombre_cuenta") = nombre Then
@@ -408,19 +408,19 @@ Partial Public Class Form8
 
 
 
-                    nomb_cuenta = "'" & Replace(Convert.ToString(Me.TextBox18.Text), "'", "''") & "'"
-                    nomb_usu_cuenta = "'" & Replace(Convert.ToString(Me.TextBox4.Text), "'", "''") & "'"
+                    nomb_cuenta = "'" & Replace(Me.TextBox18.Text, "'", "''") & "'"
+                    nomb_usu_cuenta = "'" & Replace(Me.TextBox4.Text, "'", "''") & "'"
                     email_cuenta = "'" & Replace(Me.TextBox5.Text, "'", "''") & "'"
                     servidor_NNTP = "'" & Replace(Me.TextBox12.Text, "'", "''") & "'"
-                    puerto = "'" & Convert.ToString(Me.TextBox13.Text) & "'"
+                    puerto = "'" & Me.TextBox13.Text & "'"
 
-                    If Convert.ToString(Me.CheckBox1.Checked) = verdadero Then
+                    If Me.CheckBox1.Checked = verdadero Then
                         conex_segura = "'" & "1" & "'"
                     Else
                         conex_segura = "'" & "0" & "'"
                     End If
 
-                    If Convert.ToString(Me.CheckBox2.Checked) = verdadero Then
+                    If Me.CheckBox2.Checked = verdadero Then
                         ACS1 = "'" & "1" & "'"
                     Else
                         ACS1 = "'" & "0" & "'"
@@ -430,10 +430,10 @@ Partial Public Class Form8
 
                     Tema = "'" & Replace(Convert.ToString(Me.ComboBox2.SelectedItem), "'", "''") & "'"
 
-                    dir_respuesta = "'" & Replace(Convert.ToString(Me.TextBox19.Text), "'", "''") & "'"
-                    organizacion = "'" & Replace(Convert.ToString(Me.TextBox20.Text), "'", "''") & "'"
-                    Id_usu_cuenta = "'" & Replace(Convert.ToString(Me.TextBox1.Text), "'", "''") & "'"
-                    Pass_usu_cuenta = "'" & Replace(Convert.ToString(Me.TextBox2.Text), "'", "''") & "'"
+                    dir_respuesta = "'" & Replace(Me.TextBox19.Text, "'", "''") & "'"
+                    organizacion = "'" & Replace(Me.TextBox20.Text, "'", "''") & "'"
+                    Id_usu_cuenta = "'" & Replace(Me.TextBox1.Text, "'", "''") & "'"
+                    Pass_usu_cuenta = "'" & Replace(Me.TextBox2.Text, "'", "''") & "'"
                     'textos grandes
                     descripcion = "'" & Replace(Me.TextBox9.Text, "'", "''") & "'"
                     comentarios = "'" & Replace(Me.TextBox10.Text, "'", "''") & "'"
@@ -536,15 +536,15 @@ Partial Public Class Form8
 
             Dim MyConnection As OleDbConnection
             Dim MyDR As OleDbDataReader
-            Dim res As OleDbCommand
+            Dim comando As OleDbCommand
             MyConnection = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
             MyConnection.Open()
             Dim Sql_borr_cont As String
             Sql_borr_cont = ("DELETE * FROM Noticias WHERE Nombre_cuenta='" & Replace(Nombre_cuenta, "'", "''") & "';")
             Try
 
-                res = New OleDbCommand(Sql_borr_cont, MyConnection)
-                MyDR = res.ExecuteReader
+                comando = New OleDbCommand(Sql_borr_cont, MyConnection)
+                MyDR = comando.ExecuteReader
                 Me.Button7.Visible = False
                 Me.Button4.Text = "Cerrar"
                 Me.Button3.Visible = False
