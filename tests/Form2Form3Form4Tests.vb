@@ -5,7 +5,7 @@ Public Class Form2Form3Form4Tests
     Private Const Webs As Integer = 0, Chat As Integer = 1, Listas As Integer = 2
 
     ' As the user does: the main window shown, the tab selected, then Registro's Agregar, Modificar,
-    ' Propiedades or Borrar on the grid's first row (menuRegistro, Form1.7.vb); the steps drive the
+    ' Propiedades or Borrar on the grid's first row (menuRegistro, Form1.Registro.vb); the steps drive the
     ' modal dialog, then despues looks at the main window. Returns the texts of the message boxes
     ' the steps closed.
     Private Shared Function Abrir(ByVal pestaña As Integer, ByVal modo As String, ByVal pasos As Action(Of Guion),

@@ -1,5 +1,5 @@
 ' Programas (Form6, tab 6) and Noticias (Form8, tab 5): each job opened from the main window's
-' Registro menu on the tab's first row, as Form1.7.vb does, with the modal dialog driven as a user would.
+' Registro menu on the tab's first row, as Form1.Registro.vb does, with the modal dialog driven as a user would.
 Public Class Form6Form8Tests
 
     Private Shared ReadOnly Fecha As String = Convert.ToString(New DateTime(2020, 2, 1, 10, 30, 0))
@@ -141,7 +141,7 @@ Public Class Form6Form8Tests
                                               End Sub).Paso(Sub(f) Pulsar(f, "Button4")).Iniciar()
                       Registro(v, 5, "a")
                       g.Verificar()
-                      ' Form1 lists it under the Tema it filters on (Form1.6.vb:612).
+                      ' Form1 lists it under the Tema it filters on (Form1.Consultas.vb:611).
                       Dim r = Filas("SELECT * FROM Noticias WHERE (Tema = 'POLÍTICA')")(0)
                       Assert.Equal({"grupo", "Ana", "news.x.es", "119", "c1", True, False},
                                    {r("Nombre_cuenta"), r("Nombre_usuario"), r("servidor_NNTP"), r("puerto"), r("Contraseña"), r("conexión_segura"), r("ACS")})

@@ -1,4 +1,4 @@
-''' <summary>The FTP dialog (tab 4), opened from the main window's Registro menu on the tab's first row, as Form1.7.vb does.</summary>
+''' <summary>The FTP dialog (tab 4), opened from the main window's Registro menu on the tab's first row, as Form1.Registro.vb does.</summary>
 Public Class Form7Tests
 
     Private Const Columnas As String = "INSERT INTO FTP (Nombre_Cuenta, Nombre_host, ID_Usuario, Contraseña, anonimo, Tipo_servidor, Tema, Fecha, prompt, Modos, Transferencia_pasiva, Utiliza_cortafuegos, Tipo_Firewall, Utiliza_PROXY, Servidor_PROXY, SSL, encriptar_canal_de_datos) VALUES (?, 'ftp.sitio.es', ?, ?, ?, 'Linux', 'JUEGOS', ?, 1, 'Binary', ?, 1, ?, ?, 'proxy.es', ?, ?)"
