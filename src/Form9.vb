@@ -5,7 +5,7 @@ Public Class Form9
     Dim modo_2 As String
     Dim boton_2 As String
     ''' <summary>
-    ''' Rows 0 to 228 are filled by inicia_paises. Row 229 is left empty and is what prefijos
+    ''' Rows 0 to 228 are filled by inicia_paises. Row 229 is left empty and is what busca_pais
     ''' returns when a name is not found. Only columns 0 and 1 are read.
     ''' </summary>
     Dim nuevo(229, 2) As String
@@ -39,7 +39,7 @@ Public Class Form9
         modo_2 = modo
         Id_correo_2 = Id_correo
         boton_2 = boton
-        ' Must run before cargar_datos. With an empty table, prefijos returns 229 for every name
+        ' Must run before cargar_datos. With an empty table, busca_pais returns 229 for every name
         ' and no stored country would be shown.
         inicia_paises()
         Select Case modo_2
@@ -108,7 +108,7 @@ Public Class Form9
     Public Sub cargar_datos(ByVal Id_c As String, ByVal modo_ As String)
         Dim disponible As Boolean = True
 
-        Dim sq As Short
+        Dim fila As Short
 
         Dim cms As OleDbCommand
         Dim conexion As OleDbConnection
@@ -194,10 +194,10 @@ Public Class Form9
                     If CheckBox1.Checked = False Then
                         ' cargamos datos del país en cada combo-box solo si estan vacíos los textbox.
                         If pais_trabajo <> "" Then
-                            sq = prefijos(pais_trabajo)
-                            ComboBox6.SelectedItem = nuevo(sq, 0)
+                            fila = busca_pais(pais_trabajo)
+                            ComboBox6.SelectedItem = nuevo(fila, 0)
                             ComboBox6.Visible = True
-                            Label27.Text = nuevo(sq, 1) ' Pais creado con el prefijo.
+                            Label27.Text = nuevo(fila, 1) ' Pais creado con el prefijo.
                             Label27.Visible = True
 
                             CheckBox2.Checked = True
@@ -210,11 +210,11 @@ Public Class Form9
                         End If
 
                         If pais_hogar <> "" Then
-                            sq = prefijos(pais_hogar)
-                            ComboBox2.SelectedItem = nuevo(sq, 0)
+                            fila = busca_pais(pais_hogar)
+                            ComboBox2.SelectedItem = nuevo(fila, 0)
 
                             ComboBox2.Visible = True
-                            Label28.Text = nuevo(sq, 1)
+                            Label28.Text = nuevo(fila, 1)
                             Label28.Visible = True
                             CheckBox3.Checked = True
                             CheckBox3.Text = " "
@@ -225,12 +225,12 @@ Public Class Form9
                         End If
 
                         If pais_FAX <> "" Then
-                            sq = prefijos(pais_FAX)
-                            ComboBox3.SelectedItem = nuevo(sq, 0)
+                            fila = busca_pais(pais_FAX)
+                            ComboBox3.SelectedItem = nuevo(fila, 0)
 
                             ComboBox3.Visible = True
 
-                            Label29.Text = nuevo(sq, 1)
+                            Label29.Text = nuevo(fila, 1)
                             Label29.Visible = True
                             CheckBox4.Checked = True
                             CheckBox4.Text = " "
@@ -241,12 +241,12 @@ Public Class Form9
                         End If
 
                         If pais_busca <> "" Then
-                            sq = prefijos(pais_busca)
-                            ComboBox4.SelectedItem = nuevo(sq, 0)
+                            fila = busca_pais(pais_busca)
+                            ComboBox4.SelectedItem = nuevo(fila, 0)
 
                             ComboBox4.Visible = True
 
-                            Label30.Text = nuevo(sq, 1)
+                            Label30.Text = nuevo(fila, 1)
                             Label30.Visible = True
                             CheckBox5.Checked = True
                             CheckBox5.Text = " "
@@ -257,12 +257,12 @@ Public Class Form9
                         End If
 
                         If pais_movil <> "" Then
-                            sq = prefijos(pais_movil)
-                            ComboBox5.SelectedItem = nuevo(sq, 0)
+                            fila = busca_pais(pais_movil)
+                            ComboBox5.SelectedItem = nuevo(fila, 0)
 
                             ComboBox5.Visible = True
 
-                            Label31.Text = nuevo(sq, 1)
+                            Label31.Text = nuevo(fila, 1)
                             Label31.Visible = True
                             CheckBox6.Checked = True
                             CheckBox6.Text = " "
@@ -293,32 +293,32 @@ Public Class Form9
                         ' ComboBox6 on FRANCIA. A save in shared mode writes the same name to all
                         ' five, so normally they agree.
                         If pais_trabajo <> "" Then
-                            sq = prefijos(pais_trabajo)
-                            mismo_verdad_m(sq)
+                            fila = busca_pais(pais_trabajo)
+                            mismo_verdad_m(fila)
                         Else
                         End If
 
                         If pais_hogar <> "" Then
-                            sq = prefijos(pais_hogar)
-                            mismo_verdad_m(sq)
+                            fila = busca_pais(pais_hogar)
+                            mismo_verdad_m(fila)
                         Else
                         End If
 
                         If pais_FAX <> "" Then
-                            sq = prefijos(pais_FAX)
-                            mismo_verdad_m(sq)
+                            fila = busca_pais(pais_FAX)
+                            mismo_verdad_m(fila)
                         Else
                         End If
 
                         If pais_busca <> "" Then
-                            sq = prefijos(pais_busca)
-                            mismo_verdad_m(sq)
+                            fila = busca_pais(pais_busca)
+                            mismo_verdad_m(fila)
                         Else
                         End If
 
                         If pais_movil <> "" Then
-                            sq = prefijos(pais_movil)
-                            mismo_verdad_m(sq)
+                            fila = busca_pais(pais_movil)
+                            mismo_verdad_m(fila)
                         Else
                         End If
                     End If
@@ -330,10 +330,10 @@ Public Class Form9
 
                     If CheckBox1.Checked = False Then
                         If pais_trabajo <> "" Then
-                            sq = prefijos(pais_trabajo)
-                            Label9.Text = nuevo(sq, 0)
+                            fila = busca_pais(pais_trabajo)
+                            Label9.Text = nuevo(fila, 0)
                             Label9.Visible = True
-                            Label27.Text = nuevo(sq, 1) ' Pais creado con el prefijo.
+                            Label27.Text = nuevo(fila, 1) ' Pais creado con el prefijo.
                             Label27.Visible = True
                             CheckBox2.Checked = True
                         Else
@@ -342,10 +342,10 @@ Public Class Form9
                         End If
 
                         If pais_hogar <> "" Then
-                            sq = prefijos(pais_hogar)
-                            Label18.Text = nuevo(sq, 0)
+                            fila = busca_pais(pais_hogar)
+                            Label18.Text = nuevo(fila, 0)
                             Label18.Visible = True
-                            Label28.Text = nuevo(sq, 1)
+                            Label28.Text = nuevo(fila, 1)
                             Label28.Visible = True
                             CheckBox3.Checked = True
                         Else
@@ -355,10 +355,10 @@ Public Class Form9
                         End If
 
                         If pais_FAX <> "" Then
-                            sq = prefijos(pais_FAX)
-                            Label24.Text = nuevo(sq, 0)
+                            fila = busca_pais(pais_FAX)
+                            Label24.Text = nuevo(fila, 0)
                             Label24.Visible = True
-                            Label29.Text = nuevo(sq, 1)
+                            Label29.Text = nuevo(fila, 1)
                             Label29.Visible = True
                             CheckBox4.Checked = True
                         Else
@@ -368,10 +368,10 @@ Public Class Form9
                         End If
 
                         If pais_busca <> "" Then
-                            sq = prefijos(pais_busca)
-                            Label25.Text = nuevo(sq, 0)
+                            fila = busca_pais(pais_busca)
+                            Label25.Text = nuevo(fila, 0)
                             Label25.Visible = True
-                            Label30.Text = nuevo(sq, 1)
+                            Label30.Text = nuevo(fila, 1)
                             Label30.Visible = True
                             CheckBox5.Checked = True
                         Else
@@ -382,10 +382,10 @@ Public Class Form9
                         End If
 
                         If pais_movil <> "" Then
-                            sq = prefijos(pais_movil)
-                            Label26.Text = nuevo(sq, 0)
+                            fila = busca_pais(pais_movil)
+                            Label26.Text = nuevo(fila, 0)
                             Label26.Visible = True
-                            Label31.Text = nuevo(sq, 1)
+                            Label31.Text = nuevo(fila, 1)
                             Label31.Visible = True
                             CheckBox6.Checked = True
                         Else
@@ -409,33 +409,33 @@ Public Class Form9
                         ' Same last-one-wins order as in edit mode, here shown through Label9 and
                         ' Label27.
                         If pais_trabajo <> "" Then
-                            sq = prefijos(pais_trabajo)
-                            mismo_verdad_p(sq)
+                            fila = busca_pais(pais_trabajo)
+                            mismo_verdad_p(fila)
 
                         Else
                         End If
 
                         If pais_hogar <> "" Then
-                            sq = prefijos(pais_hogar)
-                            mismo_verdad_p(sq)
+                            fila = busca_pais(pais_hogar)
+                            mismo_verdad_p(fila)
                         Else
                         End If
 
                         If pais_FAX <> "" Then
-                            sq = prefijos(pais_FAX)
-                            mismo_verdad_p(sq)
+                            fila = busca_pais(pais_FAX)
+                            mismo_verdad_p(fila)
                         Else
                         End If
 
                         If pais_busca <> "" Then
-                            sq = prefijos(pais_busca)
-                            mismo_verdad_p(sq)
+                            fila = busca_pais(pais_busca)
+                            mismo_verdad_p(fila)
                         Else
                         End If
 
                         If pais_movil <> "" Then
-                            sq = prefijos(pais_movil)
-                            mismo_verdad_p(sq)
+                            fila = busca_pais(pais_movil)
+                            mismo_verdad_p(fila)
                         Else
                         End If
 
@@ -478,19 +478,19 @@ Public Class Form9
     ''' not the digits, and the digits always come from column 1 of the returned row. Declared
     ''' without a type, so it returns an Object holding a Short.
     ''' </summary>
-    Public Function prefijos(ByVal pais As String)
+    Public Function busca_pais(ByVal pais As String)
         ' Para corroborar datos ( el nombre del pais debe coincidir con su prefijo.  )
-        Dim ip As Short
-        ip = 0
-        ' Linear search by country name that stops at the first match. The bound of 229 keeps ip
-        ' inside the array. With no match, ip ends at 229, a row that is never filled, so both of
+        Dim fila As Short
+        fila = 0
+        ' Linear search by country name that stops at the first match. The bound of 229 keeps fila
+        ' inside the array. With no match, fila ends at 229, a row that is never filled, so both of
         ' its columns are Nothing and callers show an empty selection and label. Example: "ESPAÑA"
         ' returns 68, whose prefix column is "34".
-        While (ip < 229 And nuevo(ip, 0) <> pais)
-            ip = ip + 1
+        While (fila < 229 And nuevo(fila, 0) <> pais)
+            fila = fila + 1
         End While
 
-        Return ip
+        Return fila
     End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -501,20 +501,20 @@ Public Class Form9
         ' Solo almacena si el correoe no está vacío. Es como si fuera un botón SALVAR.
         Dim directo As String
         Dim pasa As Boolean = True
-        Dim texto As String
+        Dim mismo_pref As String
         Dim errores As String
         Dim boleando As Boolean = True
-        Dim bien As Boolean = False
+        Dim hay_telefono As Boolean = False
 
         ' T_correo must be filled. Without it, no phone is checked, nothing is written and only
         ' the message appears.
         If TextBox4.Text <> "" Then
-            Dim numeric, numeric2, numeric3, numeric4, numeric5 As UInt32
+            Dim numero_trabajo, numero_hogar, numero_FAX, numero_busca, numero_movil As UInt32
 
             ' Per-phone mode always saves mismo_pref as '0'.
             If CheckBox1.Checked = False Then
                 ' bloque CheckBox2
-                texto = "'0'"
+                mismo_pref = "'0'"
                 ' A SelectedIndex of 0 or more means a country is chosen. A ticked phone with a
                 ' chosen country must be present and numeric. A phone that is unticked, or ticked
                 ' with no country chosen, stores an empty prefix.
@@ -526,7 +526,7 @@ Public Class Form9
                             ' leading plus sign and values up to 4294967295. So "612345678"
                             ' passes, while "612 345 678" or "5000000000" fails and shows the same
                             ' 'alphabetic' message.
-                            numeric = Convert.ToUInt32(TextBox5.Text)
+                            numero_trabajo = Convert.ToUInt32(TextBox5.Text)
                             pref_trabajo = "'" + ComboBox6.SelectedItem + "'"
                         Catch
                             ' pasa collects failures. Every phone is still checked and reports its
@@ -544,7 +544,7 @@ Public Class Form9
                 If CheckBox3.Checked = True And (ComboBox2.SelectedIndex > 0 Or ComboBox2.SelectedIndex = 0) Then
                     If Not TextBox6.Text = "" Then
                         Try
-                            numeric2 = Convert.ToUInt32(TextBox6.Text)
+                            numero_hogar = Convert.ToUInt32(TextBox6.Text)
                             pref_hogar = "'" + ComboBox2.SelectedItem + "'"
                         Catch
                             pasa = False
@@ -561,7 +561,7 @@ Public Class Form9
                 If CheckBox4.Checked = True And (ComboBox3.SelectedIndex > 0 Or ComboBox3.SelectedIndex = 0) Then
                     If Not TextBox7.Text = "" Then
                         Try
-                            numeric3 = Convert.ToUInt32(TextBox7.Text)
+                            numero_FAX = Convert.ToUInt32(TextBox7.Text)
                             pref_FAX = "'" + ComboBox3.SelectedItem + "'"
                         Catch
                             pasa = False
@@ -579,7 +579,7 @@ Public Class Form9
                 If CheckBox5.Checked = True And (ComboBox4.SelectedIndex > 0 Or ComboBox4.SelectedIndex = 0) Then
                     If Not TextBox8.Text = "" Then
                         Try
-                            numeric4 = Convert.ToUInt32(TextBox8.Text)
+                            numero_busca = Convert.ToUInt32(TextBox8.Text)
                             pref_busca = "'" + ComboBox4.SelectedItem + "'"
                         Catch
                             pasa = False
@@ -596,7 +596,7 @@ Public Class Form9
                 If CheckBox6.Checked = True And (ComboBox5.SelectedIndex > 0 Or ComboBox5.SelectedIndex = 0) Then
                     If Not TextBox9.Text = "" Then
                         Try
-                            numeric5 = Convert.ToUInt32(TextBox9.Text)
+                            numero_movil = Convert.ToUInt32(TextBox9.Text)
                             pref_movil = "'" + ComboBox5.SelectedItem + "'"
                         Catch
                             pasa = False
@@ -613,10 +613,10 @@ Public Class Form9
                 ' Shared mode: each non-empty phone is checked and takes ComboBox6's country. An
                 ' empty phone stores an empty prefix.
                 If TextBox5.Text <> "" Then
-                    bien = True
+                    hay_telefono = True
 
                     Try
-                        numeric = Convert.ToUInt32(TextBox5.Text)
+                        numero_trabajo = Convert.ToUInt32(TextBox5.Text)
                     Catch
                         pasa = False
                         MsgBox("El Teléfono del Trabajo está mal escrito. Tiene caracteres alfabéticos.", MsgBoxStyle.Critical)
@@ -627,9 +627,9 @@ Public Class Form9
                 End If
 
                 If TextBox6.Text <> "" Then
-                    bien = True
+                    hay_telefono = True
                     Try
-                        numeric2 = Convert.ToUInt32(TextBox6.Text)
+                        numero_hogar = Convert.ToUInt32(TextBox6.Text)
                     Catch
                         pasa = False
                         MsgBox("El Teléfono del Hogar está mal escrito. Tiene caracteres alfabéticos.", MsgBoxStyle.Critical)
@@ -640,9 +640,9 @@ Public Class Form9
                 End If
 
                 If TextBox7.Text <> "" Then
-                    bien = True
+                    hay_telefono = True
                     Try
-                        numeric3 = Convert.ToUInt32(TextBox7.Text)
+                        numero_FAX = Convert.ToUInt32(TextBox7.Text)
                     Catch
                         pasa = False
                         MsgBox("El Teléfono del FAX está mal escrito. Tiene caracteres alfabéticos.", MsgBoxStyle.Critical)
@@ -652,9 +652,9 @@ Public Class Form9
                     pref_FAX = "''"
                 End If
                 If TextBox8.Text <> "" Then
-                    bien = True
+                    hay_telefono = True
                     Try
-                        numeric4 = Convert.ToUInt32(TextBox8.Text)
+                        numero_busca = Convert.ToUInt32(TextBox8.Text)
                     Catch
                         pasa = False
                         MsgBox("El Teléfono del busca está mal escrito. Tiene caracteres alfabéticos.", MsgBoxStyle.Critical)
@@ -665,9 +665,9 @@ Public Class Form9
                 End If
 
                 If TextBox9.Text <> "" Then
-                    bien = True
+                    hay_telefono = True
                     Try
-                        numeric5 = Convert.ToUInt32(TextBox9.Text)
+                        numero_movil = Convert.ToUInt32(TextBox9.Text)
                     Catch
                         pasa = False
                         MsgBox("El Teléfono del móvil está mal escrito. Tiene caracteres alfabéticos.", MsgBoxStyle.Critical)
@@ -679,10 +679,10 @@ Public Class Form9
 
                 ' mismo_pref is saved as '1' only when at least one phone was given and ComboBox6
                 ' has a non-empty selection. Otherwise it is saved as '0'.
-                If bien = True And ComboBox6.SelectedItem <> "" Then
-                    texto = "'1'"
+                If hay_telefono = True And ComboBox6.SelectedItem <> "" Then
+                    mismo_pref = "'1'"
                 Else
-                    texto = "'0'"
+                    mismo_pref = "'0'"
                 End If
 
             End If
@@ -723,14 +723,14 @@ Public Class Form9
                 If modo_2 = "a" Then
                 Else
                     ' boton "10" updates the Principal row found by Id_correoe, and boton "9" a
-                    ' non-principal row found by Id_remite. The pref_* values and texto are
+                    ' non-principal row found by Id_remite. The pref_* values and mismo_pref are
                     ' already quoted literals and go straight into the text: pref_trabajo
                     ' "'ESPAÑA'" gives T_pref_trabajo='ESPAÑA'.
                     If boton_2 = "10" Then
-                        directo = "UPDATE (Remites) SET T_nombre=?, T_apellidos=?, T_mostrar=?, T_Formato=?, T_correo=?, T_telf_trabajo=?, T_telf_hogar=?, T_FAX=?, T_movil=?, T_busca=?, T_cargo=?, T_departamento=?, T_organización=?, T_dirección=?, T_población=?, T_provincia=?, T_CP=?, T_país=?, T_Web=?, T_Notas=?, T_pref_trabajo=" & pref_trabajo & ", T_pref_hogar=" & pref_hogar & ", T_pref_FAX=" & pref_FAX & ", T_pref_busca=" & pref_busca & ", T_pref_movil=" & pref_movil & ", mismo_pref=" & texto & " WHERE Id_correoe=? And Principal=True;"
+                        directo = "UPDATE (Remites) SET T_nombre=?, T_apellidos=?, T_mostrar=?, T_Formato=?, T_correo=?, T_telf_trabajo=?, T_telf_hogar=?, T_FAX=?, T_movil=?, T_busca=?, T_cargo=?, T_departamento=?, T_organización=?, T_dirección=?, T_población=?, T_provincia=?, T_CP=?, T_país=?, T_Web=?, T_Notas=?, T_pref_trabajo=" & pref_trabajo & ", T_pref_hogar=" & pref_hogar & ", T_pref_FAX=" & pref_FAX & ", T_pref_busca=" & pref_busca & ", T_pref_movil=" & pref_movil & ", mismo_pref=" & mismo_pref & " WHERE Id_correoe=? And Principal=True;"
 
                     ElseIf boton_2 = "9" Then
-                        directo = "UPDATE (Remites) SET T_nombre=?, T_apellidos=?, T_mostrar=?, T_Formato=?, T_correo=?, T_telf_trabajo=?, T_telf_hogar=?, T_FAX=?, T_movil=?, T_busca=?, T_cargo=?, T_departamento=?, T_organización=?, T_dirección=?, T_población=?, T_provincia=?, T_CP=?, T_país=?, T_Web=?, T_Notas=?, T_pref_trabajo=" & pref_trabajo & ", T_pref_hogar=" & pref_hogar & ", T_pref_FAX=" & pref_FAX & ", T_pref_busca=" & pref_busca & ", T_pref_movil=" & pref_movil & ", mismo_pref=" & texto & " WHERE Id_remite=? And Principal=False;"
+                        directo = "UPDATE (Remites) SET T_nombre=?, T_apellidos=?, T_mostrar=?, T_Formato=?, T_correo=?, T_telf_trabajo=?, T_telf_hogar=?, T_FAX=?, T_movil=?, T_busca=?, T_cargo=?, T_departamento=?, T_organización=?, T_dirección=?, T_población=?, T_provincia=?, T_CP=?, T_país=?, T_Web=?, T_Notas=?, T_pref_trabajo=" & pref_trabajo & ", T_pref_hogar=" & pref_hogar & ", T_pref_FAX=" & pref_FAX & ", T_pref_busca=" & pref_busca & ", T_pref_movil=" & pref_movil & ", mismo_pref=" & mismo_pref & " WHERE Id_remite=? And Principal=False;"
                     End If
                 End If
 
