@@ -126,8 +126,8 @@ Partial Public Class Form5
             TextBox17.Text = ""
             TextBox26.Text = ""
 
-            ' ayuda_p reads the CurrentRowIndex of DataGrid11 and DataGrid2, so it has to run
-            ' after carga_datos. Edit mode never calls alias_ap, so the alias buttons stay visible
+            ' ayuda_p counts the rows of DataGrid11 and DataGrid2, so it has to run after
+            ' carga_datos. Edit mode never calls alias_ap, so the alias buttons stay visible
             ' unless ayuda_p hides them.
             carga_datos(reg, modo)
             Call ayuda_p()
