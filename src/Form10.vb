@@ -19,30 +19,30 @@ Public Class Form10
     End Sub
 
     ''' <summary>
-    ''' With modo "a", k is the mail account id for a new alias; with "m", k is the alias id and its
-    ''' row is loaded. Any other value sets neither id. The function always returns Nothing, and
+    ''' With modo "a", id is the mail account id for a new alias; with "m", id is the alias id and
+    ''' its row is loaded. Any other value sets neither id. The function always returns Nothing, and
     ''' only after the dialog closes.
     ''' </summary>
-    Public Function Form10(ByVal k As String, ByVal modo As String) As Object
+    Public Function Form10(ByVal id As String, ByVal modo As String) As Object
 
         modo_2 = modo
         fecha_ayuda = "Fecha de cuando creaste el alias."
         pregunta_ayuda = "Si has eliminado este alias de tu cuenta de correo lo puedes señalar aquí."
 
         If modo = "a" Then
-            id_correo = k
+            id_correo = id
             Me.Text = "Nuevo Alias"
             ' A new alias is always saved as in use, so the in-use choice stays disabled.
             RadioButton1.Enabled = False
             RadioButton2.Enabled = False
             alias_ayuda = "Introduce aquí el alias completo."
         ElseIf modo = "m" Then
-            id_alias = k
+            id_alias = id
             Me.Text = "Modificaciones"
             Label3.Visible = True
             ' The fields are filled before ShowDialog, so the dialog opens showing the stored
             ' values.
-            cargar_datos(k)
+            cargar_datos(id)
             alias_ayuda = "Alias completo"
         End If
 

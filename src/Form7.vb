@@ -334,8 +334,6 @@ Public Class Form7
     ''' matches, the controls keep their defaults and no message is shown.
     ''' </summary>
     Sub carga_datos(ByVal reg As String, ByVal modo As String)
-        Const True1 As Boolean = True
-        Const False1 As Boolean = False
         'ACTUALIZAR y BORRAR necesita carga_datos()
         Dim Comando2 As OleDbCommand
         Dim Cone2 As OleDbConnection
@@ -495,12 +493,12 @@ Public Class Form7
                     PictureBox7.Visible = False
                 End If
 
-                Dim primer_cor As Boolean
+                Dim usa_corta As Boolean
                 ' Kept in a variable because the firewall type labels below are shown only
                 ' when the account uses a firewall.
-                primer_cor = (Lector3("Utiliza_cortafuegos") = True)
-                Select Case primer_cor
-                    Case True1
+                usa_corta = (Lector3("Utiliza_cortafuegos") = True)
+                Select Case usa_corta
+                    Case True
                         CheckBox7.Checked = True
                         TextBox19.ReadOnly = False
                         TextBox20.ReadOnly = False
@@ -522,7 +520,7 @@ Public Class Form7
                             Label35.Visible = True
                             PictureBox10.Visible = False
                         End If
-                    Case False1
+                    Case False
                         CheckBox7.Checked = False
                         If modo_2 = "p" Then
                             PictureBox11.Visible = False
@@ -541,42 +539,42 @@ Public Class Form7
                 Select Case Convert.ToString(Lector3("Tipo_Firewall"))
                     Case "0"
                         RadioButton1.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label40.Visible = True
                         End If
                     Case "1"
                         RadioButton2.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label41.Visible = True
                         End If
                     Case "2"
                         RadioButton3.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label42.Visible = True
                         End If
                     Case "3"
                         RadioButton4.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label43.Visible = True
                         End If
                     Case "4"
                         RadioButton9.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label47.Visible = True
                         End If
                     Case "5"
                         RadioButton10.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label46.Visible = True
                         End If
                     Case "6"
                         RadioButton11.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label45.Visible = True
                         End If
                     Case "7"
                         RadioButton12.Checked = True
-                        If modo_2 = "p" And primer_cor = True1 Then
+                        If modo_2 = "p" And usa_corta = True Then
                             Label44.Visible = True
                         End If
                 End Select
@@ -964,10 +962,9 @@ Public Class Form7
                 id_corta = "'" & SinComillas(TextBox20.Text) & "'"
                 con_corta = "'" & SinComillas(TextBox19.Text) & "'"
 
-                Dim cierto2 As Boolean = True
                 ' Same first-True rule. The digit stored here is what carga_datos matches in
                 ' its Tipo_Firewall Select.
-                Select Case cierto2
+                Select Case True
                     Case RadioButton1.Checked
                         tipo_corta = "'0'"
                     Case RadioButton2.Checked
@@ -990,8 +987,7 @@ Public Class Form7
                 id_socks = "'" & SinComillas(TextBox25.Text) & "'"
                 con_socks = "'" & SinComillas(TextBox26.Text) & "'"
                 nombre_c_socks = "'" & SinComillas(TextBox24.Text) & "'"
-                Dim cierto3 As Boolean = True
-                Select Case cierto3
+                Select Case True
                     Case RadioButton13.Checked
                         usa_ssl = "'0'"
                     Case RadioButton14.Checked
@@ -1136,15 +1132,15 @@ Public Class Form7
         If si = vbYes Then
             Dim Comando As OleDbCommand
             Dim Cone As OleDbConnection
-            Dim nombre_BORRAR As String
+            Dim sql_borrar As String
             Dim Lector As OleDbDataReader
             Cone = New OleDbConnection("PROVIDER=MICROSOFT.JET.OLEDB.4.0;DATA SOURCE=AS.mdb")
             Cone.Open()
             ' Uses the name that carga_datos loaded, not TextBox3, so the row deleted is
             ' always the one that was loaded.
-            nombre_BORRAR = "DELETE * FROM FTP WHERE Nombre_Cuenta='" & SinComillas(Me.Nombre_Cuenta) & "';"
+            sql_borrar = "DELETE * FROM FTP WHERE Nombre_Cuenta='" & SinComillas(Me.Nombre_Cuenta) & "';"
             Try
-                Comando = New OleDbCommand(nombre_BORRAR, Cone)
+                Comando = New OleDbCommand(sql_borrar, Cone)
                 Lector = Comando.ExecuteReader
                 ' After a successful delete, the form only allows closing.
                 Button7.Visible = False
