@@ -1208,6 +1208,13 @@ Public Class Form9
         End If
     End Sub
 
+    Private Sub ComboPrefijo_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox6.KeyUp, ComboBox2.KeyUp, ComboBox3.KeyUp, ComboBox4.KeyUp, ComboBox5.KeyUp
+        ' Under Mono a key press in a prefix combo drops its selection but keeps its text, and the
+        ' save reads the selection: the country that the text names is selected again.
+        Dim combo As ComboBox = sender
+        If combo.SelectedIndex = -1 Then combo.SelectedIndex = combo.FindStringExact(combo.Text)
+    End Sub
+
     Private Sub TextBox1_Keyup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
         ' TextBox3 (T_mostrar) is rebuilt from name and surname on every key release in either
         ' box, overwriting any manual edit. "X" and "Y" give "X Y", and an empty surname leaves a

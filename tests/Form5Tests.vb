@@ -336,6 +336,10 @@ Public Class Form5Tests
                                                    Marcar(f, "CheckBox2")
                                                    Elegir(f, "ComboBox6", "ESPAÑA")
                                                    Assert.Equal("34", Control(f, "Label27").Text)
+                                                   ' Return in the combo, where Mono drops the selection and keeps the country shown.
+                                                   CType(Control(f, "TabControl1"), TabControl).SelectedIndex = 1
+                                                   Control(f, "ComboBox6").Focus()
+                                                   Tecla(f, Keys.Return, vbCr)
                                                    Escribir(f, "TextBox8", "600111222")
                                                    Escribir(f, "TextBox9", "600333444")
                                                    Escribir(f, "TextBox13", "Calle Mayor 1")

@@ -113,13 +113,22 @@ Friend Module Prueba
         Raton(grid, "OnMouseUp", boton)
     End Sub
 
-    ''' <summary>A key pressed where the focus is, handed on as Mono's message loop does: first to be preprocessed, then to the control.</summary>
-    Friend Sub Tecla(ByVal f As Form, ByVal tecla As Keys)
+    ''' <summary>
+    ''' A key pressed where the focus is, handed on as Mono's message loop does: first to be preprocessed, then to the
+    ''' control. A key that types a character (Return types vbCr) sends it next, then the key's release.
+    ''' </summary>
+    Friend Sub Tecla(ByVal f As Form, ByVal tecla As Keys, Optional ByVal caracter As Char = Nothing)
         Dim activo As Control = f.ActiveControl
-        Dim mensaje As Message = Message.Create(activo.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)
-        If activo.PreProcessControlMessage(mensaje) <> PreProcessControlState.MessageProcessed Then
-            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(activo, {mensaje})
+        Dim mensajes As New List(Of Message) From {Message.Create(activo.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)}
+        If caracter <> Nothing Then
+            mensajes.Add(Message.Create(activo.Handle, &H102, New IntPtr(AscW(caracter)), IntPtr.Zero))
+            mensajes.Add(Message.Create(activo.Handle, &H101, New IntPtr(tecla), IntPtr.Zero))
         End If
+        For Each mensaje As Message In mensajes
+            If activo.PreProcessControlMessage(mensaje) <> PreProcessControlState.MessageProcessed Then
+                GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(activo, {mensaje})
+            End If
+        Next
     End Sub
 
     ''' <summary>The control of that name anywhere on the form.</summary>
